@@ -7,6 +7,10 @@ Imports System.Xml.Serialization
 
 Namespace localhost1
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub DopuskCompletedEventHandler(ByVal sender As Object, ByVal e As DopuskCompletedEventArgs)
+    
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _

@@ -741,6 +741,10 @@ Namespace localhost11
         End Class
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CallSTATUSCompletedEventHandler(ByVal sender As Object, ByVal e As CallSTATUSCompletedEventArgs)
+    
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

@@ -5,6 +5,10 @@ Imports System.Xml.Serialization
 
 Namespace localhost13
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub OTKREPLEN_GETCompletedEventHandler(ByVal sender As Object, ByVal e As OTKREPLEN_GETCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -28,6 +32,10 @@ Namespace localhost13
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub OTKREPLEN_UPCompletedEventHandler(ByVal sender As Object, ByVal e As OTKREPLEN_UPCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

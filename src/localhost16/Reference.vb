@@ -667,6 +667,10 @@ Namespace localhost16
         End Class
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub STATUS_HISTORY_GETCompletedEventHandler(ByVal sender As Object, ByVal e As STATUS_HISTORY_GETCompletedEventArgs)
+    
     ''' <summary>
     ''' Carries the result of fetching the status history without blocking the caller.
     ''' </summary>
@@ -693,6 +697,10 @@ Namespace localhost16
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub STATUS_HISTORY_UPCompletedEventHandler(ByVal sender As Object, ByVal e As STATUS_HISTORY_UPCompletedEventArgs)
     
     ''' <summary>
     ''' Carries the result of updating the status history without blocking the caller.

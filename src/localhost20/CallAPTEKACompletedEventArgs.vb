@@ -5,6 +5,10 @@ Imports System.Xml.Serialization
 
 Namespace localhost20
    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CallAPTEKACompletedEventHandler(ByVal sender As Object, ByVal e As CallAPTEKACompletedEventArgs)
+   
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

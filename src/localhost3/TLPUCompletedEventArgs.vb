@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 Namespace localhost3
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub TLPUCompletedEventHandler(ByVal sender As Object, ByVal e As TLPUCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

@@ -6,6 +6,10 @@ Imports System.Xml.Serialization
 Namespace localhost4
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub MKB_VIANOZOLOGCompletedEventHandler(ByVal sender As Object, ByVal e As MKB_VIANOZOLOGCompletedEventArgs)
+    
+    '''<remarks/>
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
@@ -34,6 +38,10 @@ Namespace localhost4
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub MKB_VIAKODMRDCompletedEventHandler(ByVal sender As Object, ByVal e As MKB_VIAKODMRDCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _

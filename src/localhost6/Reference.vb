@@ -635,6 +635,10 @@ End Namespace
 
 Namespace localhost6
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CallNOZOLOGCompletedEventHandler(ByVal sender As Object, ByVal e As CallNOZOLOGCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

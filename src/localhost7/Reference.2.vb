@@ -11,6 +11,10 @@ Imports System.Xml.Serialization
 Namespace localhost7
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERSONA_MCODCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERSONA_MCODCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -41,6 +45,10 @@ Namespace localhost7
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERSONA_UPCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERSONA_UPCompletedEventArgs)
+    
+    '''<remarks/>
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
@@ -69,6 +77,10 @@ Namespace localhost7
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERSONAIZM_UPCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERSONAIZM_UPCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -92,6 +104,10 @@ Namespace localhost7
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERS_FIOSSCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERS_FIOSSCompletedEventArgs)
     
     '''<remarks/>
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _

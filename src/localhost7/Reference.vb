@@ -705,6 +705,10 @@ End Namespace
 
 Namespace localhost7
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERSONA_GETCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERSONA_GETCompletedEventArgs)
+    
     <System.Diagnostics.DebuggerStepThrough(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -728,6 +732,10 @@ Namespace localhost7
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub REGPERSONA_MOCompletedEventHandler(ByVal sender As Object, ByVal e As REGPERSONA_MOCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThrough(),  _

@@ -1,0 +1,34 @@
+' The stand-in server's in-memory store: one client typed DataSet per kind of data, each seeded
+' at start from data/<field name>.xml (the DataSet's own XML) and changed by the PUT/UP calls.
+Module Store
+    Public Users As New localhost1.DOPUSK1
+    Public MO As New localhost5.MO1
+    Public LPU As New localhost3.TLPU1
+    Public RF As New localhost8.RF1
+    Public DOC As New localhost.DOC1
+
+    ''' <summary>Seeds every DataSet field from data/<field name>.xml where that file exists.</summary>
+    Public Sub Load(folder As String)
+        For Each field In GetType(Store).GetFields()
+            Dim file = IO.Path.Combine(folder, field.Name & ".xml")
+            If GetType(DataSet).IsAssignableFrom(field.FieldType) AndAlso IO.File.Exists(file) Then
+                Dim ds = CType(field.GetValue(Nothing), DataSet)
+                ds.ReadXml(file, XmlReadMode.IgnoreSchema)
+                ds.AcceptChanges()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A new answer of type T holding copies of the rows (matched by table and column names),
+    ''' with no pending changes.
+    ''' </summary>
+    Public Function Answer(Of T As {DataSet, New})(rows As IEnumerable(Of DataRow)) As T
+        Dim result As New T
+        SyncLock result.GetType()
+            If rows.Any() Then result.Merge(rows.ToArray(), False, MissingSchemaAction.Ignore)
+        End SyncLock
+        result.AcceptChanges()
+        Return result
+    End Function
+End Module
