@@ -1,6 +1,6 @@
 ' The stand-in server's in-memory store: one client typed DataSet per kind of data, each seeded
 ' at start from data/<field name>.xml (the DataSet's own XML) and changed by the PUT/UP calls.
-Module Store
+Partial Module Store
     Public Users As New localhost1.DOPUSK1
     Public MO As New localhost5.MO1
     Public LPU As New localhost3.TLPU1

@@ -39,8 +39,14 @@ Public Module Dialogs
         Return said.ToString()
     End Function
 
+    ''' <summary>Points the program at the stub server of tests/run (REGISTR_URL, else the setting).</summary>
+    Public Sub UseTestServer()
+        REGISTR.Dopusk.URL = If(Environment.GetEnvironmentVariable("REGISTR_URL"), REGISTR.Dopusk.URL)
+    End Sub
+
     ''' <summary>Signs in as a seeded user (password = login), as the login form does.</summary>
     Public Sub SignIn(login As String)
+        UseTestServer()
         Assert.True(REGISTR.Dopusk.Proverka(login, login))
     End Sub
 End Module

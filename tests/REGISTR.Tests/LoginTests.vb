@@ -1,6 +1,10 @@
 ' The start: Vhod (the login form) and Dopusk (the session) against the stub server.
 Public Class LoginTests
 
+    Public Sub New()
+        UseTestServer()
+    End Sub
+
     <Fact>
     Public Sub SeededUserGetsInWithTheSessionFilled()
         Dim login As New REGISTR.Vhod
