@@ -4,4 +4,10 @@
 ''' </summary>
 Public Class Form1
 
+
+    Private Sub РегистрToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles РегистрToolStripMenuItem.Click
+        LECHENIE.MdiParent = Me
+        LECHENIE.Show()
+        РегистрToolStripMenuItem.Enabled = False
+    End Sub
 End Class

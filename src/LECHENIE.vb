@@ -325,7 +325,7 @@ Public Class LECHENIE
 
                 If (nazvanie_tree = Trim(RF.RF.Rows(0).Item("NAIMRF").ToString())) Then
                     w_filtr_form2 = ""
-                    Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_MZSR.w_filtr)
+                    Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_LECHENIE.w_filtr)
 
                 Else
 
@@ -336,14 +336,14 @@ Public Class LECHENIE
                         If (nazvanie_tree = Trim(MO.MO.Rows(j).Item("NAIM").ToString())) Then
                             znachmo = Trim(MO.MO.Rows(j).Item("MO").ToString())
 
-                            If (Filtr_MZSR.w_filtr = Nothing) Then
+                            If (Filtr_LECHENIE.w_filtr = Nothing) Then
                                 w_filtr_form2 = "MO ='" & znachmo & "'"
                                 Me.BindingSource1.Filter = (w_filtr_form2)
                             Else
                                 ' The trailing " and " lets the dialog's filter text be appended
                                 ' directly after the MO condition.
                                 w_filtr_form2 = "MO ='" & znachmo & "' and "
-                                Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_MZSR.w_filtr)
+                                Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_LECHENIE.w_filtr)
                             End If
                         End If
                     Next
@@ -356,12 +356,12 @@ Public Class LECHENIE
                     nazv_TLPU = Trim(TLPU.TLPU.Rows(j).Item("M_NAMES").ToString())
                     If (nazvanie_tree = nazv_TLPU) Then
                         v_MCOD = Trim(TLPU.TLPU.Rows(j).Item("MCOD").ToString())
-                        If (Filtr_MZSR.w_filtr = Nothing) Then
+                        If (Filtr_LECHENIE.w_filtr = Nothing) Then
                             w_filtr_form2 = "MCOD ='" & v_MCOD & "'"
                             Me.BindingSource1.Filter = (w_filtr_form2)
                         Else
                             w_filtr_form2 = "MCOD ='" & v_MCOD & "' and "
-                            Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_MZSR.w_filtr)
+                            Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_LECHENIE.w_filtr)
                         End If
                     End If
                 Next
@@ -458,8 +458,8 @@ Public Class LECHENIE
                         End If
                     End If
                     Me.BindingSource1.Filter = w_filtr_form2
-                    Label1.Text = Filtr_MZSR.w_filtr_vis_1
-                    Label28.Text = Filtr_MZSR.w_filtr_vis_2
+                    Label1.Text = Filtr_LECHENIE.w_filtr_vis_1
+                    Label28.Text = Filtr_LECHENIE.w_filtr_vis_2
                 Else
                     Me.BindingSource1.Filter = (w_filtr_form2 + " and " + Filtr_LECHENIE.w_filtr)
                     Label1.Text = Filtr_LECHENIE.w_filtr_vis_1

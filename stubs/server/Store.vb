@@ -26,7 +26,16 @@ Partial Module Store
     Public Function Answer(Of T As {DataSet, New})(rows As IEnumerable(Of DataRow)) As T
         Dim result As New T
         SyncLock result.GetType()
-            If rows.Any() Then result.Merge(rows.ToArray(), False, MissingSchemaAction.Ignore)
+            ' Merge finds a table by name and namespace: the rows go over in a copy of their table
+            ' that carries the answer's namespace (MO1's MO rows into MO_VIAKODMO1's MO).
+            For Each group In rows.GroupBy(Function(r) r.Table)
+                Dim copy = group.Key.Clone()
+                copy.Namespace = result.Namespace
+                For Each r In group
+                    copy.ImportRow(r)
+                Next
+                result.Merge(copy, False, MissingSchemaAction.Ignore)
+            Next
         End SyncLock
         result.AcceptChanges()
         Return result
