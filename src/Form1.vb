@@ -4,4 +4,9 @@
 ''' </summary>
 Public Class Form1
 
+    Private Sub ЛистУтвержденияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЛистУтвержденияToolStripMenuItem.Click
+        List_UTV.MdiParent = Me
+        List_UTV.Show()
+        ЛистУтвержденияToolStripMenuItem.Enabled = False
+    End Sub
 End Class

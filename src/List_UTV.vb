@@ -44,7 +44,7 @@ Public Class List_UTV
         Pogodite.Close()
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form1.РегистрToolStripMenuItem.Enabled = True
+        Form1.ЛистУтвержденияToolStripMenuItem.Enabled = True
         Me.Close()
     End Sub
     Private Sub ПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискToolStripMenuItem.Click

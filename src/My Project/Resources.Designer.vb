@@ -33,5 +33,23 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
+        Friend ReadOnly Property one_page48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("one_page48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property find48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("find48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property print48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("print48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
