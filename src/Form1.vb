@@ -4,4 +4,10 @@
 ''' </summary>
 Public Class Form1
 
+    Private Sub КонтрольОтпущенныхРецептовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КонтрольОтпущенныхРецептовToolStripMenuItem.Click
+        Dim fm As New Kontrol
+        fm.MdiParent = Me
+        fm.Show()
+        КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled = False
+    End Sub
 End Class

@@ -33,5 +33,52 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property one_page48x48_24_bit1() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("one_page48x48_24_bit1", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property one_page48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("one_page48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property find48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("find48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MSGBOX04() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("MSGBOX04", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property print48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("print48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property yes48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("yes48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property save_as48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("save_as48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
