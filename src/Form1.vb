@@ -8,6 +8,8 @@ Public Class Form1
         List_UTV.MdiParent = Me
         List_UTV.Show()
         ЛистУтвержденияToolStripMenuItem.Enabled = False
+    End Sub
+
     Private Sub КонтрольОтпущенныхРецептовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КонтрольОтпущенныхРецептовToolStripMenuItem.Click
         Dim fm As New Kontrol
         fm.MdiParent = Me
