@@ -9,4 +9,9 @@ Public Class Form1
         List_UTV.Show()
         ЛистУтвержденияToolStripMenuItem.Enabled = False
     End Sub
+    Private Sub ОткрепленныеПациентыToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОткрепленныеПациентыToolStripMenuItem.Click
+        reg_otkrepl.MdiParent = Me
+        reg_otkrepl.Show()
+        ОткрепленныеПациентыToolStripMenuItem.Enabled = False
+    End Sub
 End Class

@@ -51,5 +51,17 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("print48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
+
+        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property forward48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("forward48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace

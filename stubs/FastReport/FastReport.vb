@@ -73,6 +73,13 @@ Namespace Global.FastReport
             data(name) = table.DefaultView
         End Sub
 
+        ''' <summary>Each table of the DataSet, under the name "name.TableName".</summary>
+        Public Sub RegisterData(ByVal dataSet As DataSet, ByVal name As String)
+            For Each table As DataTable In dataSet.Tables
+                data(name & "." & table.TableName) = table.DefaultView
+            Next
+        End Sub
+
         Public Sub Show()
             Preview(template.Root.Attribute("ReportName")?.Value)
         End Sub

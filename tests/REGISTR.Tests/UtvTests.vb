@@ -71,6 +71,7 @@ Public Class UtvTests
         Assert.Equal("123-456-789 01", withdrawal("SS"))
         Assert.Equal("Кузнецова", withdrawal("FAMP"))
         Assert.Equal(11, withdrawal("STATUS"))
+        Assert.Equal("Иванов", list.DataGridView1.Rows(2).Cells(list.FAMDataGridViewTextBoxColumn.Index).Value)
         CloseList(list)
     End Sub
 
@@ -133,5 +134,190 @@ Public Class UtvTests
         Assert.False(Main.РегистрToolStripMenuItem.Enabled)
         Main.РегистрToolStripMenuItem.Enabled = True
         Main.Close()
+    End Sub
+End Class
+
+' Открепленные пациенты (reg_otkrepl) from Form1's menu against the stub server: the load, Поиск,
+' Подробно, Печать and Прикрепить (to the same clinic and from another one).
+Public Class OtkreplTests
+
+    Public Sub New()
+        SignIn("lpu")
+    End Sub
+
+    Private ReadOnly Property Main As REGISTR.Form1
+        Get
+            Return REGISTR.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Private Function OpenRegister() As REGISTR.reg_otkrepl
+        Main.Show()
+        Main.ОткрепленныеПациентыToolStripMenuItem.PerformClick()
+        Return Application.OpenForms.OfType(Of REGISTR.reg_otkrepl)().Single()
+    End Function
+
+    Private Sub CloseRegister(register As REGISTR.reg_otkrepl)
+        register.Button1.PerformClick()
+        Main.Close()
+    End Sub
+
+    Private Function Ids(register As REGISTR.reg_otkrepl) As List(Of Long)
+        Return register.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).ToList()
+    End Function
+
+    Private Sub SelectPatient(register As REGISTR.reg_otkrepl, id As Long)
+        register.DataGridView1.ClearSelection()
+        register.DataGridView1.Rows(Ids(register).IndexOf(id)).Selected = True
+    End Sub
+
+    ''' <summary>Attaches patient id, picking its register record and the unit pcod in Prikrepl_fromreestr.</summary>
+    Private Function Attach(register As REGISTR.reg_otkrepl, id As Long, pcod As String, ByRef picked As String) As String
+        SelectPatient(register, id)
+        Dim seen As String = Nothing
+        Dim said = Dialogs.Answer(Sub() register.ПрикрепитьToolStripMenuItem.PerformClick(),
+                                  New Action(Of Form)(Sub(f)
+                                                          Dim dialog = CType(f, REGISTR.Prikrepl_fromreestr)
+                                                          seen = String.Join(";", dialog.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ID").Value) & "/" & CStr(r.Cells("MCOD").Value)))
+                                                          dialog.ComboBox1.SelectedValue = pcod
+                                                          dialog.Button1.PerformClick()
+                                                      End Sub))
+        picked = seen
+        Return said
+    End Function
+
+    Private Function Stored() As REGISTR.localhost17.REG_PERSONA_OTKREPL1
+        Return REGISTR.reg_otkrepl.WebServiceDOPPERSONA.REG_PERSONA_OTKREPL_PUT(New REGISTR.localhost17.REG_PERSONA_OTKREPL1)
+    End Function
+
+    Private Function History(id As Long) As DataRow()
+        Return REGISTR.reg_otkrepl.WebServiceOTKREPLEN.OTKREPLEN_GET().OTKREPLEN.Select("ID_PACIENT = " & id, "ID")
+    End Function
+
+    <Fact>
+    Public Sub OpensAsChildWithTheDetachedPatientsAndTheClinicsUnits()
+        Dim register = OpenRegister()
+        Assert.Same(Main, register.MdiParent)
+        Assert.False(Main.ОткрепленныеПациентыToolStripMenuItem.Enabled)
+        Dim ids = Me.Ids(register)
+        Assert.Contains(7L, ids)
+        Assert.Equal(ids.OrderBy(Function(i) i), ids)
+        Assert.Equal("Новиков", register.DataGridView1.Rows(ids.IndexOf(7)).Cells(register.FAMDataGridViewTextBoxColumn.Index).Value)
+        Assert.All(REGISTR.reg_otkrepl.OTKREPLPERSONA.REG_PERSONA.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(60, r("STATUS")))
+        Assert.True(REGISTR.reg_otkrepl.TLPU.TLPU.Count > 0)
+        Assert.Equal(8, REGISTR.reg_otkrepl.STATUS.STATUS.Count)
+        Assert.Equal({"1000101", "1000102"}, REGISTR.reg_otkrepl.TVR_VIA_LPU.TLPU.Rows.Cast(Of DataRow)().Select(Function(r) r("PCOD").ToString))
+        Assert.True(register.ПрикрепитьToolStripMenuItem.Available)
+        CloseRegister(register)
+        Assert.True(Main.ОткрепленныеПациентыToolStripMenuItem.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyAClinicUserMayAttach()
+        SignIn("uprav")
+        Dim register = OpenRegister()
+        Assert.False(register.ПрикрепитьToolStripMenuItem.Available)
+        CloseRegister(register)
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsThePatientInTheSortedColumn()
+        Dim register = OpenRegister()
+        register.DataGridView1.Sort(register.IDDataGridViewTextBoxColumn, System.ComponentModel.ListSortDirection.Ascending)
+        Dim find = Function(value As String) New Action(Of Form)(Sub(f)
+                                                                      CType(f, REGISTR.Find).TextBox1.Text = value
+                                                                      CType(f, REGISTR.Find).Button1.PerformClick()
+                                                                  End Sub)
+        Assert.Equal("", Dialogs.Answer(Sub() register.ПоискToolStripMenuItem.PerformClick(), find("7")))
+        Assert.Equal(7L, CLng(CType(register.BindingSource1.Current, DataRowView)("ID")))
+        Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() register.ПоискToolStripMenuItem.PerformClick(), find("99")))
+        Assert.Contains("Не верный тип данных для поиска по колонке - ID !", Dialogs.Answer(Sub() register.ПоискToolStripMenuItem.PerformClick(), find("семь")))
+        CloseRegister(register)
+    End Sub
+
+    <Fact>
+    Public Sub DetailsShowTheChosenPatientAndTheirHistory()
+        Dim register = OpenRegister()
+        register.DataGridView1.ClearSelection()
+        Assert.Contains("Вы не выбрали ни одной строки !", Dialogs.Answer(Sub() register.ПодробноToolStripMenuItem.PerformClick()))
+        SelectPatient(register, 7)
+        Dim fields As New List(Of String)
+        Dim history = -1
+        Dialogs.Answer(Sub() register.ПодробноToolStripMenuItem.PerformClick(),
+                       New Action(Of Form)(Sub(f)
+                                               Dim podrobno = CType(f, REGISTR.Podrobno_OTKREPL)
+                                               fields = podrobno.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value) & "=" & CStr(r.Cells(1).Value)).ToList()
+                                               history = podrobno.DataGridView2.Rows.Count
+                                               f.DialogResult = DialogResult.Cancel
+                                           End Sub))
+        Assert.Equal(7, REGISTR.reg_otkrepl.idp)
+        Assert.Contains("FAM=Новиков", fields)
+        Assert.Contains("MCOD=10002", fields)
+        Assert.Equal(1, history)
+        CloseRegister(register)
+    End Sub
+
+    <Fact>
+    Public Sub PrintListsTheDetachedPatients()
+        UtvTests.Template("otkreplen.frx")
+        Dim register = OpenRegister()
+        Dim text As String = Nothing
+        Dialogs.Answer(Sub() register.РеестрОткрепленныхПациентовToolStripMenuItem.PerformClick(),
+                       New Action(Of Form)(Sub(f)
+                                               text = f.Controls.OfType(Of TextBox)().Single().Text
+                                               f.DialogResult = DialogResult.Cancel
+                                           End Sub))
+        Assert.Contains("Реестр открепленных пациентов", text)
+        Assert.Contains("7 | 156-789-012 34 | Новиков Павел Андреевич | М", text)
+        CloseRegister(register)
+    End Sub
+
+    <Fact>
+    Public Sub AttachToTheSameClinicGivesBackTheStatusOfTheLastDetachment()
+        Dim register = OpenRegister()
+        Dim picked As String = Nothing
+        Dim said = Attach(register, 3, "1000101", picked)
+        Assert.Equal("3/10001", picked)
+        Assert.Contains("Пациент успешно прикреплен к Вашему ЛПУ!", said)
+        Assert.DoesNotContain(3L, Ids(register))
+        Dim patient = Stored().REG_PERSONA.FindByID(3)
+        Assert.Equal(40, patient.STATUS)
+        Assert.Equal(#2/20/2023#, patient.DATE_STATUS)
+        Assert.Equal(0, patient.STATUS_PRIKAZ)
+        Dim last = History(3).Last()
+        Assert.Equal("10001", last("MCOD_PRIEM"))
+        Assert.Equal("0", last("MCOD_FROM"))
+        Assert.Equal(Date.Today, last("DATE_PRIEM"))
+        Assert.Equal("40", last("STATUS_H"))
+        Assert.Equal(#2/20/2023#, last("DATE_STATUS_H"))
+        Assert.False(REGISTR.reg_otkrepl.OTKREPLEN.HasChanges())
+        CloseRegister(register)
+    End Sub
+
+    <Fact>
+    Public Sub AttachFromAnotherClinicMakesANewRecordForThisClinic()
+        Dim register = OpenRegister()
+        Dim before = Stored().REG_PERSONA.Count
+        Dim picked As String = Nothing
+        Dim said = Attach(register, 4, "1000102", picked)
+        Assert.Equal("4/20001", picked)
+        Assert.Contains("Пациент успешно прикреплен к Вашему ЛПУ!", said)
+        Dim after = Stored().REG_PERSONA
+        Assert.Equal(before + 1, after.Count)
+        Dim old = after.FindByID(4)
+        Assert.Equal(60, old.STATUS)
+        Assert.Equal(0, old.STATUS_PRIKAZ)
+        Assert.Contains(4L, Ids(register))
+        Dim added = after.Rows.Cast(Of REGISTR.localhost17.REG_PERSONA_OTKREPL1.REG_PERSONARow)().Last()
+        Assert.True(added.ID > 7)
+        Assert.Equal({"145-678-901 23", "Соколова", "10001", "1", "1000102", "E84.0"}, {added.SS, added.FAM, added.MCOD, added.MO, added.PCOD, added.KOD_MKB})
+        Assert.Equal(40, added.STATUS)
+        Assert.Equal(#3/1/2023#, added.DATE_STATUS)
+        Assert.Equal(#9/14/1990#, added.DR)
+        Assert.Equal(104L, added.N_NAPR)
+        Dim last = History(4).Last()
+        Assert.Equal("10001", last("MCOD_PRIEM"))
+        Assert.Equal("40", last("STATUS_H"))
+        CloseRegister(register)
     End Sub
 End Class
