@@ -15,5 +15,9 @@ Public Class Form1
         fm.MdiParent = Me
         fm.Show()
         КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled = False
+    Private Sub ОткрепленныеПациентыToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОткрепленныеПациентыToolStripMenuItem.Click
+        reg_otkrepl.MdiParent = Me
+        reg_otkrepl.Show()
+        ОткрепленныеПациентыToolStripMenuItem.Enabled = False
     End Sub
 End Class
