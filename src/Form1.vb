@@ -15,6 +15,8 @@ Public Class Form1
         fm.MdiParent = Me
         fm.Show()
         КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled = False
+    End Sub
+
     Private Sub ОткрепленныеПациентыToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОткрепленныеПациентыToolStripMenuItem.Click
         reg_otkrepl.MdiParent = Me
         reg_otkrepl.Show()

@@ -33,6 +33,7 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
         Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
@@ -78,9 +79,6 @@ Namespace My.Resources
         Friend ReadOnly Property save_as48x48_24_bit() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("save_as48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
-        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
 
