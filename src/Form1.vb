@@ -9,5 +9,22 @@ Public Class Form1
         LECHENIE.MdiParent = Me
         LECHENIE.Show()
         РегистрToolStripMenuItem.Enabled = False
+    Private Sub ЛистУтвержденияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЛистУтвержденияToolStripMenuItem.Click
+        List_UTV.MdiParent = Me
+        List_UTV.Show()
+        ЛистУтвержденияToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub КонтрольОтпущенныхРецептовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КонтрольОтпущенныхРецептовToolStripMenuItem.Click
+        Dim fm As New Kontrol
+        fm.MdiParent = Me
+        fm.Show()
+        КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub ОткрепленныеПациентыToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОткрепленныеПациентыToolStripMenuItem.Click
+        reg_otkrepl.MdiParent = Me
+        reg_otkrepl.Show()
+        ОткрепленныеПациентыToolStripMenuItem.Enabled = False
     End Sub
 End Class

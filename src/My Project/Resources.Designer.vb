@@ -43,12 +43,21 @@ Namespace My.Resources
         Friend ReadOnly Property one_page48x48_24_bit() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("one_page48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property one_page48x48_24_bit1() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("one_page48x48_24_bit1", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property one_page48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("one_page48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
 
@@ -67,6 +76,9 @@ Namespace My.Resources
         Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
+        Friend ReadOnly Property MSGBOX04() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("MSGBOX04", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
 
@@ -76,9 +88,21 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property yes48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("yes48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property save_as48x48_24_bit() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("save_as48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property forward48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("forward48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
     End Module

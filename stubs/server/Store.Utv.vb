@@ -1,0 +1,16 @@
+' The stand-in server's store for the approval list (List_UTV) and the register's patients:
+' the specialists who approve, their approvals and withdrawals, and the patients.
+Partial Module Store
+    Public Specialisty As New localhost15.UTV1
+    Public ListUtv As New localhost15.LIST_UTV1
+    Public Persona As New localhost7.REGPERSONA1
+End Module
+
+' The detached patients (reg_otkrepl), the history of detachments and attachments, the statuses
+' and the clinics' units.
+Partial Module Store
+    Public Otkrepl As New localhost17.REG_PERSONA_OTKREPL1
+    Public Otkreplen As New localhost13.OTKREPLEN1
+    Public Status As New localhost11.STATUS1
+    Public Tvr As New localhost12.TVR_VIAMCOD1
+End Module
