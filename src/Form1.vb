@@ -4,11 +4,12 @@
 ''' </summary>
 Public Class Form1
 
-
     Private Sub РегистрToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles РегистрToolStripMenuItem.Click
         LECHENIE.MdiParent = Me
         LECHENIE.Show()
         РегистрToolStripMenuItem.Enabled = False
+    End Sub
+
     Private Sub ЛистУтвержденияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЛистУтвержденияToolStripMenuItem.Click
         List_UTV.MdiParent = Me
         List_UTV.Show()

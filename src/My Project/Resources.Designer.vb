@@ -34,15 +34,6 @@ Namespace My.Resources
             End Set
         End Property
 
-        Friend ReadOnly Property App() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("App", resourceCulture), System.Drawing.Bitmap)
-            End Get
-        End Property
-
-        Friend ReadOnly Property one_page48x48_24_bit() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("one_page48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
         Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
@@ -67,15 +58,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property yes48x48_24_bit() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("yes48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
-            End Get
-        End Property
-
-        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
         Friend ReadOnly Property MSGBOX04() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("MSGBOX04", resourceCulture), System.Drawing.Bitmap)
@@ -103,6 +85,12 @@ Namespace My.Resources
         Friend ReadOnly Property forward48x48_24_bit() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("forward48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property App() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("App", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
     End Module
