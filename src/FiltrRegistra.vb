@@ -86,3 +86,8 @@ End Class
 Public Class Filtr_LECHENIE
     Inherits FiltrRegistra
 End Class
+
+''' <summary>PERSONA_MZSR's filter dialog.</summary>
+Public Class Filtr_MZSR
+    Inherits FiltrRegistra
+End Class

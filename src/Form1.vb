@@ -10,6 +10,12 @@ Public Class Form1
         РегистрToolStripMenuItem.Enabled = False
     End Sub
 
+    Private Sub РегистрToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles РегистрToolStripMenuItem1.Click
+        PERSONA_MZSR.MdiParent = Me
+        PERSONA_MZSR.Show()
+        РегистрToolStripMenuItem1.Enabled = False
+    End Sub
+
     Private Sub ЛистУтвержденияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЛистУтвержденияToolStripMenuItem.Click
         List_UTV.MdiParent = Me
         List_UTV.Show()

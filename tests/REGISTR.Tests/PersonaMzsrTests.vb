@@ -1,0 +1,184 @@
+' PERSONA_MZSR ("Регистр МЗСР РФ"), opened from Form1's menu, against the stub server. Seed as in
+' LechenieTests: included patients 1, 2 (clinic 10001), 3 (10002) of MO 1, 4 of MO 2, 5 of MO 3.
+Public Class PersonaMzsrTests
+    Implements IDisposable
+
+    ''' <summary>Leaves the wait dialogs (zagruzka, Pogodite) to the worker that closes them; OK to any other.</summary>
+    Private Shared ReadOnly Ozhidat As New Action(Of Form)(Sub(f) If Not TypeOf f Is REGISTR.Ozhidanie Then f.DialogResult = DialogResult.OK)
+
+    Private Function Otkryt(login As String) As REGISTR.PERSONA_MZSR
+        SignIn(login)
+        REGISTR.My.MyProject.Forms.Form1.Show()
+        Assert.Equal("", Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.PerformClick(), Ozhidat))
+        Return Application.OpenForms.OfType(Of REGISTR.PERSONA_MZSR)().Single()
+    End Function
+
+    Private Shared Function Ids(f As REGISTR.PERSONA_MZSR) As Long()
+        Return f.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).OrderBy(Function(i) i).ToArray()
+    End Function
+
+    ''' <summary>Runs act and returns the text of the report window it opens.</summary>
+    Private Shared Function Otchet(act As Action) As String
+        Dim text As String = Nothing
+        Dialogs.Answer(act, New Action(Of Form)(Sub(f)
+                                                    text = f.Text & ": " & f.Controls.OfType(Of TextBox)().Single().Text
+                                                    f.DialogResult = DialogResult.Cancel
+                                                End Sub))
+        Return text
+    End Function
+
+    Private Shared Function Vybrat(f As REGISTR.PERSONA_MZSR, id As Long) As REGISTR.PERSONA_MZSR
+        f.DataGridView1.ClearSelection()
+        f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CLng(r.Cells(0).Value) = id).Selected = True
+        Return f
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.OfType(Of REGISTR.PERSONA_MZSR)().ToList()
+            f.Close()
+        Next
+        Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Filtr_MZSR.ShowDialog(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoadsTheRegisterByCategory()
+        Dim f = Otkryt("uprav")
+        Assert.False(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)
+        Assert.Equal({1L, 2, 3, 4, 5}, Ids(f))
+        Assert.Equal(4, f.TreeView1.Nodes.Count)
+        f.Close()
+
+        f = Otkryt("mlpu")
+        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.False(f.ПечатьToolStripMenuItem.Visible)
+        Assert.Equal({"ГБУЗ ГП №1 г. Краснодара", "ГБУЗ ГП №2 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        Assert.Equal("г. Краснодар", REGISTR.PERSONA_MZSR.MO_Name_fakt)
+        f.Close()
+
+        f = Otkryt("lpu")
+        Assert.Equal({1L, 2}, Ids(f))
+        Assert.Equal({"ГБУЗ ГП №1 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        Assert.Equal("ГБУЗ ГП №1 г. Краснодара", REGISTR.PERSONA_MZSR.LPU_Name)
+    End Sub
+
+    <Fact>
+    Public Sub TreeAndFilterSetTheGridAndTheReportsView()
+        Dim f = Otkryt("uprav")
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
+        Assert.Equal({1L, 2, 3}, Ids(f))
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
+                                                                                               CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
+                                                                                               CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
+                                                                                           End Sub))
+        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(1, f.view_persona.Count)
+        Assert.Equal("Пол: Ж", f.Label1.Text)
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
+        Assert.Empty(Ids(f))
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
+        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(3, f.view_persona.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsTheValueInTheSortedColumn()
+        Dim f = Otkryt("uprav")
+        f.DataGridView1.Sort(f.DataGridView1.Columns(4), System.ComponentModel.ListSortDirection.Ascending)
+        Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("2300000000004"))
+        Assert.Equal(4L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
+        Assert.Contains("Заданный параметр не найден", Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("1")))
+    End Sub
+
+    <Fact>
+    Public Sub DetailsShowTheSelectedPatient()
+        Dim f = Vybrat(Otkryt("lpu"), 2)
+        Dim shown As String() = Nothing
+        Dialogs.Answer(Sub() f.ПодробноToolStripMenuItem.PerformClick(),
+                       New Action(Of Form)(Sub(d)
+                                               shown = CType(d, REGISTR.Podrobno_MZSR).DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & "=" & CStr(r.Cells(1).Value)).ToArray()
+                                               d.DialogResult = DialogResult.Cancel
+                                           End Sub))
+        Assert.Equal(2, REGISTR.PERSONA_MZSR.idp)
+        Assert.Contains("FAM=Петрова", shown)
+        Assert.Contains("N_MZSR=2300000000002", shown)
+    End Sub
+
+    <Fact>
+    Public Sub ReportsPrintTheTableTheFilteredViewAndTheCard()
+        UtvTests.Template("kolvo_bolnyh.frx")
+        UtvTests.Template("reestr_persona.frx")
+        UtvTests.Template("kart.frx")
+        Dim f = Otkryt("uprav")
+        Dim text = Otchet(Sub() f.СведенияОКоличествеБольныхToolStripMenuItem.PerformClick())
+        Assert.StartsWith("Дизайнер отчета: Сведения о количестве больных", text)
+        Assert.Contains("6 | G35 | 1 | 10001 | 2300000000002 | Петрова Мария Сергеевна", text)
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(2)
+        text = Otchet(Sub() f.РеестрПациентовToolStripMenuItem.PerformClick())
+        Assert.Contains("Реестр пациентов: г. Сочи", text)
+        Assert.Contains("Кузнецова Ольга Николаевна", text)
+        Assert.DoesNotContain("Петрова", text)
+        Vybrat(f, 4)
+        text = Otchet(Sub() f.ПечатьСведенийToolStripMenuItem.PerformClick())
+        Assert.Contains("ФИО: Кузнецова Ольга Николаевна; пол: Ж; дата рождения: 30.01.1955", text)
+        Assert.Contains("Документ: Паспорт гражданина РФ 03 04 123454, выдан ОУФМС России по Краснодарскому краю 15.06.2005", text)
+        Assert.Contains("федеральный льготник: Да; региональный льготник: Нет", text)
+        f.DataGridView1.ClearSelection()
+        Assert.Contains("Вы не выбрали ни одной строки", Dialogs.Answer(Sub() f.ПечатьСведенийToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesEveryLoadedPatientIntoACopyOfReg7AndNeverOverwrites()
+        UtvTests.Template("reg7.dbf")
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "reg7-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim f = Otkryt("mlpu")
+        f.FolderBrowserDialog1.SelectedPath = folder
+        Dim vybor = New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.OK)
+        Dim said = Dialogs.Answer(Sub() f.ВыводВФайлDbfToolStripMenuItem.PerformClick(), vybor, Ozhidat, DialogResult.OK)
+        Assert.Contains("Файл успешно записан!", said)
+        Dim rows = Prochitat(folder)
+        Assert.Equal({"2300000000001", "2300000000002", "2300000000003"}, rows.Select(Function(r) CStr(r("UNRZ"))).OrderBy(Function(s) s).ToArray())
+        Dim r2 = rows.Single(Function(r) CStr(r("UNRZ")) = "2300000000002")
+        Assert.Equal("Петрова", r2("FAM"))
+        Assert.Equal("23 000000000002", r2("SN_POL"))
+        Assert.Equal(New Date(1975, 7, 1), r2("DR"))
+        Assert.Equal(3000000D, r2("OKATO_REG"))
+        Assert.Equal(1D, r2("S_EDV"))
+        Assert.Equal(New Date(2012, 3, 1), r2("DB_EDV"))
+        Assert.Equal(New Date(2012, 3, 1), r2("DATE_RSB"))
+        Assert.Equal("G35", r2("MKB"))
+        Assert.Equal(Date.Today, r2("DATE_REG7"))
+
+        said = Dialogs.Answer(Sub() f.ВыводВФайлDbfToolStripMenuItem.PerformClick(), vybor, DialogResult.OK)
+        Assert.NotEqual("", said)
+        Assert.Equal(3, Prochitat(folder).Count)
+    End Sub
+
+    ''' <summary>The records of folder\reg7.dbf, read through the program's dBase stand-in.</summary>
+    Private Shared Function Prochitat(folder As String) As List(Of DataRow)
+        Dim program = GetType(REGISTR.Form1).Assembly
+        Dim connection As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"))
+        connection.ConnectionString = "Data Source=" & folder
+        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"))
+        command.CommandText = "SELECT * FROM reg7.dbf"
+        command.Connection = connection
+        Dim adapter As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbDataAdapter"))
+        adapter.SelectCommand = command
+        Dim data As New DataSet
+        adapter.Fill(data)
+        Return data.Tables(0).Rows.Cast(Of DataRow).ToList()
+    End Function
+
+    <Fact>
+    Public Sub RefreshReloadsAndExitReenablesTheMenu()
+        Dim f = Otkryt("lpu")
+        REGISTR.PERSONA_MZSR.DOP_Persona.Clear()
+        Assert.Empty(Ids(f))
+        Dialogs.Answer(Sub() f.Button1.PerformClick(), Ozhidat)
+        Assert.Equal({1L, 2}, Ids(f))
+        f.Button2.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.True(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)
+    End Sub
+End Class
