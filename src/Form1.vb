@@ -4,4 +4,10 @@
 ''' </summary>
 Public Class Form1
 
+    Private Sub РегистрТекущийToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles РегистрТекущийToolStripMenuItem.Click
+        Dim fm2 As Form2 = New Form2()
+        fm2.MdiParent = Me
+        fm2.Show()
+        РегистрТекущийToolStripMenuItem.Enabled = False
+    End Sub
 End Class

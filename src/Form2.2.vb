@@ -157,7 +157,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub ПровекаНезаполненныеОбязательныеПоляToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ПровекаНезаполненныеОбязательныеПоляToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПровекаНезаполненныеОбязательныеПоляToolStripMenuItem.Click
         ' The worker starts before the progress dialog. ShowDialog then blocks until
         ' RunWorkerCompleted closes the dialog or the user cancels.
         BackgroundWorker1.RunWorkerAsync()
@@ -169,7 +169,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim Row As Integer = DataGridView1.Rows.Count
         For p = 0 To Row - 1
             ' A DBNull cell reads as an empty string here. A cell whose Value is Nothing throws on
@@ -216,7 +216,7 @@ Loop1:      If Familia = vbNullString Or P1 = vbNullString Or P2 = vbNullString 
         Next
     End Sub
 
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Closing the dialog ends the ShowDialog call that started the worker.
         provnull_regpersona.Close()
     End Sub
@@ -403,7 +403,7 @@ Loop1:      If Familia = vbNullString Or P1 = vbNullString Or P2 = vbNullString 
         End If
     End Sub
 
-    Private Sub ПодробноToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ПодробноToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПодробноToolStripMenuItem.Click
         Dim selr As Integer = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Selected)
         Dim Row As Integer = DataGridView1.Rows.Count
         ' Exactly one selected row is required. The scan below stops at the first selected row.

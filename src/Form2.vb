@@ -55,13 +55,124 @@ Partial Public Class Form2
 
     Public Event CellFormatting As System.Windows.Forms.DataGridViewCellFormattingEventHandler
 
-    Private Sub Form2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Re-enables the menu entry on Form1's default instance so the register can be opened
         ' again.
         Form1.РегистрТекущийToolStripMenuItem.Enabled = True
         ' Removes all nodes from the tree when the form closes.
         TreeView1.Nodes.Clear()
+    End Sub
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        WebServiceFEDREG.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceFEDREG.Url = Dopusk.URL + "FEDREG.asmx"
+        WebServiceMKB.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceMKB.Url = Dopusk.URL + "MKB.asmx"
+        WebServicePERSONA.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServicePERSONA.Url = Dopusk.URL + "PERSONA.asmx"
+        WebServiceTVR.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceTVR.Url = Dopusk.URL + "TVR.asmx"
+        WebServiceOTKREPLEN.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceOTKREPLEN.Url = Dopusk.URL + "OTKREPLEN.asmx"
+        WebServiceD_RIGHT.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceD_RIGHT.Url = Dopusk.URL + "D_RIGHT.asmx"
+        WebServiceUTV.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceUTV.Url = Dopusk.URL + "UTV.asmx"
+        WebServiceSTATUS_H.Credentials = System.Net.CredentialCache.DefaultCredentials
+        WebServiceSTATUS_H.Url = Dopusk.URL + "STATUS_H.asmx"
+
+        Zagruzka_Persona()
+        ' The designer binds to the DataSet type only: bind the sources, then the grids, to Persona.
+        BindingSource2.DataSource = Persona
+        BindingSource2.DataMember = "REG_PERSONA"
+        REGPERSONAREGPERSONAIZMBindingSource.DataSource = Nothing
+        REGPERSONAREGPERSONAIZMBindingSource.DataSource = BindingSource2
+        REGPERSONAREGPERSONAIZMBindingSource.DataMember = "REG_PERSONA_REG_PERSONA_IZM"
+        DataGridView1.DataSource = Nothing
+        DataGridView1.DataSource = BindingSource2
+        DataGridView2.DataSource = Nothing
+        DataGridView2.DataSource = REGPERSONAREGPERSONAIZMBindingSource
+    End Sub
+
+    ''' <summary>
+    ''' Loads Persona for the user's category behind the wait dialog: 0 and 1 the whole register,
+    ''' 2 and 4 one MO, 3 one clinic.
+    ''' </summary>
+    Private Sub Zagruzka_Persona()
+        Dim Worker As BackgroundWorker
+        Select Case KAT
+            Case 0, 1
+                Worker = BackgroundWorker4
+            Case 2, 4
+                Worker = BackgroundWorker2
+            Case Else
+                Worker = BackgroundWorker3
+        End Select
+        Worker.RunWorkerAsync()
+        Dim result As DialogResult = zagruzka.ShowDialog()
+        If result = Windows.Forms.DialogResult.Cancel Then
+            Worker.CancelAsync()
+            zagruzka.Close()
+        End If
+    End Sub
+
+    Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        e.Result = WebServicePERSONA.REGPERSONA_MO(MO)
+        If BackgroundWorker2.CancellationPending Then e.Cancel = True
+    End Sub
+
+    Private Sub BackgroundWorker3_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker3.DoWork
+        e.Result = WebServicePERSONA.REGPERSONA_MCOD(MCOD)
+        TVR_VIA_LPU.Clear()
+        TVR_VIA_LPU.Merge(WebServiceTVR.CallTVR(MCOD))
+        If BackgroundWorker3.CancellationPending Then e.Cancel = True
+    End Sub
+
+    Private Sub BackgroundWorker4_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker4.DoWork
+        e.Result = WebServicePERSONA.REGPERSONA_GET()
+        If BackgroundWorker4.CancellationPending Then e.Cancel = True
+    End Sub
+
+    ''' <summary>
+    ''' Persona is bound to the grids, so the loaded rows replace it here, on the form's thread.
+    ''' Closing the wait dialog ends its ShowDialog in Zagruzka_Persona.
+    ''' </summary>
+    Private Sub BackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted, BackgroundWorker3.RunWorkerCompleted, BackgroundWorker4.RunWorkerCompleted
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+            Persona.Clear()
+            Persona.Merge(e.Result)
+        End If
+        zagruzka.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Zagruzka_Persona()
+    End Sub
+
+    Private Sub ПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискToolStripMenuItem.Click
+        Dim result As DialogResult
+        Dim FOR_FORM2 As New Find
+        result = FOR_FORM2.ShowDialog()
+        Dim str_char As String = ""
+        Dim kol As Integer
+
+        If result = Windows.Forms.DialogResult.OK Then
+            On Error GoTo 10
+            ' Searches the column the grid is sorted by, as the other registers do.
+            str_char = DataGridView1.Columns(DataGridView1.SortedColumn.Index).DataPropertyName
+            kol = BindingSource2.Find(str_char, Find.str_find)
+            If kol = -1 Then
+                MsgBox("Заданный параметр не найден !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
+            BindingSource2.Position = kol
+            DataGridView1.ClearSelection()
+            DataGridView1.Rows(kol).Selected = True
+            Exit Sub
+10:
+            MsgBox("Не верный тип данных для поиска по колонке - " + str_char + " !", MsgBoxStyle.Critical, "Поиск")
+        End If
     End Sub
 
 End Class

@@ -33,5 +33,89 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
+        Friend ReadOnly Property Panel_Setting() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Panel_Setting", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property one_page48x48_24_bit1() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("one_page48x48_24_bit1", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Notepad() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Notepad", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Wrong() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Wrong", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property forward48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("forward48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property mobsync() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("mobsync", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property print48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("print48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property save_as48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("save_as48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property yes48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("yes48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property INCOMING() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("INCOMING", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property messageboxerror() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("messageboxerror", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property mdf_ndf_dbfiles() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("mdf_ndf_dbfiles", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property user_group48x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("user_group48x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property my_cases148x48_24_bit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("my_cases148x48_24_bit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace

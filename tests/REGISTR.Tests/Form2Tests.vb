@@ -1,0 +1,173 @@
+' The working register (Form2, "Регистр рабочий") as Form1 opens it, against the stub server.
+Public Class Form2Tests
+
+    Public Sub New()
+        UseTestServer()
+    End Sub
+
+    Friend Shared ReadOnly Property Glavnaya As REGISTR.Form1
+        Get
+            Return REGISTR.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>Signs in and opens the register from Form1's menu; the load closes its own wait dialog.</summary>
+    Friend Shared Function Otkryt(login As String) As REGISTR.Form2
+        SignIn(login)
+        Glavnaya.Show()
+        Glavnaya.РегистрТекущийToolStripMenuItem.PerformClick()
+        Return Application.OpenForms.OfType(Of REGISTR.Form2)().Single()
+    End Function
+
+    ''' <summary>The server's PERSONA service, to see what it holds and to set up patients.</summary>
+    Friend Shared Function Server() As REGISTR.localhost7.PERSONA
+        Return New REGISTR.localhost7.PERSONA With {.Url = REGISTR.Dopusk.URL & "PERSONA.asmx"}
+    End Function
+
+    Friend Shared Function NaServere(id As Long) As REGISTR.localhost7.REGPERSONA1.REG_PERSONARow
+        Return Server().REGPERSONA_GET().REG_PERSONA.FindByID(id)
+    End Function
+
+    ''' <summary>Puts patient id in this status on the server.</summary>
+    Friend Shared Sub Status(id As Long, st As Integer)
+        Dim ds = Server().REGPERSONA_GET()
+        ds.REG_PERSONA.FindByID(id).STATUS = st
+        Server().REGPERSONA_UP(ds)
+    End Sub
+
+    ''' <summary>A new fresh referral (status 11) of clinic 10001 on the server; its ID.</summary>
+    Friend Shared Function NovyPacient(fam As String) As Long
+        Dim ds As New REGISTR.localhost7.REGPERSONA1
+        Dim r = ds.REG_PERSONA.NewREG_PERSONARow()
+        r.FAM = fam : r.IM = "Тест" : r.OT = "Тестович" : r.W = "М" : r.DR = #1/2/1980#
+        r.SS = "999-999-999 99" : r.MCOD = "10001" : r.MO = "1" : r.STATUS = 11 : r.DATE_STATUS = Today
+        r.KOD_MKB = "G35" : r.N_NAPR = 99
+        ds.REG_PERSONA.AddREG_PERSONARow(r)
+        Return Server().REGPERSONA_UP(ds).REG_PERSONA(0).ID
+    End Function
+
+    Friend Shared Function Stroka(f As REGISTR.Form2, id As Long) As DataGridViewRow
+        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CLng(r.Cells(0).Value) = id)
+    End Function
+
+    ''' <summary>Selects patient id alone, as a click on the row does.</summary>
+    Friend Shared Sub Vybrat(f As REGISTR.Form2, id As Long)
+        Dim row = Stroka(f, id)
+        f.DataGridView1.CurrentCell = row.Cells(0)
+        f.DataGridView1.ClearSelection()
+        row.Selected = True
+    End Sub
+
+    ''' <summary>The back colour of the ID cell, as text (this project has no System.Drawing).</summary>
+    Private Shared Function Cvet(f As REGISTR.Form2, id As Long) As String
+        Return CObj(Stroka(f, id).Cells(0).Style).BackColor.ToString()
+    End Function
+
+    <Fact>
+    Public Sub OpensAsMdiChildAndItsMenuItemWaitsUntilItCloses()
+        Dim f = Otkryt("lpu")
+        Assert.Same(Glavnaya, f.MdiParent)
+        Assert.False(Glavnaya.РегистрТекущийToolStripMenuItem.Enabled)
+        f.Close()
+        Assert.True(Glavnaya.РегистрТекущийToolStripMenuItem.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ClinicSeesItsPatientsAndTheHistoryOfTheSelectedOne()
+        Dim f = Otkryt("lpu")
+        Try
+            Dim own = Server().REGPERSONA_MCOD("10001").REG_PERSONA
+            Assert.Equal(own.Count, f.DataGridView1.Rows.Count)
+            Assert.All(f.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Sub(r) Assert.Equal("10001", r.Cells(25).Value))
+            f.BindingSource2.Position = f.DataGridView1.Rows.IndexOf(Stroka(f, 4))
+            Assert.Equal(2, f.DataGridView2.Rows.Count)
+            Assert.NotEmpty(REGISTR.Form2.TVR_VIA_LPU.TLPU)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HeadOfficeSeesTheWholeRegisterAndAnMoItsOwnPatients()
+        Dim f = Otkryt("uprav")
+        Assert.Equal(Server().REGPERSONA_GET().REG_PERSONA.Count, f.DataGridView1.Rows.Count)
+        f.Close()
+        f = Otkryt("mlpu")
+        Assert.Equal(Server().REGPERSONA_MO("1").REG_PERSONA.Count, f.DataGridView1.Rows.Count)
+        Assert.All(f.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Sub(r) Assert.Equal("1", r.Cells(16).Value))
+        Assert.Contains(f.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells(25).Value = "10002")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RefreshShowsWhatTheServerNowHolds()
+        Dim f = Otkryt("lpu")
+        Dim id = NovyPacient("Обновленный")
+        Try
+            Assert.Null(Stroka(f, id))
+            f.Button1.Visible = True
+            f.Button1.PerformClick()
+            Assert.Equal("Обновленный", Stroka(f, id).Cells(5).Value)
+        Finally
+            Dim ds = Server().REGPERSONA_GET()
+            ds.REG_PERSONA.FindByID(id).Delete()
+            Server().REGPERSONA_UP(ds)
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SearchMovesToThePatientInTheSortedColumnOrSaysNothingMatches()
+        Dim f = Otkryt("lpu")
+        Try
+            f.DataGridView1.Sort(f.DataGridView1.Columns(5), System.ComponentModel.ListSortDirection.Ascending)
+            Dim Iskat = Function(text As String) Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(),
+                New Action(Of Form)(Sub(d)
+                                        CType(d, REGISTR.Find).TextBox1.Text = text
+                                        CType(d, REGISTR.Find).Button1.PerformClick()
+                                    End Sub))
+            Assert.Equal("", Iskat("Кузнецова"))
+            Dim selected = f.DataGridView1.SelectedRows.Cast(Of DataGridViewRow)().Single()
+            Assert.Equal("Кузнецова", selected.Cells(5).Value)
+            Assert.Equal(f.BindingSource2.Position, selected.Index)
+            Assert.Contains("не найден", Iskat("Нетакого"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DetailsShowTheChosenPatientWithItsHistoryEachTime()
+        Dim f = Otkryt("lpu")
+        Try
+            For Each id In {4L, 1L}
+                Vybrat(f, id)
+                Dim fam As String = Nothing, history As Integer = -1
+                Dialogs.Answer(Sub() f.ПодробноToolStripMenuItem.PerformClick(),
+                    New Action(Of Form)(Sub(d)
+                                            Dim p = CType(d, REGISTR.Podrobno)
+                                            fam = p.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value = "FAM").Cells(1).Value
+                                            history = If(p.DataGridView2.Visible, p.DataGridView2.Rows.Count, 0)
+                                            d.DialogResult = DialogResult.Cancel
+                                        End Sub))
+                Assert.Equal(NaServere(id).FAM, fam)
+                Assert.Equal(If(id = 4, 2, 0), history)
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckColoursUnmappedDiagnosisPinkAndEmptyRequiredFieldsCoral()
+        Dim f = Otkryt("lpu")
+        Try
+            f.ПровекаНезаполненныеОбязательныеПоляToolStripMenuItem.PerformClick()
+            Assert.Equal("Color [LightPink]", Cvet(f, 4))   ' E75.2: no KOD_XML_MOSKVA
+            Assert.Equal("Color [LightCoral]", Cvet(f, 6))  ' no address, document, policy
+            Assert.Equal("Color [Empty]", Cvet(f, 1))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+End Class
