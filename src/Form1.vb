@@ -34,4 +34,11 @@ Public Class Form1
         reg_otkrepl.Show()
         ОткрепленныеПациентыToolStripMenuItem.Enabled = False
     End Sub
+
+    Private Sub РегистрТекущийToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles РегистрТекущийToolStripMenuItem.Click
+        Dim fm2 As Form2 = New Form2()
+        fm2.MdiParent = Me
+        fm2.Show()
+        РегистрТекущийToolStripMenuItem.Enabled = False
+    End Sub
 End Class

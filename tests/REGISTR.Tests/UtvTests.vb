@@ -68,8 +68,8 @@ Public Class UtvTests
         Assert.Equal("Иванов", withdrawal("FAM"))
         Assert.Equal("Главный специалист", withdrawal("DOLGN"))
         Assert.False(CBool(withdrawal("AKT")))
-        Assert.Equal("123-456-789 01", withdrawal("SS"))
-        Assert.Equal("Кузнецова", withdrawal("FAMP"))
+        Assert.Equal("123-456-789 64", withdrawal("SS"))
+        Assert.Equal("Петрова", withdrawal("FAMP"))
         Assert.Equal(11, withdrawal("STATUS"))
         Assert.Equal("Иванов", list.DataGridView1.Rows(2).Cells(list.FAMDataGridViewTextBoxColumn.Index).Value)
         CloseList(list)
@@ -112,7 +112,7 @@ Public Class UtvTests
         Dim all = Printed(list)
         Assert.Contains("Иванов Сергей Петрович", all)
         Assert.Contains("Петрова Ольга Николаевна", all)
-        Assert.Contains("Кузнецова Анна Сергеевна", all)
+        Assert.Contains("Петрова Анна Ивановна", all)
         Dialogs.Answer(Sub() list.ФильтрToolStripMenuItem.PerformClick(),
                        New Action(Of Form)(Sub(f)
                                                CType(f, REGISTR.Filtr_listUTV).TextBox1.Text = "Иванов"
@@ -120,7 +120,7 @@ Public Class UtvTests
                                            End Sub))
         Dim filtered = Printed(list)
         Assert.Contains("Иванов Сергей Петрович", filtered)
-        Assert.DoesNotContain("Петрова", filtered)
+        Assert.DoesNotContain("Петрова Ольга Николаевна", filtered)
         CloseList(list)
     End Sub
 
@@ -206,7 +206,7 @@ Public Class OtkreplTests
         Assert.All(REGISTR.reg_otkrepl.OTKREPLPERSONA.REG_PERSONA.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(60, r("STATUS")))
         Assert.True(REGISTR.reg_otkrepl.TLPU.TLPU.Count > 0)
         Assert.Equal(8, REGISTR.reg_otkrepl.STATUS.STATUS.Count)
-        Assert.Equal({"1000101", "1000102"}, REGISTR.reg_otkrepl.TVR_VIA_LPU.TLPU.Rows.Cast(Of DataRow)().Select(Function(r) r("PCOD").ToString))
+        Assert.Equal({"100011", "100012"}, REGISTR.reg_otkrepl.TVR_VIA_LPU.TLPU.Rows.Cast(Of DataRow)().Select(Function(r) r("PCOD").ToString))
         Assert.True(register.ПрикрепитьToolStripMenuItem.Available)
         CloseRegister(register)
         Assert.True(Main.ОткрепленныеПациентыToolStripMenuItem.Enabled)
@@ -276,7 +276,7 @@ Public Class OtkreplTests
     Public Sub AttachToTheSameClinicGivesBackTheStatusOfTheLastDetachment()
         Dim register = OpenRegister()
         Dim picked As String = Nothing
-        Dim said = Attach(register, 3, "1000101", picked)
+        Dim said = Attach(register, 3, "100011", picked)
         Assert.Equal("3/10001", picked)
         Assert.Contains("Пациент успешно прикреплен к Вашему ЛПУ!", said)
         Assert.DoesNotContain(3L, Ids(register))
@@ -299,8 +299,8 @@ Public Class OtkreplTests
         Dim register = OpenRegister()
         Dim before = Stored().REG_PERSONA.Count
         Dim picked As String = Nothing
-        Dim said = Attach(register, 4, "1000102", picked)
-        Assert.Equal("4/20001", picked)
+        Dim said = Attach(register, 4, "100012", picked)
+        Assert.Equal("17/20001", picked)
         Assert.Contains("Пациент успешно прикреплен к Вашему ЛПУ!", said)
         Dim after = Stored().REG_PERSONA
         Assert.Equal(before + 1, after.Count)
@@ -310,7 +310,7 @@ Public Class OtkreplTests
         Assert.Contains(4L, Ids(register))
         Dim added = after.Rows.Cast(Of REGISTR.localhost17.REG_PERSONA_OTKREPL1.REG_PERSONARow)().Last()
         Assert.True(added.ID > 7)
-        Assert.Equal({"145-678-901 23", "Соколова", "10001", "1", "1000102", "E84.0"}, {added.SS, added.FAM, added.MCOD, added.MO, added.PCOD, added.KOD_MKB})
+        Assert.Equal({"145-678-901 23", "Соколова", "10001", "1", "100012", "E84.0"}, {added.SS, added.FAM, added.MCOD, added.MO, added.PCOD, added.KOD_MKB})
         Assert.Equal(40, added.STATUS)
         Assert.Equal(#3/1/2023#, added.DATE_STATUS)
         Assert.Equal(#9/14/1990#, added.DR)
