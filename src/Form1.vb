@@ -10,4 +10,11 @@ Public Class Form1
         fm.Show()
         КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled = False
     End Sub
+
+    Private Sub ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Click
+        Dim fm As New Reestr
+        fm.MdiParent = Me
+        fm.Show()
+        ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled = False
+    End Sub
 End Class

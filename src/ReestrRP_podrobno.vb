@@ -30,7 +30,7 @@ Partial Public Class ReestrRP_podrobno
     ''' Shows the one selected prescription in Recept_blank. Afterwards, an OK or Cancel result
     ''' rebuilds the registry filter and row colours from FILTRKONTROL's current state.
     ''' </summary>
-    Private Sub ПодробноToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ПодробноToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПодробноToolStripMenuItem.Click
         ' Exactly one selected row is required. Zero or several selected rows end with a message
         ' at the bottom of this method.
         Dim RowCount As Integer = DataGridView3.Rows.GetRowCount(DataGridViewElementStates.Selected)
@@ -245,8 +245,7 @@ Partial Public Class ReestrRP_podrobno
 
                     BindingSource5.Filter = filtr
                     ' The grid's BindingSource5 and view_DS3 get the same expression. view_DS3 is
-                    ' assigned in this file only by the filter handler, so that handler is
-                    ' expected to have run first.
+                    ' set by the opener (Reestr) and renewed by the filter handler.
                     view_DS3.RowFilter = filtr
                     ' Posold is an index into the list as it was before the SN_LR filter. It
                     ' points at the same row only if the rebuilt filter matches the earlier one.
@@ -356,7 +355,7 @@ Partial Public Class ReestrRP_podrobno
     ' **************************************************************
     ' ****************** ФИЛЬТРЫ  **********************************
     ' **************************************************************
-    Private Sub ФильтрToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ФильтрToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ФильтрToolStripMenuItem1.Click
         ' Builds the clinic and pharmacy choice lists from the current rows, then shows
         ' FILTRKONTROL. OK applies the filter and shows TextBox1. Abort applies it but hides
         ' TextBox1. Cancel changes nothing.
@@ -619,7 +618,7 @@ Partial Public Class ReestrRP_podrobno
     End Sub
     ' ****************** ПОИСК  ************************************
 
-    Private Sub ПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискToolStripMenuItem.Click
         ' Searches the column the grid is currently sorted by for the text entered in the Find
         ' dialog, then selects the first match.
         Dim namex As String
@@ -685,7 +684,7 @@ Partial Public Class ReestrRP_podrobno
     ''' Closing only hides nothing else: shared fields such as pos2, Posold and MKB_kodmkb keep
     ''' their values for the next instance.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
 
