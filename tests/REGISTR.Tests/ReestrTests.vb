@@ -42,7 +42,7 @@ Public Class ReestrTests
         Return fm.BindingSource5.Cast(Of DataRowView)().Select(Function(r) CStr(r("SN_LR") & ":" & r("STATUS"))).ToList()
     End Function
 
-    ''' <summary>Selects the grid line with this SN_LR and FAM, as a click on its row does.</summary>
+    ''' <summary>Selects the grid line with this SN_LR (and drug code), as a click on its row does.</summary>
     Private Sub SelectLine(fm As REGISTR.ReestrRP_podrobno, snlr As String, Optional nomk As Integer = 0)
         Dim i = fm.BindingSource5.Cast(Of DataRowView)().ToList().FindIndex(Function(r) r("SN_LR") = snlr AndAlso (nomk = 0 OrElse r("NOMK_LS") = nomk))
         fm.DataGridView3.CurrentCell = fm.DataGridView3.Rows(i).Cells(0)
