@@ -111,6 +111,24 @@ Public Class KontrolTests
         Return k.DataSet3.DataTable1.Select("SN_LR='" & snlr & "'")
     End Function
 
+    ''' <summary>Selects the first line of prescription snlr alone, as a click on it does.</summary>
+    Friend Shared Sub Vydelit(k As REGISTR.Kontrol, snlr As String)
+        Dim row = k.DataGridView3.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = snlr)
+        k.DataGridView3.CurrentCell = row.Cells(0)
+        k.DataGridView3.ClearSelection()
+        row.Selected = True
+    End Sub
+
+    ''' <summary>The register's stored rows on the server.</summary>
+    Friend Shared Function NaServere() As REGISTR.localhost18.APT_RP1
+        Return REGISTR.Kontrol.WebServiceKONTROL.APT_RP_GET(CStr(REGISTR.Kontrol.ID_REESTR))
+    End Function
+
+    ''' <summary>"Утверждение результатов контроля"; what the messages said.</summary>
+    Friend Shared Function Utverdit(k As REGISTR.Kontrol) As String
+        Return Dialogs.Answer(Sub() k.ToolStripButton6.PerformClick())
+    End Function
+
     <Fact>
     Public Sub OpensAsMdiChildWithTheServicesAndPharmaciesAndGivesTheMenuItemBackOnExit()
         Dim k = Otkryt()
@@ -217,6 +235,214 @@ Public Class KontrolTests
             Assert.Contains("Ввод информации об исходных реестрах отменен пользователем !", said)
             Assert.Equal(0, k.DataSet3.DataTable1.Rows.Count)
             Assert.Equal(0, k.DataSet11.Table.Count)
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AcceptingByHandTogglesAFailedPrescriptionButNotAPassedOne()
+        Dim k = Proverit(NovyNomer())
+        Try
+            Vydelit(k, "2301 000002")
+            k.ПринятьToolStripMenuItem.PerformClick()
+            Assert.Equal(2, Stroki(k, "2301 000002")(0)("STATUS"))
+            Assert.Equal("Yellow", CObj(k.DataGridView3.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = "2301 000002").Cells(0).Style).BackColor.Name)
+            Vydelit(k, "2301 000002")
+            k.ПринятьToolStripMenuItem.PerformClick()
+            Assert.Equal(0, Stroki(k, "2301 000002")(0)("STATUS"))
+            Vydelit(k, "2301 000001")
+            Assert.Contains("Данная строка реестра уже принята !", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()))
+            Assert.True(Stroki(k, "2301 000001").All(Function(r) r("STATUS") = 1))
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ApprovalStoresTheRegisterWithTheHandAcceptedPrescriptionsAndLocksIt()
+        Dim num = NovyNomer()
+        Dim k = Proverit(num)
+        Try
+            Vydelit(k, "2301 000002")
+            k.ПринятьToolStripMenuItem.PerformClick()
+            Assert.Contains("утверждены!", Utverdit(k))
+
+            Dim stored = REGISTR.Kontrol.WebServiceKONTROL.REESTRAPT_GET().REESTRAPT.Rows.Cast(Of DataRow).Single(Function(r) r("NUM") = num)
+            Assert.Equal(REGISTR.Kontrol.ID_REESTR, stored("ID"))
+            Assert.True(stored("UTV"))
+            Assert.Equal(#12/1/2026#, stored("DATE"))
+            Assert.Equal("L1", stored("VF_L"))
+            Assert.Equal(4, stored("KOL_ZAP_L"))
+            Assert.Equal("2", stored("KOL_ZAP_P"))
+            Assert.Equal(3, stored("KOL_RP"))
+            Assert.Equal(765.75D, CDec(stored("SUMMA")))
+            Assert.Equal(645.75D, CDec(stored("SL_OP")))
+            Dim rows = NaServere()
+            Assert.Equal(4, rows.APT_RP_L.Rows.Count)
+            Assert.Equal(2, rows.APT_RP_P.Rows.Count)
+            Assert.Equal(New Object() {1, 1, 2, 0}, rows.APT_RP_L.Rows.Cast(Of DataRow).OrderBy(Function(r) r("ID")).Select(Function(r) r("STATUS")).ToArray())
+
+            Vydelit(k, "2301 000003")
+            Assert.Contains("Утверждены! Действие выполнить невозможно!", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()))
+            Assert.Equal(0, Stroki(k, "2301 000003")(0)("STATUS"))
+            Assert.Contains("Утверждены! Действие выполнить невозможно!", Utverdit(k))
+            Assert.Contains("существует в централизованной базе!", Dialogs.Answer(Sub() k.Button2.PerformClick(), DialogResult.OK, DialogResult.Cancel))
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheStatusFilterNarrowsTheGridAndThePrintAndAbortShowsAllAgain()
+        Dim k = Proverit(NovyNomer())
+        Try
+            Dim neProshedshie As Action(Of Form) =
+                Sub(f)
+                    Dim filtr = CType(f, REGISTR.FILTRKONTROL)
+                    filtr.CheckBox1.Checked = True
+                    filtr.RadioButton1.Checked = True
+                    filtr.Button1.PerformClick()
+                End Sub
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), neProshedshie)
+            Assert.Equal(1, REGISTR.My.MyProject.Forms.FILTRKONTROL.checked)
+            Assert.Equal(0, REGISTR.My.MyProject.Forms.FILTRKONTROL.filtr_tip)
+            Assert.Equal(2, k.BindingSource5.Count)
+            Assert.Equal(2, k.view_DS3.Count)
+            Assert.True(k.PictureBox1.Visible)
+
+            Shablon("reestr_kontrol.frx")
+            Dialogs.Answer(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick(), Prochitat)
+            Assert.Contains("Рецепты не прошедшие контроль", Pechat)
+            Assert.Contains("2301 000002", Pechat)
+            Assert.Contains("2301 000003", Pechat)
+            Assert.DoesNotContain("2301 000001", Pechat)
+
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), CType(Sub(f) CType(f, REGISTR.FILTRKONTROL).Button2.PerformClick(), Action(Of Form)))
+            Assert.Equal(0, REGISTR.My.MyProject.Forms.FILTRKONTROL.checked)
+            Assert.Equal(4, k.BindingSource5.Count)
+            Assert.False(k.PictureBox1.Visible)
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsAPrescriptionInTheSortedColumnOrSaysItIsNotThere()
+        Dim k = Proverit(NovyNomer())
+        Try
+            k.DataGridView3.Sort(k.DataGridView3.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            Dim iskat = Function(text As String) CType(Sub(f)
+                                                           CType(f, REGISTR.Find).TextBox1.Text = text
+                                                           CType(f, REGISTR.Find).Button1.PerformClick()
+                                                       End Sub, Action(Of Form))
+            Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), iskat("2301 000003"))
+            Assert.Equal("2301 000003", CType(k.BindingSource5.Current, DataRowView)("SN_LR"))
+            Assert.True(k.DataGridView3.Rows(k.BindingSource5.Position).Selected)
+            Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), iskat("2301 999999")))
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheStatisticsCountLinesPrescriptionsPatientsAndSums()
+        Dim k = Proverit(NovyNomer())
+        Try
+            Dim inform As REGISTR.InformRPkontrol = Nothing
+            Dialogs.Answer(Sub() k.РезультатыКонтроляToolStripMenuItem.PerformClick(), CType(Sub(f)
+                                                                                                 inform = CType(f, REGISTR.InformRPkontrol)
+                                                                                                 f.DialogResult = DialogResult.OK
+                                                                                             End Sub, Action(Of Form)))
+            Assert.Equal("4", inform.TextBox3.Text)
+            Assert.Equal("3", inform.TextBox10.Text)
+            Assert.Equal("2", inform.TextBox12.Text)
+            Assert.Equal("1", inform.TextBox6.Text)
+            Assert.Equal("2", inform.TextBox8.Text)
+            Assert.Equal("0", inform.TextBox13.Text)
+            Assert.Equal(765.75D.ToString("C"), inform.TextBox9.Text)
+            Assert.Equal(470.5D.ToString("C"), inform.TextBox5.Text)
+            Assert.Equal(295.25D.ToString("C"), inform.TextBox7.Text)
+            Assert.Equal((470.5D / 765.75D).ToString("P"), inform.TextBox14.Text)
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RefusalFilesNeedAnApprovedRegisterThenHoldItsRefusedAndAcceptedRows()
+        Dim num = NovyNomer()
+        Dim k = Proverit(num)
+        Try
+            Assert.Contains("не Утверждены! Вывод файла отказов не возможен!", Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick()))
+            Vydelit(k, "2301 000002")
+            k.ПринятьToolStripMenuItem.PerformClick()
+            Utverdit(k)
+            Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "kontrol" & num)
+            IO.Directory.CreateDirectory(folder)
+            Shablon("NL.dbf")
+            Shablon("YL.dbf")
+            k.FolderBrowserDialog1.SelectedPath = folder
+            Dim said = Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
+            Assert.Contains("успешно записаны", said)
+            Dim nl = Zapisi(IO.Path.Combine(folder, "NL_" & num & ".dbf"))
+            Dim yl = Zapisi(IO.Path.Combine(folder, "YL_" & num & ".dbf"))
+            Assert.Single(nl)
+            Assert.Contains("2301 000003", nl(0))
+            Assert.Equal(3, yl.Count)
+            Assert.Contains("2301 000002", yl(2))
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    ''' <summary>The records of a dBase file as text (cp866).</summary>
+    Private Shared Function Zapisi(file As String) As List(Of String)
+        Dim bytes = IO.File.ReadAllBytes(file)
+        Dim count = BitConverter.ToInt32(bytes, 4), header = BitConverter.ToUInt16(bytes, 8), length = BitConverter.ToUInt16(bytes, 10)
+        Return Enumerable.Range(0, count).Select(Function(i) Text.Encoding.GetEncoding(866).GetString(bytes, header + i * length, length)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub TheProtocolListsTheFailedPrescriptionsWithTheirErrorTexts()
+        Dim k = Proverit(NovyNomer())
+        Try
+            Shablon("kontrol_protokol.frx")
+            Dialogs.Answer(Sub() k.ToolStripButton8.PerformClick(), Prochitat)
+            Assert.Contains("2301 000002 Сидоров", Pechat)
+            Assert.Contains("2301 000003 Иванов", Pechat)
+            Assert.DoesNotContain("2301 000001", Pechat)
+            Assert.Contains("11 - Диагноз не входит в перечень нозологий", Pechat)
+            Assert.Contains("12 - Пациент (ФИО и СНИЛС) отсутствует в регистре", Pechat)
+            Assert.DoesNotContain("Неверный формат", Pechat)
+        Finally
+            k.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ThePrescriptionCardShowsTheClinicPharmacyDiagnosisErrorsAndDrugs()
+        Dim k = Proverit(NovyNomer())
+        Try
+            Vydelit(k, "2301 000002")
+            Dim card As REGISTR.Recept_blank = Nothing
+            Dialogs.Answer(Sub() k.ПодробноToolStripMenuItem.PerformClick(), CType(Sub(f)
+                                                                                       card = CType(f, REGISTR.Recept_blank)
+                                                                                       f.DialogResult = DialogResult.OK
+                                                                                   End Sub, Action(Of Form)))
+            Assert.Equal("г. Краснодар", card.TextBox1.Text)
+            Assert.Equal("ГБУЗ ГП №1 г. Краснодара", card.TextBox2.Text)
+            Assert.Equal("2301 000002", card.TextBox6.Text)
+            Assert.Equal("02.11.2026", card.TextBox7.Text)
+            Assert.Equal("Сидоров", card.TextBox12.Text)
+            Assert.Equal("02.07.1961", card.TextBox15.Text)
+            Assert.Equal("Инсулинзависимый сахарный диабет без осложнений", card.TextBox24.Text)
+            Assert.Equal("ГУП КК «Кубаньфармация», аптека №1 г. Краснодара", card.TextBox26.Text)
+            Assert.Equal("12", card.TextBox21.Text)
+            Assert.Equal("Пациент (ФИО и СНИЛС) отсутствует в регистре", card.TextBox18.Text)
+            Assert.Equal("", card.TextBox19.Text)
+            Assert.Equal("Инсулин гларгин, р-р д/п/к введ. 100 ЕД/мл, 3 мл №5", card.DataSet1.Tables(0).Rows.Cast(Of DataRow).Single()("TN"))
+            Assert.Equal(4, k.BindingSource5.Count)
         Finally
             k.Close()
         End Try
