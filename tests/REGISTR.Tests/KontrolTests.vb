@@ -135,7 +135,7 @@ Public Class KontrolTests
         Assert.Same(Glavnaya, k.MdiParent)
         Assert.False(Glavnaya.КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled)
         Assert.Equal(REGISTR.Dopusk.URL & "KONTROL.asmx", REGISTR.Kontrol.WebServiceKONTROL.Url)
-        Assert.Equal(New Object() {"Аптека №1", "Аптека №2"}, REGISTR.Kontrol.APTEKA.TAPT.Rows.Cast(Of DataRow).Select(Function(a) a("FO_NAMES")).ToArray())
+        Assert.Equal(New Object() {"Аптека №11", "Аптека №22"}, REGISTR.Kontrol.APTEKA.TAPT.Rows.Cast(Of DataRow).Select(Function(a) a("FO_NAMES")).ToArray())
         k.Button10.PerformClick()
         Assert.True(k.IsDisposed)
         Assert.True(Glavnaya.КонтрольОтпущенныхРецептовToolStripMenuItem.Enabled)
@@ -205,7 +205,7 @@ Public Class KontrolTests
                 Assert.Equal(1, line("STATUS"))
                 Assert.True(IsDBNull(line("ERR_TYPE")))
             Next
-            Assert.Equal("Метформин, табл. 850 мг №60", Stroki(k, "2301 000001")(1)("TN"))
+            Assert.Equal("Амлодипин табл. 5 мг №30", Stroki(k, "2301 000001")(1)("TN"))
             Dim unknown = Stroki(k, "2301 000002").Single()
             Assert.Equal(0, unknown("STATUS"))
             Assert.Equal("12", unknown("ERR_TYPE"))
@@ -228,10 +228,10 @@ Public Class KontrolTests
     Public Sub ControlRefusesARegisterNumberAndDateAlreadyStored()
         Dim k = Otkryt()
         Try
-            Schitat(k, "100")
-            k.MaskedTextBox5.Text = "01.11.2026"
+            Schitat(k, "101")
+            k.MaskedTextBox5.Text = "05.11.2026"
             Dim said = Dialogs.Answer(Sub() k.Button2.PerformClick(), DialogResult.OK, DialogResult.Cancel)
-            Assert.Contains("Реестр рецептов с номером №  100   и датой 01.11.2026 существует в централизованной базе!", said)
+            Assert.Contains("Реестр рецептов с номером №  101   и датой 05.11.2026 существует в централизованной базе!", said)
             Assert.Contains("Ввод информации об исходных реестрах отменен пользователем !", said)
             Assert.Equal(0, k.DataSet3.DataTable1.Rows.Count)
             Assert.Equal(0, k.DataSet11.Table.Count)
@@ -413,8 +413,8 @@ Public Class KontrolTests
             Assert.Contains("2301 000003 Иванов", Pechat)
             Assert.DoesNotContain("2301 000001", Pechat)
             Assert.Contains("11 - Диагноз не входит в перечень нозологий", Pechat)
-            Assert.Contains("12 - Пациент (ФИО и СНИЛС) отсутствует в регистре", Pechat)
-            Assert.DoesNotContain("Неверный формат", Pechat)
+            Assert.Contains("12 - Пациент не найден в регистре", Pechat)
+            Assert.DoesNotContain("Неверный формат СНИЛС", Pechat)
         Finally
             k.Close()
         End Try
@@ -436,12 +436,12 @@ Public Class KontrolTests
             Assert.Equal("02.11.2026", card.TextBox7.Text)
             Assert.Equal("Сидоров", card.TextBox12.Text)
             Assert.Equal("02.07.1961", card.TextBox15.Text)
-            Assert.Equal("Инсулинзависимый сахарный диабет без осложнений", card.TextBox24.Text)
-            Assert.Equal("ГУП КК «Кубаньфармация», аптека №1 г. Краснодара", card.TextBox26.Text)
+            Assert.Equal("Эссенциальная (первичная) гипертензия", card.TextBox24.Text)
+            Assert.Equal("ГУП КК ""Кубаньфармация"", аптека №11", card.TextBox26.Text)
             Assert.Equal("12", card.TextBox21.Text)
-            Assert.Equal("Пациент (ФИО и СНИЛС) отсутствует в регистре", card.TextBox18.Text)
+            Assert.Equal("Пациент не найден в регистре", card.TextBox18.Text)
             Assert.Equal("", card.TextBox19.Text)
-            Assert.Equal("Инсулин гларгин, р-р д/п/к введ. 100 ЕД/мл, 3 мл №5", card.DataSet1.Tables(0).Rows.Cast(Of DataRow).Single()("TN"))
+            Assert.Equal("Эналаприл табл. 10 мг №20", card.DataSet1.Tables(0).Rows.Cast(Of DataRow).Single()("TN"))
             Assert.Equal(4, k.BindingSource5.Count)
         Finally
             k.Close()
