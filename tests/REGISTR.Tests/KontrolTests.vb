@@ -61,15 +61,6 @@ Public Class KontrolTests
         Vse(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' The program finds its templates next to the program that runs (Application.StartupPath,
-    ''' here the test runner's folder): puts the build's copy there.
-    ''' </summary>
-    Friend Shared Sub Shablon(name As String)
-        Dim built = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(REGISTR.Form1).Assembly.CodeBase).LocalPath), name)
-        IO.File.Copy(built, IO.Path.Combine(Application.StartupPath, name), True)
-    End Sub
-
     ''' <summary>The reply to N_FO: the register's number and date.</summary>
     Friend Shared Function Nomer(num As String, d As Date) As Action(Of Form)
         Return Sub(f)
@@ -185,7 +176,7 @@ Public Class KontrolTests
         Try
             Dim num = NovyNomer()
             Schitat(k, num)
-            Shablon("aktpriem.frx")
+            UtvTests.Template("aktpriem.frx")
             Dialogs.Answer(Sub() k.Button4.PerformClick(), Prochitat)
             Dim text = Pechat
             Assert.Contains("ТФОМС Краснодарского края принял от ГУП КК «Кубаньфармация» реестр № " & num & " от 01.12.2026 (Основной)", text)
@@ -311,7 +302,7 @@ Public Class KontrolTests
             Assert.Equal(2, k.view_DS3.Count)
             Assert.True(k.PictureBox1.Visible)
 
-            Shablon("reestr_kontrol.frx")
+            UtvTests.Template("reestr_kontrol.frx")
             Dialogs.Answer(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick(), Prochitat)
             Assert.Contains("Рецепты не прошедшие контроль", Pechat)
             Assert.Contains("2301 000002", Pechat)
@@ -380,13 +371,14 @@ Public Class KontrolTests
             Utverdit(k)
             Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "kontrol" & num)
             IO.Directory.CreateDirectory(folder)
-            Shablon("NL.dbf")
-            Shablon("YL.dbf")
+            UtvTests.Template("NL.dbf")
+            UtvTests.Template("YL.dbf")
             k.FolderBrowserDialog1.SelectedPath = folder
             Dim said = Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Assert.Contains("успешно записаны", said)
             Dim nl = Zapisi(IO.Path.Combine(folder, "NL_" & num & ".dbf"))
             Dim yl = Zapisi(IO.Path.Combine(folder, "YL_" & num & ".dbf"))
+            IO.Directory.Delete(folder, True)
             Assert.Single(nl)
             Assert.Contains("2301 000003", nl(0))
             Assert.Equal(3, yl.Count)
@@ -407,7 +399,7 @@ Public Class KontrolTests
     Public Sub TheProtocolListsTheFailedPrescriptionsWithTheirErrorTexts()
         Dim k = Proverit(NovyNomer())
         Try
-            Shablon("kontrol_protokol.frx")
+            UtvTests.Template("kontrol_protokol.frx")
             Dialogs.Answer(Sub() k.ToolStripButton8.PerformClick(), Prochitat)
             Assert.Contains("2301 000002 Сидоров", Pechat)
             Assert.Contains("2301 000003 Иванов", Pechat)
