@@ -175,4 +175,12 @@ Partial Public Class Form2
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under .NET, AddNew makes the new row current, so that EndEdit commits it; Mono's
+    ''' BindingSource leaves the position where it was, so the new row is made current here.
+    ''' </summary>
+    Private Sub BindingSource2_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles BindingSource2.ListChanged
+        If e.ListChangedType = ListChangedType.ItemAdded AndAlso CType(BindingSource2(e.NewIndex), DataRowView).IsNew Then BindingSource2.Position = e.NewIndex
+    End Sub
+
 End Class

@@ -170,4 +170,88 @@ Public Class Form2Tests
             f.Close()
         End Try
     End Sub
+    <Fact>
+    Public Sub ReferralGoesToTheServerWithTheNextNumberAndCancelDropsIt()
+        Dim f = Otkryt("lpu")
+        Dim own = Server().REGPERSONA_MCOD("10001").REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA_MCOD1.REG_PERSONARow)()
+        Dim before = own.Count, lastNumber = own.OrderBy(Function(r) r.ID).Last().N_NAPR
+        Try
+            Dim proposed As String = Nothing
+            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(),
+                New Action(Of Form)(Sub(d)
+                                        Dim n = CType(d, REGISTR.Napr_vkl)
+                                        proposed = n.MaskedTextBox1.Text
+                                        n.TextBox1.Text = "Новикова" : n.TextBox2.Text = "Вера" : n.TextBox3.Text = "Петровна"
+                                        n.ComboBox1.SelectedItem = "Ж"
+                                        n.MaskedTextBox2.Text = "321-654-987 00"
+                                        n.TextBox4.Text = "0399" : n.MaskedTextBox3.Text = "202020" : n.TextBox6.Text = "ОВД"
+                                        n.TextBox7.Text = "г. Краснодар, ул. Мира, 1" : n.TextBox8.Text = "не работает"
+                                        n.TextBox10.Text = "23" : n.MaskedTextBox4.Text = "230000000000099"
+                                        n.ComboBox6.SelectedValue = "6"
+                                        n.RichTextBox1.Text = "Диагноз подтвержден"
+                                        n.Button1.PerformClick()
+                                    End Sub))
+            Dim mine = Server().REGPERSONA_MCOD("10001").REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA_MCOD1.REG_PERSONARow)().Single(Function(r) r.FAM = "Новикова")
+            Assert.Equal(before + 1, f.DataGridView1.Rows.Count)
+            Assert.Equal(CLng(proposed), mine.N_NAPR)
+            Assert.Equal(lastNumber + 1, CLng(proposed))
+            Assert.Equal(11, mine.STATUS)
+            Assert.Equal("10001", mine.MCOD)
+            Assert.Equal("Ж", mine.W)
+            Assert.Equal("G35", mine.KOD_MKB)
+            Assert.Equal(1, mine.FED)
+
+            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), DialogResult.Cancel)
+            Assert.Equal(before + 1, f.BindingSource2.Count)
+            Assert.Equal(before + 1, Server().REGPERSONA_MCOD("10001").REG_PERSONA.Count)
+        Finally
+            Dim ds = Server().REGPERSONA_GET()
+            For Each r In ds.REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow)().Where(Function(x) x.FAM = "Новикова").ToList()
+                r.Delete()
+            Next
+            Server().REGPERSONA_UP(ds)
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesAFreshReferralFromTheServerAndIsRefusedForAnIncludedPatient()
+        Dim id = NovyPacient("Удаляемый")
+        Status(4, 40)
+        Dim f = Otkryt("lpu")
+        Try
+            Vybrat(f, id)
+            Dim said = Dialogs.Answer(Sub() f.УдалениеЗаписиВТаблицеToolStripMenuItem.PerformClick(), DialogResult.OK, DialogResult.OK)
+            Assert.Contains("успешно удалены", said)
+            Assert.Null(NaServere(id))
+            Assert.Null(Stroka(f, id))
+
+            Vybrat(f, 4)
+            said = Dialogs.Answer(Sub() f.УдалениеЗаписиВТаблицеToolStripMenuItem.PerformClick())
+            Assert.Contains("Действие запрещено!", said)
+            Assert.Contains("Статус пациента =40", said)
+            Assert.NotNull(NaServere(4))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExclusionNoticeSetsStatus31AndItsReturnStatus40()
+        Status(4, 40)
+        Dim f = Otkryt("lpu")
+        Try
+            Vybrat(f, 4)
+            Dim said = Dialogs.Answer(Sub() f.ToolStripButton3.PerformClick(), DialogResult.OK, DialogResult.OK)
+            Assert.Contains("<31 -Извещение об исключении сформировано ЛПУ>", said)
+            Assert.Equal(31, NaServere(4).STATUS)
+
+            Vybrat(f, 4)
+            said = Dialogs.Answer(Sub() f.ВозвратИзвещенияОбИсключенииToolStripMenuItem.PerformClick(), DialogResult.OK, DialogResult.OK)
+            Assert.Contains("<40 -Включен в регистр>", said)
+            Assert.Equal(40, NaServere(4).STATUS)
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class

@@ -40,14 +40,14 @@ Partial Public Class PERSONA_Service
                 Select Case r.RowState
                     Case DataRowState.Added
                         Dim row = Persona.REG_PERSONA.NewREG_PERSONARow()
-                        row.ItemArray = r.ItemArray
+                        Zapisat(r, row)
                         row.ID = Persona.REG_PERSONA.Rows.Cast(Of localhost7.REGPERSONA1.REG_PERSONARow)().Select(Function(p) p.ID).DefaultIfEmpty(0).Max() + 1
                         Persona.REG_PERSONA.AddREG_PERSONARow(row)
                         stored.Add(row)
                     Case DataRowState.Modified
                         Dim row = Persona.REG_PERSONA.FindByID(r.ID)
                         If row IsNot Nothing Then
-                            row.ItemArray = r.ItemArray
+                            Zapisat(r, row)
                             stored.Add(row)
                         End If
                     Case DataRowState.Deleted
@@ -58,6 +58,13 @@ Partial Public Class PERSONA_Service
         End SyncLock
         Return Answer(Of localhost7.REGPERSONA1)(stored)
     End Function
+
+    ''' <summary>Copies every field but the ID.</summary>
+    Private Shared Sub Zapisat(source As DataRow, target As DataRow)
+        For Each c As DataColumn In target.Table.Columns
+            If c.ColumnName <> "ID" Then target(c) = source(c.ColumnName)
+        Next
+    End Sub
 
     ''' <summary>The patients whose surname, name, patronymic and SNILS are these.</summary>
     Public Function REGPERS_FIOSS(param1 As String, param2 As String, param3 As String, param4 As String) As localhost7.REGPERS_FIOSS1 Implements IPERSONA.REGPERS_FIOSS
