@@ -7,7 +7,7 @@ Partial Public Class Form2
     ''' patient with status 31 gets the notice. Any other status shows an error and exits without
     ''' showing the report.
     ''' </summary>
-    Private Sub ПечатьИзвещенияОбИсключенииToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ПечатьИзвещенияОбИсключенииToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПечатьИзвещенияОбИсключенииToolStripMenuItem.Click
         Dim status, KOD_MO, KOD_MO_GV2, kod_doc, GV_KOD_ME As String
         Dim i, j, k As Integer
 

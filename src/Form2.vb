@@ -82,6 +82,16 @@ Partial Public Class Form2
         WebServiceSTATUS_H.Credentials = System.Net.CredentialCache.DefaultCredentials
         WebServiceSTATUS_H.Url = Dopusk.URL + "STATUS_H.asmx"
 
+        ' The table of the MZSR RF register file (Form2.3's export), one column per field it writes.
+        DataSet1.Tables.Add("Table1")
+        For Each Pole In New String() {"surname", "name", "patroname", "sex", "birthdate", "sernum_pol_oms", "address",
+                "id_docum_type", "ser_docum", "num_docum", "issue_docum", "id_mkb", "inst_code", "dis_register_1",
+                "dis_register_2", "ins_account_num", "terr_code", "u_numb_regist_record", "operation_code_id",
+                "change_date_out", "inst_code_out", "organ_ispoln_vlast_sf", "head_person", "change_datetime",
+                "fcomment", "dis_signed"}
+            DataSet1.Tables(0).Columns.Add(Pole)
+        Next
+
         Zagruzka_Persona()
         ' The designer binds to the DataSet type only: bind the sources, then the grids, to Persona.
         BindingSource2.DataSource = Persona
@@ -181,6 +191,51 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub BindingSource2_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles BindingSource2.ListChanged
         If e.ListChangedType = ListChangedType.ItemAdded AndAlso CType(BindingSource2(e.NewIndex), DataRowView).IsNew Then BindingSource2.Position = e.NewIndex
+    End Sub
+
+    Private Sub ПечатьToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПечатьToolStripMenuItem1.Click
+        Report1 = New FastReport.Report
+        Report1.Load(Application.StartupPath + "\reestr_persona.frx")
+        ' The patients as the grid shows them (its sort), with the place and filter captions.
+        Report1.RegisterData(CType(BindingSource2.List, DataView), "persona")
+        Report1.SetParameterValue("label27", Label27.Text)
+        Report1.SetParameterValue("label1", Label1.Text)
+        Report1.SetParameterValue("label28", Label28.Text)
+        Report1.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Reads MZSR's answer to the exported register (the export's layout, with
+    ''' u_numb_regist_record filled): each patient found by SNILS gets its № MZSR RF, a sent
+    ''' referral (13, 23) the status 40 "включен", a sent exclusion notice (33) the status 50
+    ''' "исключен".
+    ''' </summary>
+    Private Sub АвтоматическоеПрисвоениеМЗСРРФИСтатусаИсключенИзРегистраToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles АвтоматическоеПрисвоениеМЗСРРФИСтатусаИсключенИзРегистраToolStripMenuItem.Click
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Dim Otvet As New DataSet
+        Otvet.ReadXml(OpenFileDialog1.FileName)
+        Dim kol As Integer = 0
+        For Each zapis As DataRow In Otvet.Tables(0).Rows
+            For Each pacient As localhost7.REGPERSONA1.REG_PERSONARow In Persona.REG_PERSONA.Rows
+                If Trim(pacient("SS").ToString) = Trim(zapis("ins_account_num").ToString) Then
+                    Select Case pacient("STATUS").ToString
+                        Case "13", "23"
+                            pacient.STATUS = 40
+                        Case "33"
+                            pacient.STATUS = 50
+                        Case Else
+                            Continue For
+                    End Select
+                    pacient.N_MZSR = Trim(zapis("u_numb_regist_record").ToString)
+                    pacient.DATE_STATUS = DateTime.Today
+                    kol = kol + 1
+                End If
+            Next
+        Next
+        BindingSource2.EndEdit()
+        Persona.Merge(WebServicePERSONA.REGPERSONA_UP(Persona))
+        Persona.AcceptChanges()
+        MsgBox("Обработано записей из файла МЗСР РФ: " & kol, MsgBoxStyle.Information, "Регистр")
     End Sub
 
 End Class

@@ -254,4 +254,166 @@ Public Class Form2Tests
             f.Close()
         End Try
     End Sub
+    ''' <summary>Puts the report templates of the program's folder where the program looks for them.</summary>
+    Friend Shared Sub Shablony()
+        Dim bin = IO.Path.GetDirectoryName(New Uri(GetType(Form2Tests).Assembly.CodeBase).LocalPath)
+        For Each name In {"kart.frx", "3.frx", "reestr_persona.frx"}
+            IO.File.Copy(IO.Path.Combine(bin, name), IO.Path.Combine(Application.StartupPath, name), True)
+        Next
+    End Sub
+
+    ''' <summary>Answers an open or save file dialog with this file, as a user types it and clicks.</summary>
+    Friend Shared Function Fail(path As String) As Action(Of Form)
+        Return Sub(d)
+                   d.Controls.OfType(Of ComboBox)().Single(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
+                   d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Selects these patients together.</summary>
+    Friend Shared Sub VybratVse(f As REGISTR.Form2, ParamArray ids As Long())
+        f.DataGridView1.ClearSelection()
+        For Each id In ids
+            Stroka(f, id).Selected = True
+        Next
+    End Sub
+
+    ''' <summary>Runs act and gives back the text of the report window it opens.</summary>
+    Friend Shared Function Otchet(act As Action) As String
+        Dim text As String = Nothing
+        Dialogs.Answer(act, New Action(Of Form)(Sub(d)
+                                                     text = d.Controls(0).Text
+                                                     d.DialogResult = DialogResult.Cancel
+                                                 End Sub))
+        Return text
+    End Function
+
+    <Fact>
+    Public Sub PatientCardShowsTheSelectedPatient()
+        Shablony()
+        Dim f = Otkryt("lpu")
+        Try
+            Vybrat(f, 1)
+            Dim text = Otchet(Sub() f.КарточкаПациентаToolStripMenuItem.PerformClick())
+            Assert.Contains("Ф.И.О.: Иванов Сергей Петрович", text)
+            Assert.Contains("Дата рождения: 05.03.1961", text)
+            Assert.Contains("СНИЛС: 112-233-445 95", text)
+            Assert.Contains("Документ: Паспорт гражданина РФ 0304 123456, выдан ОВД Центрального округа г. Краснодара 10.04.2006", text)
+            Assert.Contains("Полис ОМС: 23 230000000000011", text)
+            Assert.Contains("Федеральный регистр: Да Региональный регистр: Нет", text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExclusionNoticeFormPrintsOnlyForStatus31()
+        Shablony()
+        Status(5, 31)
+        Status(1, 11)
+        Dim f = Otkryt("lpu")
+        Try
+            Vybrat(f, 5)
+            Dim text = Otchet(Sub() f.ПечатьИзвещенияОбИсключенииToolStripMenuItem.PerformClick())
+            Assert.Contains("Ф.И.О.: Смирнов Олег Викторович", text)
+            Assert.Contains("Дата рождения: число 15 месяц 06 год 1970", text)
+            Assert.Contains("Учреждение: ГБУЗ ГП №1 г. Краснодара, ОГРН 1022301000001, подразделение 100012 Поликлиническое отделение №2", text)
+            Assert.Contains("Главный врач: Белов Андрей Петрович", text)
+            Assert.Contains("выдан ОВД Центрального округа г. Краснодара 20.06.2015", text)
+
+            Vybrat(f, 1)
+            Dim said = Dialogs.Answer(Sub() f.ПечатьИзвещенияОбИсключенииToolStripMenuItem.PerformClick())
+            Assert.Contains("Статус пациента не позволяет сформировать Форму 02-ФР", said)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RegisterPrintListsThePatientsTheGridShows()
+        Shablony()
+        Dim f = Otkryt("lpu")
+        Try
+            Dim text = Otchet(Sub() f.ПечатьToolStripMenuItem1.PerformClick())
+            For Each r As DataGridViewRow In f.DataGridView1.Rows
+                Assert.Contains(r.Cells(5).Value & " " & r.Cells(6).Value & " " & r.Cells(7).Value, text)
+            Next
+            Assert.Equal(f.DataGridView1.Rows.Count + 2, text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheApprovedPatientsAndAdvancesTheirStatuses()
+        Status(2, 12) : Status(8, 22) : Status(9, 32) : Status(1, 11)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "form2-export.xml")
+        IO.File.Delete(file)
+        Dim mzsr2 = NaServere(2)("N_MZSR").ToString
+        Dim f = Otkryt("uprav")
+        Try
+            VybratVse(f, 1, 2, 8, 9)
+            Dim said = Dialogs.Answer(Sub() f.РеестрПациентовВМЗСРРФфайлXmlToolStripMenuItem.PerformClick(),
+                DialogResult.OK,
+                Fail(file))
+            Assert.Contains("Количество корректных строк для записи в файл = 3", said)
+            Assert.Contains("Количество строк не подлежащих выгрузке = 1", said)
+            Assert.Equal(13, NaServere(2).STATUS)
+            Assert.Equal(23, NaServere(8).STATUS)
+            Assert.Equal(33, NaServere(9).STATUS)
+            Assert.Equal(11, NaServere(1).STATUS)
+
+            Dim xml As New DataSet
+            xml.ReadXml(file)
+            Dim rows = xml.Tables(0).Rows.Cast(Of DataRow)().ToList()
+            Assert.Equal(26, xml.Tables(0).Columns.Count)
+            Assert.Equal({"123-456-789 64", "189-012-345 67", "190-123-456 78"}, rows.Select(Function(r) r("ins_account_num").ToString).OrderBy(Function(x) x).ToArray())
+            Dim petrova = rows.Single(Function(r) r("surname").ToString = "Петрова")
+            Assert.Equal("f", petrova("sex"))
+            Assert.Equal("21.07.1975", petrova("birthdate"))
+            Assert.Equal("101", petrova("id_mkb"))
+            Assert.Equal("1022301000001", petrova("inst_code"))
+            Assert.Equal("1", petrova("operation_code_id"))
+            Assert.Equal(If(mzsr2 = "", "null", mzsr2), petrova("u_numb_regist_record"))
+            Assert.Equal("3000000", petrova("terr_code"))
+            Dim kozlova = rows.Single(Function(r) r("surname").ToString = "Козлова")
+            Assert.Equal("3", kozlova("operation_code_id"))
+            Assert.Equal("1022301000002", kozlova("inst_code_out"))
+            Assert.Equal("7723000000004", kozlova("u_numb_regist_record"))
+
+            VybratVse(f, 1)
+            said = Dialogs.Answer(Sub() f.РеестрПациентовВМЗСРРФфайлXmlToolStripMenuItem.PerformClick())
+            Assert.Contains("Ни одна запись не может быть выгружена !", said)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MzsrAnswerGivesNumbersAndIncludesOrExcludes()
+        Status(2, 13) : Status(8, 23) : Status(9, 33) : Status(1, 11)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "form2-mzsr.xml")
+        Dim answer As New DataSet("NewDataSet")
+        Dim t = answer.Tables.Add("Table1")
+        t.Columns.Add("ins_account_num") : t.Columns.Add("u_numb_regist_record")
+        t.Rows.Add("123-456-789 64", "7723000000102")
+        t.Rows.Add("189-012-345 67", "7723000000003")
+        t.Rows.Add("190-123-456 78", "7723000000004")
+        t.Rows.Add("112-233-445 95", "7723000000101")
+        answer.WriteXml(file)
+        Dim f = Otkryt("uprav")
+        Try
+            Dim said = Dialogs.Answer(Sub() f.АвтоматическоеПрисвоениеМЗСРРФИСтатусаИсключенИзРегистраToolStripMenuItem.PerformClick(),
+                Fail(file))
+            Assert.Contains("Обработано записей из файла МЗСР РФ: 3", said)
+            Assert.Equal(40, NaServere(2).STATUS)
+            Assert.Equal("7723000000102", NaServere(2).N_MZSR)
+            Assert.Equal(40, NaServere(8).STATUS)
+            Assert.Equal(50, NaServere(9).STATUS)
+            Assert.Equal(11, NaServere(1).STATUS)
+            Assert.True(NaServere(1).IsN_MZSRNull)
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
