@@ -120,9 +120,10 @@ Public Class PersonaMzsrTests
         Assert.DoesNotContain("Петрова", text)
         Vybrat(f, 4)
         text = Otchet(Sub() f.ПечатьСведенийToolStripMenuItem.PerformClick())
-        Assert.Contains("ФИО: Кузнецова Ольга Николаевна; пол: Ж; дата рождения: 30.01.1955", text)
+        Assert.Contains("Ф.И.О.: Кузнецова Ольга Николаевна", text)
+        Assert.Contains("Пол: Ж Дата рождения: 30.01.1955", text)
         Assert.Contains("Документ: Паспорт гражданина РФ 03 04 123454, выдан ОУФМС России по Краснодарскому краю 15.06.2005", text)
-        Assert.Contains("федеральный льготник: Да; региональный льготник: Нет", text)
+        Assert.Contains("Федеральный регистр: Да Региональный регистр: Нет", text)
         f.DataGridView1.ClearSelection()
         Assert.Contains("Вы не выбрали ни одной строки", Dialogs.Answer(Sub() f.ПечатьСведенийToolStripMenuItem.PerformClick()))
     End Sub

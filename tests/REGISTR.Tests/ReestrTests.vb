@@ -55,10 +55,11 @@ Public Class ReestrTests
         Dim list = OpenList()
         Assert.Same(Main, list.MdiParent)
         Assert.False(Main.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
-        Assert.Equal({"101", "102"}, list.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CStr(r("NUM"))))
+        ' The seeded registers come first; Kontrol's tests may have stored more after them.
+        Assert.Equal({"101", "102"}, list.BindingSource1.Cast(Of DataRowView)().Take(2).Select(Function(r) CStr(r("NUM"))))
         Assert.Equal("Основной", list.DataGridView1.Rows(0).Cells("TYPE_SCHET").FormattedValue)
         Assert.Equal("Дополнительный", list.DataGridView1.Rows(1).Cells("TYPE_SCHET").FormattedValue)
-        Assert.Equal({True, False}, list.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CBool(r("UTV"))))
+        Assert.Equal({True, False}, list.BindingSource1.Cast(Of DataRowView)().Take(2).Select(Function(r) CBool(r("UTV"))))
 
         Dim fm = OpenResults(list, 0)
         Assert.Same(Main, fm.MdiParent)
