@@ -9,7 +9,7 @@ Public Class N_FO
     Friend WithEvents Label1 As New System.Windows.Forms.Label
     Friend WithEvents MaskedTextBox1 As New System.Windows.Forms.MaskedTextBox
     Friend WithEvents Label2 As New System.Windows.Forms.Label
-    Friend WithEvents DateTimePicker1 As New ShortDatePicker
+    Friend WithEvents DateTimePicker1 As New DatePole
     Friend WithEvents Button1 As New System.Windows.Forms.Button
     Friend WithEvents Button2 As New System.Windows.Forms.Button
 
@@ -38,21 +38,4 @@ Public Class N_FO
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Реестр фарморганизации"
     End Sub
-
-    ''' <summary>
-    ''' The date picker in Short format whose Text is its date also after the dialog has closed
-    ''' (Mono's DateTimePicker gives "" once its window is gone; Kontrol reads the Text then).
-    ''' </summary>
-    Friend Class ShortDatePicker
-        Inherits System.Windows.Forms.DateTimePicker
-
-        Public Overrides Property Text As String
-            Get
-                Return Value.ToShortDateString()
-            End Get
-            Set(ByVal value As String)
-                MyBase.Text = value
-            End Set
-        End Property
-    End Class
 End Class

@@ -7,18 +7,18 @@ Public Class Napr_vkl
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MaskedTextBox1 As New System.Windows.Forms.MaskedTextBox
-    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker = New Data_pole
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker = New DatePole
     Friend WithEvents TextBox1 As New System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As New System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As New System.Windows.Forms.TextBox
     Friend WithEvents ComboBox1 As New System.Windows.Forms.ComboBox
-    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker = New Data_pole
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker = New DatePole
     Friend WithEvents MaskedTextBox2 As New System.Windows.Forms.MaskedTextBox
     Friend WithEvents ComboBox3 As New System.Windows.Forms.ComboBox
     Friend WithEvents TextBox4 As New System.Windows.Forms.TextBox
     Friend WithEvents MaskedTextBox3 As New System.Windows.Forms.MaskedTextBox
     Friend WithEvents TextBox6 As New System.Windows.Forms.TextBox
-    Friend WithEvents DateTimePicker3 As System.Windows.Forms.DateTimePicker = New Data_pole
+    Friend WithEvents DateTimePicker3 As System.Windows.Forms.DateTimePicker = New DatePole
     Friend WithEvents TextBox7 As New System.Windows.Forms.TextBox
     Friend WithEvents TextBox8 As New System.Windows.Forms.TextBox
     Friend WithEvents ComboBox5 As New System.Windows.Forms.ComboBox
@@ -124,20 +124,4 @@ Public Class Napr_vkl
         Form2.MKB_VIA_NOZOLOG.Clear()
         Form2.MKB_VIA_NOZOLOG.Merge(Form2.WebServiceMKB.MKB_VIANOZOLOG(ComboBox6.SelectedValue.ToString))
     End Sub
-
-    ''' <summary>
-    ''' A date field whose Text stays readable after the dialog has closed: Form2 reads the dates
-    ''' then, and Mono's DateTimePicker has no Text once its window is gone.
-    ''' </summary>
-    Private Class Data_pole
-        Inherits System.Windows.Forms.DateTimePicker
-        Public Overrides Property Text() As String
-            Get
-                Return Value.ToShortDateString()
-            End Get
-            Set(ByVal value As String)
-                MyBase.Text = value
-            End Set
-        End Property
-    End Class
 End Class

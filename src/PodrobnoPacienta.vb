@@ -38,6 +38,6 @@ Public Class PodrobnoPacienta
             DataGridView1.Rows.Add(If(column.Caption, column.ColumnName), Convert.ToString(row(column)))
         Next
         DataGridView2.Visible = history IsNot Nothing
-        If history IsNot Nothing AndAlso history.Length > 0 Then DataGridView2.DataSource = history.CopyToDataTable()
+        DataGridView2.DataSource = If(history IsNot Nothing AndAlso history.Length > 0, history.CopyToDataTable(), Nothing)
     End Sub
 End Class

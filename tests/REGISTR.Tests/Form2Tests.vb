@@ -254,14 +254,6 @@ Public Class Form2Tests
             f.Close()
         End Try
     End Sub
-    ''' <summary>Puts the report templates of the program's folder where the program looks for them.</summary>
-    Friend Shared Sub Shablony()
-        Dim bin = IO.Path.GetDirectoryName(New Uri(GetType(Form2Tests).Assembly.CodeBase).LocalPath)
-        For Each name In {"kart.frx", "3.frx", "reestr_persona.frx"}
-            IO.File.Copy(IO.Path.Combine(bin, name), IO.Path.Combine(Application.StartupPath, name), True)
-        Next
-    End Sub
-
     ''' <summary>Answers an open or save file dialog with this file, as a user types it and clicks.</summary>
     Friend Shared Function Fail(path As String) As Action(Of Form)
         Return Sub(d)
@@ -290,7 +282,6 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub PatientCardShowsTheSelectedPatient()
-        Shablony()
         Dim f = Otkryt("lpu")
         Try
             Vybrat(f, 1)
@@ -308,7 +299,6 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub ExclusionNoticeFormPrintsOnlyForStatus31()
-        Shablony()
         Status(5, 31)
         Status(1, 11)
         Dim f = Otkryt("lpu")
@@ -331,7 +321,6 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub RegisterPrintListsThePatientsTheGridShows()
-        Shablony()
         Dim f = Otkryt("lpu")
         Try
             Dim text = Otchet(Sub() f.ПечатьToolStripMenuItem1.PerformClick())

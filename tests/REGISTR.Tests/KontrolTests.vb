@@ -176,7 +176,6 @@ Public Class KontrolTests
         Try
             Dim num = NovyNomer()
             Schitat(k, num)
-            UtvTests.Template("aktpriem.frx")
             Dialogs.Answer(Sub() k.Button4.PerformClick(), Prochitat)
             Dim text = Pechat
             Assert.Contains("ТФОМС Краснодарского края принял от ГУП КК «Кубаньфармация» реестр № " & num & " от 01.12.2026 (Основной)", text)
@@ -302,7 +301,6 @@ Public Class KontrolTests
             Assert.Equal(2, k.view_DS3.Count)
             Assert.True(k.PictureBox1.Visible)
 
-            UtvTests.Template("reestr_kontrol.frx")
             Dialogs.Answer(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick(), Prochitat)
             Assert.Contains("Рецепты не прошедшие контроль", Pechat)
             Assert.Contains("2301 000002", Pechat)
@@ -371,8 +369,6 @@ Public Class KontrolTests
             Utverdit(k)
             Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "kontrol" & num)
             IO.Directory.CreateDirectory(folder)
-            UtvTests.Template("NL.dbf")
-            UtvTests.Template("YL.dbf")
             k.FolderBrowserDialog1.SelectedPath = folder
             Dim said = Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Assert.Contains("успешно записаны", said)
@@ -399,7 +395,6 @@ Public Class KontrolTests
     Public Sub TheProtocolListsTheFailedPrescriptionsWithTheirErrorTexts()
         Dim k = Proverit(NovyNomer())
         Try
-            UtvTests.Template("kontrol_protokol.frx")
             Dialogs.Answer(Sub() k.ToolStripButton8.PerformClick(), Prochitat)
             Assert.Contains("2301 000002 Сидоров", Pechat)
             Assert.Contains("2301 000003 Иванов", Pechat)

@@ -106,9 +106,6 @@ Public Class PersonaMzsrTests
 
     <Fact>
     Public Sub ReportsPrintTheTableTheFilteredViewAndTheCard()
-        UtvTests.Template("kolvo_bolnyh.frx")
-        UtvTests.Template("reestr_persona.frx")
-        UtvTests.Template("kart.frx")
         Dim f = Otkryt("uprav")
         Dim text = Otchet(Sub() f.СведенияОКоличествеБольныхToolStripMenuItem.PerformClick())
         Assert.StartsWith("Дизайнер отчета: Сведения о количестве больных", text)
@@ -130,7 +127,6 @@ Public Class PersonaMzsrTests
 
     <Fact>
     Public Sub ExportWritesEveryLoadedPatientIntoACopyOfReg7AndNeverOverwrites()
-        UtvTests.Template("reg7.dbf")
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "reg7-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         Dim f = Otkryt("mlpu")

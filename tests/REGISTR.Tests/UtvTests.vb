@@ -37,17 +37,7 @@ Public Class UtvTests
                End Sub
     End Function
 
-    ''' <summary>
-    ''' The program finds its templates next to the program that runs (Application.StartupPath,
-    ''' here the test runner's folder): puts the build's copy there.
-    ''' </summary>
-    Friend Shared Sub Template(name As String)
-        Dim built = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(REGISTR.Form1).Assembly.CodeBase).LocalPath), name)
-        IO.File.Copy(built, IO.Path.Combine(Application.StartupPath, name), True)
-    End Sub
-
     Private Function Printed(list As REGISTR.List_UTV) As String
-        Template("ListUTV.frx")
         Dim text As String = Nothing
         Dialogs.Answer(Sub() list.ПечатьToolStripMenuItem.PerformClick(),
                        New Action(Of Form)(Sub(f)
@@ -259,7 +249,6 @@ Public Class OtkreplTests
 
     <Fact>
     Public Sub PrintListsTheDetachedPatients()
-        UtvTests.Template("otkreplen.frx")
         Dim register = OpenRegister()
         Dim text As String = Nothing
         Dialogs.Answer(Sub() register.РеестрОткрепленныхПациентовToolStripMenuItem.PerformClick(),
