@@ -50,8 +50,8 @@ Public Class Reestr
         Button2.SetBounds(708, 460, 80, 25)
         Button2.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
         Button2.Text = "Выход"
-        Me.Controls.AddRange(New Control() {DataGridView1, Button1, Button2})
         Me.ClientSize = New System.Drawing.Size(800, 497)
+        Me.Controls.AddRange(New Control() {DataGridView1, Button1, Button2})
         Me.Text = "Обработанные реестры отпущенных рецептов"
     End Sub
 

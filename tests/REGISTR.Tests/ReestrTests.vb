@@ -55,6 +55,7 @@ Public Class ReestrTests
         Dim list = OpenList()
         Assert.Same(Main, list.MdiParent)
         Assert.False(Main.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
+        Assert.True(list.ClientRectangle.Contains(list.Button1.Bounds) AndAlso list.ClientRectangle.Contains(list.Button2.Bounds))
         ' The seeded registers come first; Kontrol's tests may have stored more after them.
         Assert.Equal({"101", "102"}, list.BindingSource1.Cast(Of DataRowView)().Take(2).Select(Function(r) CStr(r("NUM"))))
         Assert.Equal("Основной", list.DataGridView1.Rows(0).Cells("TYPE_SCHET").FormattedValue)
