@@ -71,6 +71,7 @@ Partial Public Class Form2
             ' EndEdit first commits the row that AddNew started, so RejectChanges can then discard
             ' it as a pending addition.
             Persona.RejectChanges()
+            BindingSource2.ResetBindings(False)
         End If
     End Sub
 

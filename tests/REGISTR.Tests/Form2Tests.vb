@@ -203,6 +203,12 @@ Public Class Form2Tests
 
             Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), DialogResult.Cancel)
             Assert.Equal(before + 1, f.BindingSource2.Count)
+            Assert.Equal(before + 1, f.DataGridView1.Rows.Count)
+            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), New Action(Of Form)(Sub(d)
+                                                                                            proposed = CType(d, REGISTR.Napr_vkl).MaskedTextBox1.Text
+                                                                                            d.DialogResult = DialogResult.Cancel
+                                                                                        End Sub))
+            Assert.Equal(mine.N_NAPR + 1, CLng(proposed))
             Assert.Equal(before + 1, Server().REGPERSONA_MCOD("10001").REG_PERSONA.Count)
         Finally
             Dim ds = Server().REGPERSONA_GET()
