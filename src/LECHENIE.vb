@@ -461,7 +461,7 @@ Public Class LECHENIE
                     Label1.Text = Filtr_LECHENIE.w_filtr_vis_1
                     Label28.Text = Filtr_LECHENIE.w_filtr_vis_2
                 Else
-                    Me.BindingSource1.Filter = (w_filtr_form2 + " and " + Filtr_LECHENIE.w_filtr)
+                    Me.BindingSource1.Filter = (If(w_filtr_form2.EndsWith(" and "), w_filtr_form2, w_filtr_form2 + " and ") + Filtr_LECHENIE.w_filtr)
                     Label1.Text = Filtr_LECHENIE.w_filtr_vis_1
                     Label28.Text = Filtr_LECHENIE.w_filtr_vis_2
                 End If

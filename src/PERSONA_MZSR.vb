@@ -550,8 +550,8 @@ Public Class PERSONA_MZSR
                 Label28.Text = Filtr_MZSR.w_filtr_vis_2
 
             Else
-                BindingSource1.Filter = w_filtr_form2 + " and " + Filtr_MZSR.w_filtr
-                view_persona.RowFilter = w_filtr_form2 + " and " + Filtr_MZSR.w_filtr
+                BindingSource1.Filter = If(w_filtr_form2.EndsWith(" and "), w_filtr_form2, w_filtr_form2 + " and ") + Filtr_MZSR.w_filtr
+                view_persona.RowFilter = If(w_filtr_form2.EndsWith(" and "), w_filtr_form2, w_filtr_form2 + " and ") + Filtr_MZSR.w_filtr
                 Label1.Text = Filtr_MZSR.w_filtr_vis_1
                 Label28.Text = Filtr_MZSR.w_filtr_vis_2
             End If

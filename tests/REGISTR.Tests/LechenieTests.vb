@@ -78,6 +78,16 @@ Public Class LechenieTests
     End Sub
 
     <Fact>
+    Public Sub FilterThenTreeNodeThenFilterAgainShowsTheNodesRowsMeetingTheNewCondition()
+        Dim f = Otkryt("uprav")
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "М", 1))
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
+        Assert.Equal({1L, 3}, Ids(f))
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "Ж", 1))
+        Assert.Equal({2L}, Ids(f))
+    End Sub
+
+    <Fact>
     Public Sub FilterDialogAppliesOnOkResetsOnAbortAndLeavesOnCancel()
         Dim f = Otkryt("uprav")
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Ку", "", 1))

@@ -82,6 +82,23 @@ Public Class PersonaMzsrTests
     End Sub
 
     <Fact>
+    Public Sub FilterThenTreeNodeThenFilterAgainShowsTheNodesRowsMeetingTheNewCondition()
+        Dim f = Otkryt("uprav")
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
+                                                                                               CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "М"
+                                                                                               CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
+                                                                                           End Sub))
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
+        Assert.Equal({1L, 3}, Ids(f))
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
+                                                                                               CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
+                                                                                               CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
+                                                                                           End Sub))
+        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(1, f.view_persona.Count)
+    End Sub
+
+    <Fact>
     Public Sub SearchFindsTheValueInTheSortedColumn()
         Dim f = Otkryt("uprav")
         f.DataGridView1.Sort(f.DataGridView1.Columns(4), System.ComponentModel.ListSortDirection.Ascending)
