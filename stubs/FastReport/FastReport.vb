@@ -8,24 +8,17 @@ Imports System.Text.RegularExpressions
 Namespace Global.FastReport
 
     <Flags()> Public Enum PreviewButtons
-        None = 0
         Print = 1
         Open = 2
         Save = 4
-        Email = 8
         Find = 16
         Zoom = 32
-        Outline = 64
         PageSetup = 128
-        Edit = 256
-        Watermark = 512
         Navigator = 1024
         Close = 2048
-        All = 4095
     End Enum
 
     Public Enum Language
-        CSharp
         Vb
     End Enum
 
@@ -34,9 +27,9 @@ Namespace Global.FastReport
     End Class
 
     Public Class PreviewSettings
-        Public Property Buttons As PreviewButtons = PreviewButtons.All
+        Public Property Buttons As PreviewButtons
         Public Property Icon As System.Drawing.Icon
-        Public Property Text As String = ""
+        Public Property Text As String
     End Class
 
     Public Class EnvironmentSettings
