@@ -63,7 +63,7 @@ Public Class Prikrepl_fromreestr
         BindingSource1.Sort = "ID"
         DataGridView1.DataSource = BindingSource1
         ComboBox1.DataSource = reg_otkrepl.TVR_VIA_LPU.TLPU
-        ComboBox1.DisplayMember = "M_NAMEF"
+        ComboBox1.DisplayMember = "TVRCOMPLEX"
         ComboBox1.ValueMember = "PCOD"
     End Sub
 

@@ -5,9 +5,9 @@ Partial Module Store
     Public ListUtv As New localhost15.LIST_UTV1
 End Module
 
-' The detached patients (reg_otkrepl), the history of detachments and attachments, and the statuses.
+' The history of detachments and attachments (reg_otkrepl; its patients are the register's,
+' Store.Persona), and the statuses.
 Partial Module Store
-    Public Otkrepl As New localhost17.REG_PERSONA_OTKREPL1
     Public Otkreplen As New localhost13.OTKREPLEN1
     Public Status As New localhost11.STATUS1
 End Module

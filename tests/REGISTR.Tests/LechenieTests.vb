@@ -1,5 +1,6 @@
-' LECHENIE ("Планы лечения пациентов"), opened from Form1's menu, against the stub server. Seed:
-' five included patients (MO 1: IDs 1, 2 at clinic 10001, 3 at 10002; MO 2: 4; MO 3: 5), one excluded (6).
+' LECHENIE ("Планы лечения пациентов"), opened from Form1's menu, against the stub server: it lists
+' the register's patients in status 40, which other tests may change (the seed's 20-24 with their
+' plans; 4 and 16; those Form2 includes or reg_otkrepl attaches).
 Public Class LechenieTests
     Implements IDisposable
 
@@ -12,6 +13,11 @@ Public Class LechenieTests
 
     Private Shared Function Ids(f As REGISTR.LECHENIE) As Long()
         Return f.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).OrderBy(Function(i) i).ToArray()
+    End Function
+
+    ''' <summary>The IDs of the register's patients in status 40 (as Form2 shows them for uprav) for which keep is true.</summary>
+    Friend Shared Function Vkluchennye(keep As Func(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow, Boolean)) As Long()
+        Return Form2Tests.Server().REGPERSONA_GET().REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow)().Where(Function(p) p.STATUS = 40 AndAlso keep(p)).Select(Function(p) p.ID).OrderBy(Function(i) i).ToArray()
     End Function
 
     ''' <summary>Fills the filter dialog (surname, sex) and presses one of its buttons.</summary>
@@ -50,7 +56,8 @@ Public Class LechenieTests
         Assert.Equal({"Краснодарский край", "г. Краснодар", "г. Сочи", "Абинский район"}, f.TreeView1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal(2, f.TreeView1.Nodes(1).Nodes.Count)
         Assert.Same(f.TreeView1.Nodes(0), f.TreeView1.SelectedNode)
-        Assert.Equal({1L, 2, 3, 4, 5}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) True), Ids(f))
+        Assert.Subset(New HashSet(Of Long)(Ids(f)), New HashSet(Of Long)({4L, 16, 20, 21, 22, 23, 24}))
     End Sub
 
     <Fact>
@@ -58,7 +65,7 @@ Public Class LechenieTests
         Dim f = Otkryt("lpu")
         Assert.Equal(2, f.TreeView1.Nodes.Count)
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
         Assert.Equal("ГБУЗ ГП №1 г. Краснодара", REGISTR.LECHENIE.LPU_Name)
         Assert.Equal("г. Краснодар", REGISTR.LECHENIE.MO_Name_fakt)
     End Sub
@@ -67,26 +74,26 @@ Public Class LechenieTests
     Public Sub TreeNodeFiltersByMoOrClinicJoinedWithTheDialogsCondition()
         Dim f = Otkryt("uprav")
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
-        Assert.Equal({3L}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MCOD = "10002"), Ids(f))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "Ж", 1))
-        Assert.Equal({2L, 4}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж"), Ids(f))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MO = "1"), Ids(f))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(0)
-        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MCOD = "10001"), Ids(f))
     End Sub
 
     <Fact>
     Public Sub FilterDialogAppliesOnOkResetsOnAbortAndLeavesOnCancel()
         Dim f = Otkryt("uprav")
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Ку", "", 1))
-        Assert.Equal({4L}, Ids(f))
+        Assert.Equal({4L, 23}, Ids(f))
         Assert.Equal("Фамилия: Ку* ", f.Label1.Text)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Ив", "", 3))
-        Assert.Equal({4L}, Ids(f))
+        Assert.Equal({4L, 23}, Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 2))
-        Assert.Equal({1L, 2, 3, 4, 5}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) True), Ids(f))
         Assert.Equal("", REGISTR.My.MyProject.Forms.Filtr_LECHENIE.w_filtr)
         Assert.Equal("", f.Label1.Text)
     End Sub
@@ -94,11 +101,11 @@ Public Class LechenieTests
     <Fact>
     Public Sub FilterAbortUnderAnMoKeepsTheMoCondition()
         Dim f = Otkryt("mlpu")
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Пет", "", 1))
-        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.FAM.StartsWith("Пет")), Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 2))
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
     End Sub
 
     <Fact>
@@ -106,7 +113,7 @@ Public Class LechenieTests
         Dim f = Otkryt("uprav")
         f.DataGridView1.Sort(f.DataGridView1.Columns(5), System.ComponentModel.ListSortDirection.Ascending)
         Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), Iskat("Смирнов"))
-        Assert.Equal(5L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
+        Assert.Equal(24L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
         Dim said = Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), Iskat("Нет такого"))
         Assert.Contains("Заданный параметр не найден", said)
         f.DataGridView1.Sort(f.DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -119,14 +126,14 @@ Public Class LechenieTests
         Dim f = Otkryt("uprav")
         f.DataGridView1.ClearSelection()
         Assert.Contains("Вы не выбрали ни одной строки", Dialogs.Answer(Sub() f.ПланЛеченияToolStripMenuItem.PerformClick()))
-        f.DataGridView1.Rows(1).Selected = True
+        f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CLng(r.Cells(0).Value) = 21).Selected = True
         Dim shown As String() = Nothing
         Dialogs.Answer(Sub() f.ПланЛеченияToolStripMenuItem.PerformClick(),
                        New Action(Of Form)(Sub(d)
                            shown = CType(d, REGISTR.Plan).DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & "=" & CStr(r.Cells(1).Value)).ToArray()
                            d.DialogResult = DialogResult.Cancel
                        End Sub))
-        Assert.Equal(2, REGISTR.LECHENIE.idp)
+        Assert.Equal(21, REGISTR.LECHENIE.idp)
         Assert.Contains("Пациент=Петрова Мария Сергеевна", shown)
         Assert.Contains("Нозология=6 Рассеянный склероз", shown)
         Assert.Contains("Диагноз (МКБ-10)=G35", shown)
@@ -140,7 +147,7 @@ Public Class LechenieTests
         REGISTR.LECHENIE.DOP_Persona.Clear()
         Assert.Empty(Ids(f))
         f.Button1.PerformClick()
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
         f.Button2.PerformClick()
         Assert.True(f.IsDisposed)
         Assert.True(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem.Enabled)

@@ -1,5 +1,5 @@
-' PERSONA_MZSR ("Регистр МЗСР РФ"), opened from Form1's menu, against the stub server. Seed as in
-' LechenieTests: included patients 1, 2 (clinic 10001), 3 (10002) of MO 1, 4 of MO 2, 5 of MO 3.
+' PERSONA_MZSR ("Регистр МЗСР РФ"), opened from Form1's menu, against the stub server. As in
+' LechenieTests, the register's patients in status 40 (LechenieTests.Vkluchennye).
 Public Class PersonaMzsrTests
     Implements IDisposable
 
@@ -44,19 +44,19 @@ Public Class PersonaMzsrTests
     Public Sub OpenLoadsTheRegisterByCategory()
         Dim f = Otkryt("uprav")
         Assert.False(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)
-        Assert.Equal({1L, 2, 3, 4, 5}, Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) True), Ids(f))
         Assert.Equal(4, f.TreeView1.Nodes.Count)
         f.Close()
 
         f = Otkryt("mlpu")
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1"), Ids(f))
         Assert.False(f.ПечатьToolStripMenuItem.Visible)
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара", "ГБУЗ ГП №2 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal("г. Краснодар", REGISTR.PERSONA_MZSR.MO_Name_fakt)
         f.Close()
 
         f = Otkryt("lpu")
-        Assert.Equal({1L, 2}, Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f))
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal("ГБУЗ ГП №1 г. Краснодара", REGISTR.PERSONA_MZSR.LPU_Name)
     End Sub
@@ -65,20 +65,21 @@ Public Class PersonaMzsrTests
     Public Sub TreeAndFilterSetTheGridAndTheReportsView()
         Dim f = Otkryt("uprav")
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal({1L, 2, 3}, Ids(f))
+        Dim mo1 = LechenieTests.Vkluchennye(Function(p) p.MO = "1"), zhenshchiny = LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж")
+        Assert.Equal(mo1, Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
                                                                                                CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
-        Assert.Equal({2L}, Ids(f))
-        Assert.Equal(1, f.view_persona.Count)
+        Assert.Equal(zhenshchiny, Ids(f))
+        Assert.Equal(zhenshchiny.Length, f.view_persona.Count)
         Assert.Equal("Пол: Ж", f.Label1.Text)
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
-        Assert.Empty(Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10002" AndAlso p.W = "Ж"), Ids(f))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
-        Assert.Equal({1L, 2, 3}, Ids(f))
-        Assert.Equal(3, f.view_persona.Count)
+        Assert.Equal(mo1, Ids(f))
+        Assert.Equal(mo1.Length, f.view_persona.Count)
     End Sub
 
     <Fact>
@@ -86,20 +87,20 @@ Public Class PersonaMzsrTests
         Dim f = Otkryt("uprav")
         f.DataGridView1.Sort(f.DataGridView1.Columns(4), System.ComponentModel.ListSortDirection.Ascending)
         Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("2300000000004"))
-        Assert.Equal(4L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
+        Assert.Equal(23L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
         Assert.Contains("Заданный параметр не найден", Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("1")))
     End Sub
 
     <Fact>
     Public Sub DetailsShowTheSelectedPatient()
-        Dim f = Vybrat(Otkryt("lpu"), 2)
+        Dim f = Vybrat(Otkryt("lpu"), 21)
         Dim shown As String() = Nothing
         Dialogs.Answer(Sub() f.ПодробноToolStripMenuItem.PerformClick(),
                        New Action(Of Form)(Sub(d)
                                                shown = CType(d, REGISTR.Podrobno_MZSR).DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & "=" & CStr(r.Cells(1).Value)).ToArray()
                                                d.DialogResult = DialogResult.Cancel
                                            End Sub))
-        Assert.Equal(2, REGISTR.PERSONA_MZSR.idp)
+        Assert.Equal(21, REGISTR.PERSONA_MZSR.idp)
         Assert.Contains("FAM=Петрова", shown)
         Assert.Contains("N_MZSR=2300000000002", shown)
     End Sub
@@ -115,7 +116,7 @@ Public Class PersonaMzsrTests
         Assert.Contains("Реестр пациентов: г. Сочи", text)
         Assert.Contains("Кузнецова Ольга Николаевна", text)
         Assert.DoesNotContain("Петрова", text)
-        Vybrat(f, 4)
+        Vybrat(f, 23)
         text = Otchet(Sub() f.ПечатьСведенийToolStripMenuItem.PerformClick())
         Assert.Contains("Ф.И.О.: Кузнецова Ольга Николаевна", text)
         Assert.Contains("Пол: Ж Дата рождения: 30.01.1955", text)
@@ -130,12 +131,14 @@ Public Class PersonaMzsrTests
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "reg7-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         Dim f = Otkryt("mlpu")
+        Dim unrz = Form2Tests.Server().REGPERSONA_GET().REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow)().Where(Function(p) p.STATUS = 40 AndAlso p.MO = "1").Select(Function(p) p.N_MZSR).OrderBy(Function(n) n).ToArray()
         f.FolderBrowserDialog1.SelectedPath = folder
         Dim vybor = New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.OK)
         Dim said = Dialogs.Answer(Sub() f.ВыводВФайлDbfToolStripMenuItem.PerformClick(), vybor, Ozhidat, DialogResult.OK)
         Assert.Contains("Файл успешно записан!", said)
         Dim rows = Prochitat(folder)
-        Assert.Equal({"2300000000001", "2300000000002", "2300000000003"}, rows.Select(Function(r) CStr(r("UNRZ"))).OrderBy(Function(s) s).ToArray())
+        Assert.Equal(unrz, rows.Select(Function(r) CStr(r("UNRZ"))).OrderBy(Function(s) s).ToArray())
+        Assert.Subset(New HashSet(Of String)(unrz), New HashSet(Of String)({"2300000000001", "2300000000002", "2300000000003"}))
         Dim r2 = rows.Single(Function(r) CStr(r("UNRZ")) = "2300000000002")
         Assert.Equal("Петрова", r2("FAM"))
         Assert.Equal("23 000000000002", r2("SN_POL"))
@@ -149,7 +152,7 @@ Public Class PersonaMzsrTests
 
         said = Dialogs.Answer(Sub() f.ВыводВФайлDbfToolStripMenuItem.PerformClick(), vybor, DialogResult.OK)
         Assert.NotEqual("", said)
-        Assert.Equal(3, Prochitat(folder).Count)
+        Assert.Equal(unrz.Length, Prochitat(folder).Count)
     End Sub
 
     ''' <summary>The records of folder\reg7.dbf, read through the program's dBase stand-in.</summary>
@@ -173,7 +176,7 @@ Public Class PersonaMzsrTests
         REGISTR.PERSONA_MZSR.DOP_Persona.Clear()
         Assert.Empty(Ids(f))
         Dialogs.Answer(Sub() f.Button1.PerformClick(), Ozhidat)
-        Assert.Equal({1L, 2}, Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f))
         f.Button2.PerformClick()
         Assert.True(f.IsDisposed)
         Assert.True(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)

@@ -34,37 +34,8 @@ Partial Public Class PERSONA_Service
     ''' changed rows.
     ''' </summary>
     Public Function REGPERSONA_UP(param1 As Sent(Of localhost7.REGPERSONA1)) As localhost7.REGPERSONA1 Implements IPERSONA.REGPERSONA_UP
-        Dim stored As New List(Of DataRow)
-        SyncLock Persona
-            For Each r As localhost7.REGPERSONA1.REG_PERSONARow In param1.Data.REG_PERSONA.Rows
-                Select Case r.RowState
-                    Case DataRowState.Added
-                        Dim row = Persona.REG_PERSONA.NewREG_PERSONARow()
-                        Zapisat(r, row)
-                        row.ID = Persona.REG_PERSONA.Rows.Cast(Of localhost7.REGPERSONA1.REG_PERSONARow)().Select(Function(p) p.ID).DefaultIfEmpty(0).Max() + 1
-                        Persona.REG_PERSONA.AddREG_PERSONARow(row)
-                        stored.Add(row)
-                    Case DataRowState.Modified
-                        Dim row = Persona.REG_PERSONA.FindByID(r.ID)
-                        If row IsNot Nothing Then
-                            Zapisat(r, row)
-                            stored.Add(row)
-                        End If
-                    Case DataRowState.Deleted
-                        Persona.REG_PERSONA.FindByID(CLng(r("ID", DataRowVersion.Original)))?.Delete()
-                End Select
-            Next
-            Persona.AcceptChanges()
-        End SyncLock
-        Return Answer(Of localhost7.REGPERSONA1)(stored)
+        Return Answer(Of localhost7.REGPERSONA1)(Sokhranit(param1.Data.REG_PERSONA))
     End Function
-
-    ''' <summary>Copies every field but the ID.</summary>
-    Private Shared Sub Zapisat(source As DataRow, target As DataRow)
-        For Each c As DataColumn In target.Table.Columns
-            If c.ColumnName <> "ID" Then target(c) = source(c.ColumnName)
-        Next
-    End Sub
 
     ''' <summary>The patients whose surname, name, patronymic and SNILS are these.</summary>
     Public Function REGPERS_FIOSS(param1 As String, param2 As String, param3 As String, param4 As String) As localhost7.REGPERS_FIOSS1 Implements IPERSONA.REGPERS_FIOSS
