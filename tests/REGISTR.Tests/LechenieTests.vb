@@ -89,9 +89,9 @@ Public Class LechenieTests
         Dim f = Otkryt("uprav")
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "М", 1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal({1L, 3}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "Ж", 1))
-        Assert.Equal({2L}, Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж"), Ids(f))
     End Sub
 
     <Fact>

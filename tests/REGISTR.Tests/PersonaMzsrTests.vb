@@ -90,13 +90,14 @@ Public Class PersonaMzsrTests
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal({1L, 3}, Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
                                                                                                CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
-        Assert.Equal({2L}, Ids(f))
-        Assert.Equal(1, f.view_persona.Count)
+        Dim zhenshchiny = LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж")
+        Assert.Equal(zhenshchiny, Ids(f))
+        Assert.Equal(zhenshchiny.Length, f.view_persona.Count)
     End Sub
 
     <Fact>
