@@ -40,4 +40,47 @@ Partial Module Store
         result.AcceptChanges()
         Return result
     End Function
+
+    ''' <summary>
+    ''' Stores the sent rows into the stored table by ID and gives the stored versions of the added
+    ''' and changed rows: a deleted row is removed; an added row goes in under the table's next ID
+    ''' when newIds is set; any other added or changed row replaces the stored row of its ID, or
+    ''' goes in under that ID. Unchanged rows are left as they are.
+    ''' </summary>
+    Public Function Sokhranit(stored As DataTable, sent As DataTable, newIds As Boolean) As List(Of DataRow)
+        Dim result As New List(Of DataRow)
+        SyncLock stored.DataSet
+            For Each row As DataRow In sent.Rows
+                If row.RowState = DataRowState.Unchanged Then Continue For
+                Dim id = CLng(row("ID", If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)))
+                Dim old = stored.Select("ID = " & id).FirstOrDefault()
+                If row.RowState = DataRowState.Deleted Then
+                    old?.Delete()
+                    Continue For
+                End If
+                If newIds AndAlso row.RowState = DataRowState.Added Then
+                    old = Nothing
+                    id = stored.Select().Select(Function(r) CLng(r("ID"))).DefaultIfEmpty(0).Max() + 1
+                End If
+                If old Is Nothing Then
+                    old = stored.NewRow()
+                    old("ID") = id
+                    Zapisat(row, old)
+                    stored.Rows.Add(old)
+                Else
+                    Zapisat(row, old)
+                End If
+                result.Add(old)
+            Next
+            stored.DataSet.AcceptChanges()
+        End SyncLock
+        Return result
+    End Function
+
+    ''' <summary>Copies every field but the ID.</summary>
+    Private Sub Zapisat(source As DataRow, target As DataRow)
+        For Each c As DataColumn In target.Table.Columns
+            If c.ColumnName <> "ID" Then target(c) = source(c.ColumnName)
+        Next
+    End Sub
 End Module

@@ -17,11 +17,13 @@ Partial Public Class KONTROL_Service
 
     ''' <summary>The register's prescriptions and patients, stored by ID; returns them as stored.</summary>
     Public Function APT_RP_PUT(param1 As Sent(Of localhost18.APT_RP1)) As localhost18.APT_RP1 Implements IKONTROL.APT_RP_PUT
-        Return Answer(Of localhost18.APT_RP1)(Upsert(AptRp, param1.Data))
+        Dim rows = Sokhranit(AptRp.APT_RP_L, param1.Data.APT_RP_L, False)
+        rows.AddRange(Sokhranit(AptRp.APT_RP_P, param1.Data.APT_RP_P, False))
+        Return Answer(Of localhost18.APT_RP1)(rows)
     End Function
 
     ''' <summary>The register's row (UTV when approved), stored by ID; returns it as stored.</summary>
     Public Function REESTRAPT_PUT(param1 As Sent(Of localhost18.REESTRAPT1)) As localhost18.REESTRAPT1 Implements IKONTROL.REESTRAPT_PUT
-        Return Answer(Of localhost18.REESTRAPT1)(Upsert(Reestrapt, param1.Data))
+        Return Answer(Of localhost18.REESTRAPT1)(Sokhranit(Reestrapt.REESTRAPT, param1.Data.REESTRAPT, False))
     End Function
 End Class

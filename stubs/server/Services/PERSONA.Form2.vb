@@ -34,7 +34,7 @@ Partial Public Class PERSONA_Service
     ''' changed rows.
     ''' </summary>
     Public Function REGPERSONA_UP(param1 As Sent(Of localhost7.REGPERSONA1)) As localhost7.REGPERSONA1 Implements IPERSONA.REGPERSONA_UP
-        Return Answer(Of localhost7.REGPERSONA1)(Sokhranit(param1.Data.REG_PERSONA))
+        Return Answer(Of localhost7.REGPERSONA1)(Sokhranit(Persona.REG_PERSONA, param1.Data.REG_PERSONA, True))
     End Function
 
     ''' <summary>The patients whose surname, name, patronymic and SNILS are these.</summary>

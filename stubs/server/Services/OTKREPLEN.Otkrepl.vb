@@ -4,7 +4,7 @@ Partial Public Interface IOTKREPLEN
     <OperationContract(Action:="http://tempuri.org/OTKREPLEN_GET")>
     Function OTKREPLEN_GET() As <Xml.Serialization.XmlElement("OTKREPLEN_GETResult")> localhost13.OTKREPLEN1
 
-    ''' <summary>Stores the added rows (under their own ID while it is free); answers with the history.</summary>
+    ''' <summary>Stores the added rows under the history's next ID; answers with the history.</summary>
     <OperationContract(Action:="http://tempuri.org/OTKREPLEN_UP")>
     Function OTKREPLEN_UP(param1 As Sent(Of localhost13.OTKREPLEN1)) As <Xml.Serialization.XmlElement("OTKREPLEN_UPResult")> localhost13.OTKREPLEN1
 End Interface
@@ -17,17 +17,7 @@ Partial Public Class OTKREPLEN_Service
     End Function
 
     Public Function OTKREPLEN_UP(param1 As Sent(Of localhost13.OTKREPLEN1)) As localhost13.OTKREPLEN1 Implements IOTKREPLEN.OTKREPLEN_UP
-        Dim table = Otkreplen.OTKREPLEN
-        SyncLock Otkreplen
-            For Each row As DataRow In param1.Data.OTKREPLEN.Rows
-                If row.RowState <> DataRowState.Added Then Continue For
-                Dim added = table.NewRow()
-                added.ItemArray = row.ItemArray
-                If table.Rows.Find(row("ID")) IsNot Nothing Then added("ID") = CInt(table.Compute("MAX(ID)", "")) + 1
-                table.Rows.Add(added)
-            Next
-            table.AcceptChanges()
-            Return Answer(Of localhost13.OTKREPLEN1)(table.Select("", "ID"))
-        End SyncLock
+        Sokhranit(Otkreplen.OTKREPLEN, param1.Data.OTKREPLEN, True)
+        Return OTKREPLEN_GET()
     End Function
 End Class

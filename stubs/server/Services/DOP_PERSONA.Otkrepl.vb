@@ -20,7 +20,7 @@ Partial Public Class DOP_PERSONA_Service
     End Function
 
     Public Function REG_PERSONA_OTKREPL_PUT(param1 As Sent(Of localhost17.REG_PERSONA_OTKREPL1)) As localhost17.REG_PERSONA_OTKREPL1 Implements IDOP_PERSONA.REG_PERSONA_OTKREPL_PUT
-        Sokhranit(param1.Data.REG_PERSONA)
+        Sokhranit(Persona.REG_PERSONA, param1.Data.REG_PERSONA, True)
         SyncLock Persona
             Return Answer(Of localhost17.REG_PERSONA_OTKREPL1)(Persona.REG_PERSONA.Select("", "ID"))
         End SyncLock
