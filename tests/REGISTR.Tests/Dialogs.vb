@@ -1,5 +1,7 @@
 ' Test helper: answers the modal dialogs a job opens (MsgBox and the program's own dialogs), the
-' way a user would, and keeps the texts the message boxes said.
+' way a user would, and keeps the texts the message boxes said; and the helpers the test classes
+' share: Form1, opening a window from its menu and closing it, IDs, the replies to Find, to a report
+' window and to a file dialog.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module Dialogs
@@ -49,4 +51,69 @@ Public Module Dialogs
         UseTestServer()
         Assert.True(REGISTR.Dopusk.Proverka(login, login))
     End Sub
+
+    ''' <summary>Form1, the program's main window (its default instance).</summary>
+    Public ReadOnly Property Glavnaya As REGISTR.Form1
+        Get
+            Return REGISTR.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Shows Form1, clicks its menu item punkt and returns the one open form of type T. Given
+    ''' replies, the click goes through Answer with them, and the messages must say nothing.
+    ''' </summary>
+    Public Function Otkryt(Of T As Form)(punkt As ToolStripMenuItem, ParamArray otvety As Object()) As T
+        Glavnaya.Show()
+        If otvety.Length = 0 Then
+            punkt.PerformClick()
+        Else
+            Assert.Equal("", Answer(Sub() punkt.PerformClick(), otvety))
+        End If
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Presses the window's exit button and closes Form1.</summary>
+    Public Sub Zakryt(vyhod As Button)
+        vyhod.PerformClick()
+        Glavnaya.Close()
+    End Sub
+
+    ''' <summary>Closes every open form of type T.</summary>
+    Public Sub ZakrytVse(Of T As Form)()
+        For Each f In Application.OpenForms.OfType(Of T)().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>The IDs of the rows the binding source shows, in ascending order.</summary>
+    Public Function Ids(istochnik As BindingSource) As Long()
+        Return istochnik.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).OrderBy(Function(i) i).ToArray()
+    End Function
+
+    ''' <summary>The reply to the Find dialog: types znach and presses "Найти".</summary>
+    Public Function Iskat(znach As String) As Action(Of Form)
+        Return Sub(f)
+                   CType(f, REGISTR.Find).TextBox1.Text = znach
+                   CType(f, REGISTR.Find).Button1.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Runs act and returns the report window it opens as its caption, ": " and its text.</summary>
+    Public Function Otchet(act As Action) As String
+        Dim text As String = Nothing
+        Answer(act, New Action(Of Form)(Sub(f)
+                                            text = f.Text & ": " & f.Controls.OfType(Of TextBox)().Single().Text
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub))
+        Return text
+    End Function
+
+    ''' <summary>The reply to an open or save file dialog: types this file and clicks, as a user does.</summary>
+    Public Function Fail(put As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().Single(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = put
+                   f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
 End Module

@@ -5,18 +5,10 @@ Public Class Form2Tests
         UseTestServer()
     End Sub
 
-    Friend Shared ReadOnly Property Glavnaya As REGISTR.Form1
-        Get
-            Return REGISTR.My.MyProject.Forms.Form1
-        End Get
-    End Property
-
     ''' <summary>Signs in and opens the register from Form1's menu; the load closes its own wait dialog.</summary>
     Friend Shared Function Otkryt(login As String) As REGISTR.Form2
         SignIn(login)
-        Glavnaya.Show()
-        Glavnaya.РегистрТекущийToolStripMenuItem.PerformClick()
-        Return Application.OpenForms.OfType(Of REGISTR.Form2)().Single()
+        Return Dialogs.Otkryt(Of REGISTR.Form2)(Glavnaya.РегистрТекущийToolStripMenuItem)
     End Function
 
     ''' <summary>The server's PERSONA service, to see what it holds and to set up patients.</summary>
@@ -121,11 +113,7 @@ Public Class Form2Tests
         Dim f = Otkryt("lpu")
         Try
             f.DataGridView1.Sort(f.DataGridView1.Columns(5), System.ComponentModel.ListSortDirection.Ascending)
-            Dim Iskat = Function(text As String) Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(),
-                New Action(Of Form)(Sub(d)
-                                        CType(d, REGISTR.Find).TextBox1.Text = text
-                                        CType(d, REGISTR.Find).Button1.PerformClick()
-                                    End Sub))
+            Dim Iskat = Function(text As String) Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), Dialogs.Iskat(text))
             Assert.Equal("", Iskat("Кузнецова"))
             Dim selected = f.DataGridView1.SelectedRows.Cast(Of DataGridViewRow)().Single()
             Assert.Equal("Кузнецова", selected.Cells(5).Value)
@@ -260,14 +248,6 @@ Public Class Form2Tests
             f.Close()
         End Try
     End Sub
-    ''' <summary>Answers an open or save file dialog with this file, as a user types it and clicks.</summary>
-    Friend Shared Function Fail(path As String) As Action(Of Form)
-        Return Sub(d)
-                   d.Controls.OfType(Of ComboBox)().Single(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
-                   d.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
-               End Sub
-    End Function
-
     ''' <summary>Selects these patients together.</summary>
     Friend Shared Sub VybratVse(f As REGISTR.Form2, ParamArray ids As Long())
         f.DataGridView1.ClearSelection()
@@ -275,16 +255,6 @@ Public Class Form2Tests
             Stroka(f, id).Selected = True
         Next
     End Sub
-
-    ''' <summary>Runs act and gives back the text of the report window it opens.</summary>
-    Friend Shared Function Otchet(act As Action) As String
-        Dim text As String = Nothing
-        Dialogs.Answer(act, New Action(Of Form)(Sub(d)
-                                                     text = d.Controls(0).Text
-                                                     d.DialogResult = DialogResult.Cancel
-                                                 End Sub))
-        Return text
-    End Function
 
     <Fact>
     Public Sub PatientCardShowsTheSelectedPatient()

@@ -8,18 +8,10 @@ Public Class KontrolTests
         UseTestServer()
     End Sub
 
-    Friend Shared ReadOnly Property Glavnaya As REGISTR.Form1
-        Get
-            Return REGISTR.My.MyProject.Forms.Form1
-        End Get
-    End Property
-
     ''' <summary>Signs in and opens Kontrol from Form1's menu.</summary>
     Friend Shared Function Otkryt() As REGISTR.Kontrol
         SignIn("tfoms")
-        Glavnaya.Show()
-        Glavnaya.КонтрольОтпущенныхРецептовToolStripMenuItem.PerformClick()
-        Return Application.OpenForms.OfType(Of REGISTR.Kontrol)().Single()
+        Return Dialogs.Otkryt(Of REGISTR.Kontrol)(Glavnaya.КонтрольОтпущенныхРецептовToolStripMenuItem)
     End Function
 
     ''' <summary>The controls of a form, nested ones too.</summary>
@@ -37,9 +29,9 @@ Public Class KontrolTests
     ''' form once: picks the first file, then the next each time the same dialog shows again.
     ''' </summary>
     Friend Shared Function Faily(ParamArray names As String()) As Action(Of Form)
-        Dim queue As New Queue(Of String)(names)
+        Dim queue As New Queue(Of String)(names.Select(Function(name) IO.Path.Combine(Folder, name)))
         Return Sub(f)
-                   Vybrat(f, queue.Dequeue())
+                   Fail(queue.Dequeue())(f)
                    Dim hidden = False
                    AddHandler f.VisibleChanged, Sub() hidden = hidden OrElse Not f.Visible
                    Dim timer As New Timer With {.Interval = 50}
@@ -47,19 +39,13 @@ Public Class KontrolTests
                        Sub()
                            If hidden AndAlso f.Visible AndAlso queue.Count > 0 Then
                                hidden = False
-                               Vybrat(f, queue.Dequeue())
+                               Fail(queue.Dequeue())(f)
                            End If
                            If queue.Count = 0 Then timer.Dispose()
                        End Sub
                    If queue.Count > 0 Then timer.Start()
                End Sub
     End Function
-
-    ''' <summary>Types this file of the data folder into the file dialog and presses Open.</summary>
-    Private Shared Sub Vybrat(f As Form, name As String)
-        Vse(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = IO.Path.Combine(Folder, name)
-        Vse(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-    End Sub
 
     ''' <summary>The reply to N_FO: the register's number and date.</summary>
     Friend Shared Function Nomer(num As String, d As Date) As Action(Of Form)
@@ -70,14 +56,6 @@ Public Class KontrolTests
                    n.DialogResult = DialogResult.OK
                End Sub
     End Function
-
-    ''' <summary>The reply to a report window: keeps its text in Pechat and closes it.</summary>
-    Friend Shared Pechat As String
-    Friend Shared ReadOnly Prochitat As Action(Of Form) =
-        Sub(f)
-            Pechat = f.Controls(0).Text
-            f.Close()
-        End Sub
 
     ''' <summary>A register number no run has stored yet.</summary>
     Friend Shared Function NovyNomer() As String
@@ -176,8 +154,7 @@ Public Class KontrolTests
         Try
             Dim num = NovyNomer()
             Schitat(k, num)
-            Dialogs.Answer(Sub() k.Button4.PerformClick(), Prochitat)
-            Dim text = Pechat
+            Dim text = Otchet(Sub() k.Button4.PerformClick())
             Assert.Contains("ТФОМС Краснодарского края принял от ГУП КК «Кубаньфармация» реестр № " & num & " от 01.12.2026 (Основной)", text)
             Assert.Contains("Файл реестра пациентов: " & REGISTR.Kontrol.sizefile_P1 & " Кб, записей: 2", text)
             Assert.Contains("Файл реестра отпущенных лекарственных средств: " & REGISTR.Kontrol.sizefile_L1 & " Кб, записей: 4", text)
@@ -301,7 +278,7 @@ Public Class KontrolTests
             Assert.Equal(2, k.view_DS3.Count)
             Assert.True(k.PictureBox1.Visible)
 
-            Dialogs.Answer(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick(), Prochitat)
+            Dim Pechat = Otchet(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick())
             Assert.Contains("Рецепты не прошедшие контроль", Pechat)
             Assert.Contains("2301 000002", Pechat)
             Assert.Contains("2301 000003", Pechat)
@@ -321,14 +298,10 @@ Public Class KontrolTests
         Dim k = Proverit(NovyNomer())
         Try
             k.DataGridView3.Sort(k.DataGridView3.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
-            Dim iskat = Function(text As String) CType(Sub(f)
-                                                           CType(f, REGISTR.Find).TextBox1.Text = text
-                                                           CType(f, REGISTR.Find).Button1.PerformClick()
-                                                       End Sub, Action(Of Form))
-            Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), iskat("2301 000003"))
+            Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), Iskat("2301 000003"))
             Assert.Equal("2301 000003", CType(k.BindingSource5.Current, DataRowView)("SN_LR"))
             Assert.True(k.DataGridView3.Rows(k.BindingSource5.Position).Selected)
-            Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), iskat("2301 999999")))
+            Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() k.ПоискToolStripMenuItem.PerformClick(), Iskat("2301 999999")))
         Finally
             k.Close()
         End Try
@@ -395,7 +368,7 @@ Public Class KontrolTests
     Public Sub TheProtocolListsTheFailedPrescriptionsWithTheirErrorTexts()
         Dim k = Proverit(NovyNomer())
         Try
-            Dialogs.Answer(Sub() k.ToolStripButton8.PerformClick(), Prochitat)
+            Dim Pechat = Otchet(Sub() k.ToolStripButton8.PerformClick())
             Assert.Contains("2301 000002 Сидоров", Pechat)
             Assert.Contains("2301 000003 Иванов", Pechat)
             Assert.DoesNotContain("2301 000001", Pechat)

@@ -6,13 +6,7 @@ Public Class LechenieTests
 
     Private Function Otkryt(login As String) As REGISTR.LECHENIE
         SignIn(login)
-        REGISTR.My.MyProject.Forms.Form1.Show()
-        Assert.Equal("", Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem.PerformClick()))
-        Return Application.OpenForms.OfType(Of REGISTR.LECHENIE)().Single()
-    End Function
-
-    Private Shared Function Ids(f As REGISTR.LECHENIE) As Long()
-        Return f.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).OrderBy(Function(i) i).ToArray()
+        Return Dialogs.Otkryt(Of REGISTR.LECHENIE)(Glavnaya.РегистрToolStripMenuItem, DialogResult.OK)
     End Function
 
     ''' <summary>The IDs of the register's patients in status 40 (as Form2 shows them for uprav) for which keep is true.</summary>
@@ -34,30 +28,20 @@ Public Class LechenieTests
                End Sub
     End Function
 
-    ''' <summary>Types the value into the search dialog and presses "Найти".</summary>
-    Friend Shared Function Iskat(znach As String) As Action(Of Form)
-        Return Sub(d)
-                   CType(d, REGISTR.Find).TextBox1.Text = znach
-                   CType(d, REGISTR.Find).Button1.PerformClick()
-               End Sub
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.OfType(Of REGISTR.LECHENIE)().ToList()
-            f.Close()
-        Next
+        ZakrytVse(Of REGISTR.LECHENIE)()
         Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Filtr_LECHENIE.ShowDialog(), Filtr("", "", 2))
     End Sub
 
     <Fact>
     Public Sub OpenForTheRegionShowsEveryMoAndClinicAndTheIncludedPatients()
         Dim f = Otkryt("uprav")
-        Assert.False(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem.Enabled)
+        Assert.False(Glavnaya.РегистрToolStripMenuItem.Enabled)
         Assert.Equal({"Краснодарский край", "г. Краснодар", "г. Сочи", "Абинский район"}, f.TreeView1.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal(2, f.TreeView1.Nodes(1).Nodes.Count)
         Assert.Same(f.TreeView1.Nodes(0), f.TreeView1.SelectedNode)
-        Assert.Equal(Vkluchennye(Function(p) True), Ids(f))
-        Assert.Subset(New HashSet(Of Long)(Ids(f)), New HashSet(Of Long)({4L, 16, 20, 21, 22, 23, 24}))
+        Assert.Equal(Vkluchennye(Function(p) True), Ids(f.BindingSource1))
+        Assert.Subset(New HashSet(Of Long)(Ids(f.BindingSource1)), New HashSet(Of Long)({4L, 16, 20, 21, 22, 23, 24}))
     End Sub
 
     <Fact>
@@ -65,7 +49,7 @@ Public Class LechenieTests
         Dim f = Otkryt("lpu")
         Assert.Equal(2, f.TreeView1.Nodes.Count)
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f.BindingSource1))
         Assert.Equal("ГБУЗ ГП №1 г. Краснодара", REGISTR.LECHENIE.LPU_Name)
         Assert.Equal("г. Краснодар", REGISTR.LECHENIE.MO_Name_fakt)
     End Sub
@@ -74,14 +58,14 @@ Public Class LechenieTests
     Public Sub TreeNodeFiltersByMoOrClinicJoinedWithTheDialogsCondition()
         Dim f = Otkryt("uprav")
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
-        Assert.Equal(Vkluchennye(Function(p) p.MCOD = "10002"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MCOD = "10002"), Ids(f.BindingSource1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "Ж", 1))
-        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж"), Ids(f.BindingSource1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MO = "1"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MO = "1"), Ids(f.BindingSource1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(0)
-        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MCOD = "10001"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MCOD = "10001"), Ids(f.BindingSource1))
     End Sub
 
     <Fact>
@@ -89,21 +73,21 @@ Public Class LechenieTests
         Dim f = Otkryt("uprav")
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "М", 1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "Ж", 1))
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж"), Ids(f.BindingSource1))
     End Sub
 
     <Fact>
     Public Sub FilterDialogAppliesOnOkResetsOnAbortAndLeavesOnCancel()
         Dim f = Otkryt("uprav")
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Ку", "", 1))
-        Assert.Equal({4L, 23}, Ids(f))
+        Assert.Equal({4L, 23}, Ids(f.BindingSource1))
         Assert.Equal("Фамилия: Ку* ", f.Label1.Text)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Ив", "", 3))
-        Assert.Equal({4L, 23}, Ids(f))
+        Assert.Equal({4L, 23}, Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 2))
-        Assert.Equal(Vkluchennye(Function(p) True), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) True), Ids(f.BindingSource1))
         Assert.Equal("", REGISTR.My.MyProject.Forms.Filtr_LECHENIE.w_filtr)
         Assert.Equal("", f.Label1.Text)
     End Sub
@@ -111,11 +95,11 @@ Public Class LechenieTests
     <Fact>
     Public Sub FilterAbortUnderAnMoKeepsTheMoCondition()
         Dim f = Otkryt("mlpu")
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("Пет", "", 1))
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.FAM.StartsWith("Пет")), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1" AndAlso p.FAM.StartsWith("Пет")), Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 2))
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f.BindingSource1))
     End Sub
 
     <Fact>
@@ -155,11 +139,11 @@ Public Class LechenieTests
     Public Sub RefreshReloadsThePatientsAndExitReenablesTheMenu()
         Dim f = Otkryt("lpu")
         REGISTR.LECHENIE.DOP_Persona.Clear()
-        Assert.Empty(Ids(f))
+        Assert.Empty(Ids(f.BindingSource1))
         f.Button1.PerformClick()
-        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f))
+        Assert.Equal(Vkluchennye(Function(p) p.MO = "1"), Ids(f.BindingSource1))
         f.Button2.PerformClick()
         Assert.True(f.IsDisposed)
-        Assert.True(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem.Enabled)
+        Assert.True(Glavnaya.РегистрToolStripMenuItem.Enabled)
     End Sub
 End Class

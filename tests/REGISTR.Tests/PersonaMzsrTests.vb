@@ -8,23 +8,7 @@ Public Class PersonaMzsrTests
 
     Private Function Otkryt(login As String) As REGISTR.PERSONA_MZSR
         SignIn(login)
-        REGISTR.My.MyProject.Forms.Form1.Show()
-        Assert.Equal("", Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.PerformClick(), Ozhidat))
-        Return Application.OpenForms.OfType(Of REGISTR.PERSONA_MZSR)().Single()
-    End Function
-
-    Private Shared Function Ids(f As REGISTR.PERSONA_MZSR) As Long()
-        Return f.BindingSource1.Cast(Of DataRowView)().Select(Function(r) CLng(r("ID"))).OrderBy(Function(i) i).ToArray()
-    End Function
-
-    ''' <summary>Runs act and returns the text of the report window it opens.</summary>
-    Private Shared Function Otchet(act As Action) As String
-        Dim text As String = Nothing
-        Dialogs.Answer(act, New Action(Of Form)(Sub(f)
-                                                    text = f.Text & ": " & f.Controls.OfType(Of TextBox)().Single().Text
-                                                    f.DialogResult = DialogResult.Cancel
-                                                End Sub))
-        Return text
+        Return Dialogs.Otkryt(Of REGISTR.PERSONA_MZSR)(Glavnaya.РегистрToolStripMenuItem1, Ozhidat)
     End Function
 
     Private Shared Function Vybrat(f As REGISTR.PERSONA_MZSR, id As Long) As REGISTR.PERSONA_MZSR
@@ -34,29 +18,27 @@ Public Class PersonaMzsrTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.OfType(Of REGISTR.PERSONA_MZSR)().ToList()
-            f.Close()
-        Next
+        ZakrytVse(Of REGISTR.PERSONA_MZSR)()
         Dialogs.Answer(Sub() REGISTR.My.MyProject.Forms.Filtr_MZSR.ShowDialog(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
     End Sub
 
     <Fact>
     Public Sub OpenLoadsTheRegisterByCategory()
         Dim f = Otkryt("uprav")
-        Assert.False(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) True), Ids(f))
+        Assert.False(Glavnaya.РегистрToolStripMenuItem1.Enabled)
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) True), Ids(f.BindingSource1))
         Assert.Equal(4, f.TreeView1.Nodes.Count)
         f.Close()
 
         f = Otkryt("mlpu")
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1"), Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1"), Ids(f.BindingSource1))
         Assert.False(f.ПечатьToolStripMenuItem.Visible)
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара", "ГБУЗ ГП №2 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal("г. Краснодар", REGISTR.PERSONA_MZSR.MO_Name_fakt)
         f.Close()
 
         f = Otkryt("lpu")
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f.BindingSource1))
         Assert.Equal({"ГБУЗ ГП №1 г. Краснодара"}, f.TreeView1.Nodes(1).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Equal("ГБУЗ ГП №1 г. Краснодара", REGISTR.PERSONA_MZSR.LPU_Name)
     End Sub
@@ -66,19 +48,19 @@ Public Class PersonaMzsrTests
         Dim f = Otkryt("uprav")
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
         Dim mo1 = LechenieTests.Vkluchennye(Function(p) p.MO = "1"), zhenshchiny = LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж")
-        Assert.Equal(mo1, Ids(f))
+        Assert.Equal(mo1, Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
                                                                                                CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
-        Assert.Equal(zhenshchiny, Ids(f))
+        Assert.Equal(zhenshchiny, Ids(f.BindingSource1))
         Assert.Equal(zhenshchiny.Length, f.view_persona.Count)
         Assert.Equal("Пол: Ж", f.Label1.Text)
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10002" AndAlso p.W = "Ж"), Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10002" AndAlso p.W = "Ж"), Ids(f.BindingSource1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
-        Assert.Equal(mo1, Ids(f))
+        Assert.Equal(mo1, Ids(f.BindingSource1))
         Assert.Equal(mo1.Length, f.view_persona.Count)
     End Sub
 
@@ -90,13 +72,13 @@ Public Class PersonaMzsrTests
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "М"), Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d)
                                                                                                CType(d, REGISTR.FiltrRegistra).ComboBox1.Text = "Ж"
                                                                                                CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()
                                                                                            End Sub))
         Dim zhenshchiny = LechenieTests.Vkluchennye(Function(p) p.MO = "1" AndAlso p.W = "Ж")
-        Assert.Equal(zhenshchiny, Ids(f))
+        Assert.Equal(zhenshchiny, Ids(f.BindingSource1))
         Assert.Equal(zhenshchiny.Length, f.view_persona.Count)
     End Sub
 
@@ -104,9 +86,9 @@ Public Class PersonaMzsrTests
     Public Sub SearchFindsTheValueInTheSortedColumn()
         Dim f = Otkryt("uprav")
         f.DataGridView1.Sort(f.DataGridView1.Columns(4), System.ComponentModel.ListSortDirection.Ascending)
-        Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("2300000000004"))
+        Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), Iskat("2300000000004"))
         Assert.Equal(23L, CLng(CType(f.BindingSource1.Current, DataRowView)("ID")))
-        Assert.Contains("Заданный параметр не найден", Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), LechenieTests.Iskat("1")))
+        Assert.Contains("Заданный параметр не найден", Dialogs.Answer(Sub() f.ПоискToolStripMenuItem.PerformClick(), Iskat("1")))
     End Sub
 
     <Fact>
@@ -192,11 +174,11 @@ Public Class PersonaMzsrTests
     Public Sub RefreshReloadsAndExitReenablesTheMenu()
         Dim f = Otkryt("lpu")
         REGISTR.PERSONA_MZSR.DOP_Persona.Clear()
-        Assert.Empty(Ids(f))
+        Assert.Empty(Ids(f.BindingSource1))
         Dialogs.Answer(Sub() f.Button1.PerformClick(), Ozhidat)
-        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f))
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f.BindingSource1))
         f.Button2.PerformClick()
         Assert.True(f.IsDisposed)
-        Assert.True(REGISTR.My.MyProject.Forms.Form1.РегистрToolStripMenuItem1.Enabled)
+        Assert.True(Glavnaya.РегистрToolStripMenuItem1.Enabled)
     End Sub
 End Class

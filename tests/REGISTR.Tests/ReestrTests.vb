@@ -4,22 +4,12 @@ Public Class ReestrTests
 
     Public Sub New()
         SignIn("lpu")
-        For Each f In Application.OpenForms.OfType(Of REGISTR.ReestrRP_podrobno)().ToList()
-            f.Close()
-        Next
+        ZakrytVse(Of REGISTR.ReestrRP_podrobno)()
         REGISTR.My.MyProject.Forms.FILTRKONTROL.Button2.PerformClick()
     End Sub
 
-    Private ReadOnly Property Main As REGISTR.Form1
-        Get
-            Return REGISTR.My.MyProject.Forms.Form1
-        End Get
-    End Property
-
     Private Function OpenList() As REGISTR.Reestr
-        Main.Show()
-        Main.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.PerformClick()
-        Return Application.OpenForms.OfType(Of REGISTR.Reestr)().Single()
+        Return Otkryt(Of REGISTR.Reestr)(Glavnaya.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem)
     End Function
 
     ''' <summary>Opens the results of the list's row-th register with "Результаты контроля".</summary>
@@ -30,11 +20,8 @@ Public Class ReestrTests
     End Function
 
     Private Sub CloseAll(list As REGISTR.Reestr)
-        For Each f In Application.OpenForms.OfType(Of REGISTR.ReestrRP_podrobno)().ToList()
-            f.Close()
-        Next
-        list.Button2.PerformClick()
-        Main.Close()
+        ZakrytVse(Of REGISTR.ReestrRP_podrobno)()
+        Zakryt(list.Button2)
     End Sub
 
     ''' <summary>SN_LR and STATUS of the lines the results grid shows.</summary>
@@ -53,8 +40,8 @@ Public Class ReestrTests
     <Fact>
     Public Sub ListsStoredRegistersAndOpensOneWithItsLinesAndStatusesAsStored()
         Dim list = OpenList()
-        Assert.Same(Main, list.MdiParent)
-        Assert.False(Main.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
+        Assert.Same(Glavnaya, list.MdiParent)
+        Assert.False(Glavnaya.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
         Assert.True(list.ClientRectangle.Contains(list.Button1.Bounds) AndAlso list.ClientRectangle.Contains(list.Button2.Bounds))
         ' The seeded registers come first; Kontrol's tests may have stored more after them.
         Assert.Equal({"101", "102"}, list.BindingSource1.Cast(Of DataRowView)().Take(2).Select(Function(r) CStr(r("NUM"))))
@@ -63,7 +50,7 @@ Public Class ReestrTests
         Assert.Equal({True, False}, list.BindingSource1.Cast(Of DataRowView)().Take(2).Select(Function(r) CBool(r("UTV"))))
 
         Dim fm = OpenResults(list, 0)
-        Assert.Same(Main, fm.MdiParent)
+        Assert.Same(Glavnaya, fm.MdiParent)
         Assert.Equal("101", fm.MaskedTextBox1.Text)
         Assert.Equal(New Date(2026, 11, 5).ToShortDateString, fm.MaskedTextBox2.Text)
         Assert.Equal("Основной", fm.MaskedTextBox3.Text)
@@ -82,7 +69,7 @@ Public Class ReestrTests
         Assert.Equal("Дополнительный", fm.MaskedTextBox3.Text)
         Assert.Equal({"2301 000010:1"}, Shown(fm))
         CloseAll(list)
-        Assert.True(Main.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
+        Assert.True(Glavnaya.ОбработанныеРеестрыОтпущенныхРецептовToolStripMenuItem.Enabled)
     End Sub
 
     <Fact>
@@ -178,21 +165,17 @@ Public Class ReestrTests
     Public Sub PoiskFindsInTheSortedColumn()
         Dim list = OpenList()
         Dim fm = OpenResults(list, 0)
-        Dim typed = Function(value As String) New Action(Of Form)(Sub(f)
-                                                                      CType(f, REGISTR.Find).TextBox1.Text = value
-                                                                      CType(f, REGISTR.Find).Button1.PerformClick()
-                                                                  End Sub)
         ' No sorted column yet: the search cannot tell the column.
-        Assert.Contains("Не верный тип данных для поиска по колонке", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), typed("Сидоров")))
+        Assert.Contains("Не верный тип данных для поиска по колонке", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Сидоров")))
 
         fm.DataGridView3.Sort(fm.FAMDataGridViewTextBoxColumn1, System.ComponentModel.ListSortDirection.Ascending)
-        Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), typed("Сидоров"))
+        Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Сидоров"))
         Assert.Equal("Сидоров", CType(fm.BindingSource5.Current, DataRowView)("FAM"))
         Assert.True(fm.DataGridView3.Rows(fm.BindingSource5.Position).Selected)
-        Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), typed("Кузнецов")))
+        Assert.Contains("Заданный параметр не найден !", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Кузнецов")))
 
         fm.DataGridView3.Sort(fm.DataGridViewTextBoxColumn33, System.ComponentModel.ListSortDirection.Ascending)
-        Assert.Contains("Сумма (руб.)", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), typed("много")))
+        Assert.Contains("Сумма (руб.)", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("много")))
         CloseAll(list)
     End Sub
 
