@@ -99,11 +99,11 @@ Public Module Dialogs
                End Sub
     End Function
 
-    ''' <summary>Runs act and returns the report window it opens as its caption, ": " and its text.</summary>
-    Public Function Otchet(act As Action) As String
+    ''' <summary>Runs act and returns the text of the report window it opens (after its caption and ": " where sZagolovkom).</summary>
+    Public Function Otchet(act As Action, Optional sZagolovkom As Boolean = False) As String
         Dim text As String = Nothing
         Answer(act, New Action(Of Form)(Sub(f)
-                                            text = f.Text & ": " & f.Controls.OfType(Of TextBox)().Single().Text
+                                            text = If(sZagolovkom, f.Text & ": ", "") & f.Controls.OfType(Of TextBox)().Single().Text
                                             f.DialogResult = DialogResult.Cancel
                                         End Sub))
         Return text
