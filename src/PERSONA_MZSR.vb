@@ -958,6 +958,7 @@ Public Class PERSONA_MZSR
                     view_persona = New DataView(DOP_Persona.REG_PERSONA)
 
             End Select
+            view_persona.RowFilter = BindingSource1.Filter
 
 
         Catch ex As Exception

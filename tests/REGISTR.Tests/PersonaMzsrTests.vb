@@ -127,6 +127,19 @@ Public Class PersonaMzsrTests
     End Sub
 
     <Fact>
+    Public Sub RefreshKeepsTheTreeNodesRowsInTheReportsView()
+        Dim f = Otkryt("uprav")
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(2)
+        Dialogs.Answer(Sub() f.Button1.PerformClick(), Ozhidat)
+        Assert.Equal(LechenieTests.Vkluchennye(Function(p) p.MO = "2"), Ids(f.BindingSource1))
+        Assert.Equal(Ids(f.BindingSource1).Length, f.view_persona.Count)
+        Dim text = Otchet(Sub() f.РеестрПациентовToolStripMenuItem.PerformClick(), True)
+        Assert.Contains("Реестр пациентов: г. Сочи", text)
+        Assert.Contains("Кузнецова Ольга Николаевна", text)
+        Assert.DoesNotContain("Петрова", text)
+    End Sub
+
+    <Fact>
     Public Sub ExportWritesEveryLoadedPatientIntoACopyOfReg7AndNeverOverwrites()
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "reg7-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
