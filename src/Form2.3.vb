@@ -252,11 +252,13 @@ Partial Public Class Form2
                                 Me.DataSet1.Tables(0).Rows(strkod)("issue_docum") = Trim(Persona.REG_PERSONA.Rows(kol_lpu_persona)("Vidan_DOC").ToString()) & " " & Persona.REG_PERSONA.Rows(kol_lpu_persona)("DOC_DATA").ToString().Substring(0, 10) 'документ выдан
 
                                 'ввод кода MКБ
-                                strMKB = Trim(Persona.REG_PERSONA.Rows(kol_lpu_persona)("KOD_MKB"))
+                                strMKB = Trim(Persona.REG_PERSONA.Rows(kol_lpu_persona)("KOD_MKB").ToString())
                                 MKB_kodmkb.Clear()
                                 MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(strMKB)))
-                                ' id_mkb is taken from the first row of this lookup.
-                                Me.DataSet1.Tables(0).Rows(strkod)("id_mkb") = Trim(MKB_kodmkb.SPR_MKB.Rows(0)("kod_xml_moskva")) 'код диагноза
+                                ' id_mkb is taken from the first row of this lookup, if any.
+                                If MKB_kodmkb.SPR_MKB.Rows.Count > 0 Then
+                                    Me.DataSet1.Tables(0).Rows(strkod)("id_mkb") = Trim(MKB_kodmkb.SPR_MKB.Rows(0)("kod_xml_moskva").ToString()) 'код диагноза
+                                End If
                                 ' inst_code is the C_OGRN of the TLPU row whose trimmed MCOD
                                 ' equals the patient's MCOD. The last match wins.
                                 For kol_tlpu = 0 To kol_record_spr_mcods - 1
@@ -360,11 +362,8 @@ Partial Public Class Form2
                     Next
                     ' Commits pending grid edits so they are part of the data sent to the service.
                     BindingSource2.EndEdit()
-                    ' The statuses go to the web service and are merged back before the save
-                    ' dialog opens, so the server update runs even if no file is written
-                    ' afterwards.
-                    Persona.Merge(WebServicePERSONA.REGPERSONA_UP(Persona))
-                    Persona.AcceptChanges()
+                    ' The statuses go to the web service and are merged back only after the
+                    ' file is written.
 
                     ' The default name is the region name plus today's date. The date is in the
                     ' current culture's short format, without a time part.
@@ -373,6 +372,8 @@ Partial Public Class Form2
                     If Answer = Windows.Forms.DialogResult.OK Then
                         PATH_export_xml = SaveFileDialog1.FileName
                         Me.DataSet1.WriteXml(PATH_export_xml)
+                        Persona.Merge(WebServicePERSONA.REGPERSONA_UP(Persona))
+                        Persona.AcceptChanges()
 
                     ElseIf Answer = Windows.Forms.DialogResult.Cancel Then
                         Persona.RejectChanges()

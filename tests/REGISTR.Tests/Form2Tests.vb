@@ -317,6 +317,12 @@ Public Class Form2Tests
         Dim mzsr2 = NaServere(2)("N_MZSR").ToString
         Dim f = Otkryt("uprav")
         Try
+            ' Cancelling the file dialog writes nothing and leaves the statuses as they were.
+            VybratVse(f, 1, 2, 8, 9)
+            Dialogs.Answer(Sub() f.РеестрПациентовВМЗСРРФфайлXmlToolStripMenuItem.PerformClick(), DialogResult.OK, DialogResult.Cancel)
+            Assert.False(IO.File.Exists(file))
+            Assert.Equal(12, NaServere(2).STATUS)
+
             VybratVse(f, 1, 2, 8, 9)
             Dim said = Dialogs.Answer(Sub() f.РеестрПациентовВМЗСРРФфайлXmlToolStripMenuItem.PerformClick(),
                 DialogResult.OK,
