@@ -97,15 +97,16 @@ Partial Public Class Kontrol
                     Next
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
-
+                    rezvhod = False
+                    GoTo 10
                 End Try
 
             End If
         End If
 
         ' The <L> step runs only if neither the <P> prompt nor its file dialog was cancelled. An
-        ' exception while filling <P> is only shown in the Catch above, and flow still reaches
-        ' this step.
+        ' exception while filling <P> is shown in the Catch above and also ends the load, so
+        ' flow does not reach this step.
         If rMsg <> DialogResult.Cancel AndAlso rMsg1 <> DialogResult.Cancel Then
             rMsg2 = MsgBox("Выберете файл реестра лекарственных средств ( L*.dbf)", MsgBoxStyle.OkCancel, "Контроль")
             If rMsg2 = 1 Then
@@ -197,6 +198,7 @@ Partial Public Class Kontrol
                         pos2 = Me.BindingSource4.Find("SS", snils)
                         If pos2 = -1 Then
                             MsgBox("В реестре пациентов (файл <P>) отсутсвует СНИЛС (" & snils & "), указанный в реестре отпущенных лекарственных средств (файл <L>)!", MsgBoxStyle.Critical, "Котроль")
+                            rezvhod = False
                             GoTo 10
                         End If
 
@@ -218,6 +220,7 @@ Partial Public Class Kontrol
                     End If
                     ' Cancel drops both loaded registries, so a report cannot be built from them.
                     If rMsg3 = DialogResult.Cancel Then
+                        rezvhod = False
                         DataSet11.Clear()
                         DataSet21.Clear()
                         MsgBox("Ввод информации об исходных реестрах отменен пользователем !", MsgBoxStyle.Information, "Контроль")

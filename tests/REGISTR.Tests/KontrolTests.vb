@@ -130,6 +130,11 @@ Public Class KontrolTests
             Assert.Equal(0, k.DataSet21.Table.Count)
             Assert.Equal("", k.MaskedTextBox6.Text)
             Assert.False(k.rezvhod)
+
+            ' A later load cancelled at the register number leaves nothing loaded.
+            Schitat(k, num)
+            Dialogs.Answer(Sub() k.Button1.PerformClick(), DialogResult.OK, Faily("P1.dbf", "L1.dbf"), DialogResult.OK, DialogResult.OK, DialogResult.Cancel)
+            Assert.False(k.rezvhod)
         Finally
             k.Close()
         End Try
