@@ -222,11 +222,14 @@ Partial Public Class Kontrol
                 Case 0
 
                     ' Error settings are reloaded for every prescription. If the service fails,
-                    ' the whole check stops, and rows already added stay in APT_RP.
+                    ' the whole check stops, and the prescription rows built so far are cleared.
                     ERROR_RP.Clear()
                     Try
                         ERROR_RP.Merge(Kontrol.WebServiceKONTROL.ERROR_RP_GET())
                     Catch ex As Exception
+                        APT_RP.APT_RP_L.Clear()
+                        Me.DataSet3.Clear()
+                        Me.Cursor = Cursors.Default
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "Контроль")
                         Exit Sub
                     End Try
