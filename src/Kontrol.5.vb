@@ -63,22 +63,20 @@ Partial Public Class Kontrol
                             For j = 0 To count_result_data2 - 1
                                 If Trim(DataSet3.Tables(0).Rows(j).Item("SN_LR")) = Trim(L_V) Then DataSet3.Tables(0).Rows(j).Item("STATUS") = 2
                             Next
-                            BindingSource5.RemoveFilter()
-                            DataGridView3.Rows(rowIndex).Selected = False
                         Case 2
                             DataGridView3.Rows(i).Cells(0).Style.BackColor = Color.LightPink
                             DataGridView3.Rows(i).Cells(13).Value = 0
                             For j = 0 To count_result_data2 - 1
                                 If Trim(DataSet3.Tables(0).Rows(j).Item("SN_LR")) = Trim(L_V) Then DataSet3.Tables(0).Rows(j).Item("STATUS") = 0
                             Next
-                            BindingSource5.RemoveFilter()
-                            DataGridView3.Rows(rowIndex).Selected = False
                         Case 1
                             MsgBox("Данная строка реестра уже принята !", MsgBoxStyle.Information, "Контроль")
 
                     End Select
-
+                    Exit For
                 Next
+                BindingSource5.RemoveFilter()
+                DataGridView3.Rows(rowIndex).Selected = False
 
 
                 ' Colours are set from cell 13 over the whole grid once the statuses change: pink
@@ -234,9 +232,9 @@ Partial Public Class Kontrol
         Dim z As Integer
 
         Dim result As DialogResult = FILTRKONTROL.ShowDialog
-        ' The view is rebuilt unfiltered every time the dialog closes, so only OK narrows the rows
-        ' the report prints.
-        view_DS3 = New DataView(Me.DataSet3.DataTable1)
+        ' The view is rebuilt unfiltered when the dialog closes with OK or Abort, so only OK narrows
+        ' the rows the report prints; Cancel leaves the view as it was.
+        If result <> Windows.Forms.DialogResult.Cancel Then view_DS3 = New DataView(Me.DataSet3.DataTable1)
         If result = Windows.Forms.DialogResult.OK Then
 
             z = FILTRKONTROL.filtr_tip
@@ -408,9 +406,9 @@ Partial Public Class Kontrol
         INFORM_RP_KONTROL.TextBox4.Text = SUM_ALL_N3.ToString("C")
         INFORM_RP_KONTROL.TextBox7.Text = SUM_ALL_N1.ToString("C")
         ' This is the share of the total sum that was accepted, either by passing control or by
-        ' hand. For example, (600 + 150) / 1000 shows as 75%. A zero SUM_ALL makes the Decimal
-        ' division throw.
-        INFORM_RP_KONTROL.TextBox14.Text = ((SUM_ALL_N2 + SUM_ALL_N3) / SUM_ALL).ToString("P")
+        ' hand. For example, (600 + 150) / 1000 shows as 75%. A zero SUM_ALL leaves the box
+        ' empty.
+        If SUM_ALL <> 0 Then INFORM_RP_KONTROL.TextBox14.Text = ((SUM_ALL_N2 + SUM_ALL_N3) / SUM_ALL).ToString("P")
         INFORM_RP_KONTROL.ShowDialog()
 
     End Sub

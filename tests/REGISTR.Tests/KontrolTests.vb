@@ -224,8 +224,10 @@ Public Class KontrolTests
             k.ПринятьToolStripMenuItem.PerformClick()
             Assert.Equal(0, Stroki(k, "2301 000002")(0)("STATUS"))
             Vydelit(k, "2301 000001")
-            Assert.Contains("Данная строка реестра уже принята !", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()))
+            ' Said once for the prescription's two lines, and the grid shows all lines again.
+            Assert.Equal("Данная строка реестра уже принята !", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()).Trim())
             Assert.True(Stroki(k, "2301 000001").All(Function(r) r("STATUS") = 1))
+            Assert.Equal(4, k.BindingSource5.Count)
         Finally
             k.Close()
         End Try
@@ -282,6 +284,9 @@ Public Class KontrolTests
             Assert.Equal(2, k.BindingSource5.Count)
             Assert.Equal(2, k.view_DS3.Count)
             Assert.True(k.PictureBox1.Visible)
+            ' Cancel leaves the grid and the print as they were.
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), DialogResult.Cancel)
+            Assert.Equal(2, k.view_DS3.Count)
 
             Dim Pechat = Otchet(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick())
             Assert.Contains("Рецепты не прошедшие контроль", Pechat)
@@ -331,6 +336,19 @@ Public Class KontrolTests
             Assert.Equal(470.5D.ToString("C"), inform.TextBox5.Text)
             Assert.Equal(295.25D.ToString("C"), inform.TextBox7.Text)
             Assert.Equal((470.5D / 765.75D).ToString("P"), inform.TextBox14.Text)
+
+            ' With the grid filtered to a status no line has, there is no share to show.
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), CType(Sub(f)
+                                                                                      Dim filtr = CType(f, REGISTR.FILTRKONTROL)
+                                                                                      filtr.CheckBox1.Checked = True
+                                                                                      filtr.RadioButton3.Checked = True
+                                                                                      filtr.Button1.PerformClick()
+                                                                                  End Sub, Action(Of Form)))
+            Dialogs.Answer(Sub() k.РезультатыКонтроляToolStripMenuItem.PerformClick(), CType(Sub(f)
+                                                                                                 inform = CType(f, REGISTR.InformRPkontrol)
+                                                                                                 f.DialogResult = DialogResult.OK
+                                                                                             End Sub, Action(Of Form)))
+            Assert.Equal("", inform.TextBox14.Text)
         Finally
             k.Close()
         End Try
