@@ -46,12 +46,14 @@ Partial Public Class Kontrol
             Me.Cursor = Cursors.WaitCursor
             Try   'Вывести файлы реестров (DO и PO) - назначение
                 ' CopyTo raises an error when the target already exists; the message is shown and
-                ' the inserts below then go into the existing file. With text " 123 " the targets
+                ' the export stops. With text " 123 " the targets
                 ' are NL_123.dbf and YL_123.dbf in the chosen folder.
                 s.CopyTo(FolderBrowserDialog1.SelectedPath + "\NL_" + Trim(Me.MaskedTextBox1.Text) + ".dbf")
                 t.CopyTo(FolderBrowserDialog1.SelectedPath + "\YL_" + Trim(Me.MaskedTextBox1.Text) + ".dbf")
             Catch ex As Exception
                 MsgBox(ex.Message, vbCritical, "Контроль")
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
             'Определение имени файла в который будем вставлять записи
             'New FileInfo(неуправляемые имена файлов - приемники)
@@ -135,6 +137,7 @@ Partial Public Class Kontrol
                     Me.OleDbConnection2.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message, vbCritical, "Регистр")
+                    Me.Cursor = Cursors.Default
                     ' Rows inserted before the failure stay in the file; the remaining accepted
                     ' rows and all rejected rows are not written.
                     Exit Sub
@@ -203,6 +206,7 @@ Partial Public Class Kontrol
                     Me.OleDbConnection2.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message, vbCritical, "Регистр")
+                    Me.Cursor = Cursors.Default
                     ' Rows inserted before the failure stay in the file; the remaining rejected
                     ' rows are not written.
                     Exit Sub

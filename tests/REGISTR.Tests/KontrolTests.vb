@@ -368,6 +368,8 @@ Public Class KontrolTests
             k.FolderBrowserDialog1.SelectedPath = folder
             Dim said = Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Assert.Contains("успешно записаны", said)
+            ' A second export into the same folder stops at the existing files and adds nothing.
+            Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Dim nl = Zapisi(IO.Path.Combine(folder, "NL_" & num & ".dbf"))
             Dim yl = Zapisi(IO.Path.Combine(folder, "YL_" & num & ".dbf"))
             IO.Directory.Delete(folder, True)
