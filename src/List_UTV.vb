@@ -23,6 +23,10 @@ Public Class List_UTV
             'cancel the background worker
             BackgroundWorker1.CancelAsync()
             Pogodite.Close()
+            Do While BackgroundWorker1.IsBusy
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
         End If
         BindingSource1.DataSource = LISTUTV
         BindingSource1.DataMember = "list_utv"
@@ -60,6 +64,10 @@ Public Class List_UTV
             Dim Как_искать_id_колонки As Integer
             ' Searches in the column the grid is sorted by. Any error from here on, including a
             ' value that does not fit the column type, shows the message at 10.
+            If Me.DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", 48, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
             Как_искать_id_колонки = Me.DataGridView1.SortedColumn.Index
             Как_искать_колонка = Me.DataGridView1.Columns.Item(Как_искать_id_колонки).DataPropertyName
@@ -109,6 +117,7 @@ Public Class List_UTV
     Private Sub ПечатьToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПечатьToolStripMenuItem.Click
         ' A new report is created each time so the template and data from an earlier print are not
         ' reused.
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath & "\" & "ListUTV.frx")
         ' The report template must refer to its data source by the name LIST.
