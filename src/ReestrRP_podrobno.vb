@@ -404,10 +404,11 @@ Partial Public Class ReestrRP_podrobno
             LPU_S1 = Trim(DataGridView1.Rows(j).Cells(8).Value.ToString)
             
             If LPU_S1 <> LPU_s Then
+                MMM = ""
                 For k = 0 To Dopusk.TLPU.TLPU.Rows.Count - 1 Step 1
 
-                    ' If no TLPU row matches, MMM keeps the name found for the previous code, and
-                    ' that name is stored for this one.
+                    ' If no TLPU row matches, MMM stays empty, and an empty name is stored for
+                    ' this code.
                     If Trim(Dopusk.TLPU.TLPU.Rows(k).Item("C_OGRN")) = Trim(LPU_S1) Then
                         MMM = Dopusk.TLPU.TLPU.Rows(k).Item("M_NAMES")
                     End If
