@@ -104,19 +104,34 @@ Public Class reg_otkrepl
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' Runs on the worker thread and fills the same Shared datasets that the grid is bound to.
-        OTKREPLPERSONA.Merge(WebServiceDOPPERSONA.REG_PERSONA_OTKREPL_GET)
-        TLPU.Merge(WebServiceTLPU.TLPU)
-        STATUS.Merge(WebServiceSTATUS.CallSTATUS)
-        TVR_VIA_LPU.Merge(WebServiceTVR.CallTVR(Dopusk.MCOD))
+        ' Runs on the worker thread and fills local datasets. RunWorkerCompleted merges them into
+        ' the Shared datasets that the grid is bound to.
+        Dim p As New localhost17.REG_PERSONA_OTKREPL1
+        Dim l As New localhost3.TLPU1
+        Dim s As New localhost11.STATUS1
+        Dim v As New localhost12.TVR_VIAMCOD1
+        p.Merge(WebServiceDOPPERSONA.REG_PERSONA_OTKREPL_GET)
+        l.Merge(WebServiceTLPU.TLPU)
+        s.Merge(WebServiceSTATUS.CallSTATUS)
+        v.Merge(WebServiceTVR.CallTVR(Dopusk.MCOD))
         If BackgroundWorker1.CancellationPending Then
             e.Cancel = True
             Exit Sub
         End If
+        e.Result = New System.Data.DataSet() {p, l, s, v}
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Pogodite.Close()
+        If e.Error IsNot Nothing Then
+            MsgBox("Ошибка загрузки данных: " + e.Error.Message, MsgBoxStyle.Critical, "Регистр")
+        ElseIf Not e.Cancelled Then
+            Dim res() As System.Data.DataSet = CType(e.Result, System.Data.DataSet())
+            OTKREPLPERSONA.Merge(res(0))
+            TLPU.Merge(res(1))
+            STATUS.Merge(res(2))
+            TVR_VIA_LPU.Merge(res(3))
+        End If
     End Sub
 
     Private Sub ПодробноToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПодробноToolStripMenuItem.Click
@@ -152,9 +167,12 @@ Public Class reg_otkrepl
         If ret = DialogResult.OK Then
             Dim str As String
             Dim ind_col_sort As Integer
+            If DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo e10
-            ' With no sorted column, or a search text that does not fit the column's type,
-            ' execution jumps to e10.
+            ' With a search text that does not fit the column's type, execution jumps to e10.
             ind_col_sort = DataGridView1.SortedColumn.Index
             datapr = DataGridView1.Columns(ind_col_sort).DataPropertyName
             ' The returned index is also used as the grid row index. This holds because the grid
@@ -174,7 +192,7 @@ e10:
                 Case "DR"
                     tip = "Дата рождения"
             End Select
-            MsgBox("Не верный тип данных для поиска по колонке - " + tip + " !", MsgBoxStyle.Critical, "Поиск")
+            MsgBox("Не верный тип данных для поиска по колонке - " + tip + " !" + vbCrLf + Err.Description, MsgBoxStyle.Critical, "Поиск")
             Exit Sub
 e11: '---!!! При поиске запись не найдена !!!---
             MsgBox("Заданный параметр не найден !", MsgBoxStyle.Exclamation, "Поиск")
