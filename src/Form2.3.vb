@@ -22,6 +22,7 @@ Partial Public Class Form2
             MsgBox("Вы не выбрали ни одной строки !", MsgBoxStyle.Exclamation, "Регистр")
             Exit Sub
         Else
+            If Report1 IsNot Nothing Then Report1.Dispose()
             Report1 = New FastReport.Report
             Report1.Load(Application.StartupPath + "\3.frx")
 
@@ -403,6 +404,7 @@ Partial Public Class Form2
             MsgBox("Вы не выбрали ни одной строки !", MsgBoxStyle.Exclamation, "Регистр")
             Exit Sub
         Else
+            If Report1 IsNot Nothing Then Report1.Dispose()
             Report1 = New FastReport.Report
             Report1.Load(Application.StartupPath + "\kart.frx")
 

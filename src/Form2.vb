@@ -194,6 +194,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ПечатьToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПечатьToolStripMenuItem1.Click
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\reestr_persona.frx")
         ' The patients as the grid shows them (its sort), with the place and filter captions.

@@ -316,6 +316,7 @@ Partial Public Class Kontrol
         Dim FO_name As Object
         Dim Kontrolorg As Object = KONTROL_ORG.Tables(0).Rows(0).Item("KONTR_NAME")
         FO_name = KONTROL_ORG.Tables(0).Rows(0).Item("FO_NAME")
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report()
         Report1.Load(Application.StartupPath + "\aktpriem.frx")
         Report1.SetParameterValue("Kontrolorg", Kontrolorg)

@@ -128,6 +128,7 @@ Partial Public Class Kontrol
         Else
             filtr_str = "Полный реестр рецептов"
         End If
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         ' The report template is loaded from the application's startup folder.
         Report1.Load(Application.StartupPath + "\reestr_kontrol.frx")

@@ -81,6 +81,7 @@ Partial Public Class Kontrol
             Next
         Next
         kody.Add("0")
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\kontrol_protokol.frx")
         Report1.RegisterData(New DataView(DataSet3.DataTable1, "STATUS<>1", "SN_LR", DataViewRowState.CurrentRows), "protokol")

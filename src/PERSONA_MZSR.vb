@@ -600,6 +600,7 @@ Public Class PERSONA_MZSR
 
         ' A new Report is created on each call, so data and parameters from an earlier report do
         ' not carry over.
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\kolvo_bolnyh.frx")
 
@@ -629,6 +630,7 @@ Public Class PERSONA_MZSR
 
         Else
 
+            If Report1 IsNot Nothing Then Report1.Dispose()
             Report1 = New FastReport.Report
             Report1.Load(Application.StartupPath + "\kart.frx")
 
@@ -969,6 +971,7 @@ Public Class PERSONA_MZSR
     End Sub
 
     Private Sub РеестрПациентовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles РеестрПациентовToolStripMenuItem.Click
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\reestr_persona.frx")
 

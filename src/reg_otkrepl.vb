@@ -400,6 +400,7 @@ msg:
     Private Sub РеестрОткрепленныхПациентовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles РеестрОткрепленныхПациентовToolStripMenuItem.Click
         ' A fresh report is built on every print, replacing the designer instance. otkreplen.frx
         ' must sit next to the executable.
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath & "\otkreplen.frx")
         ' The report template must refer to its data source by the name "persona".
