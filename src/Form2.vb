@@ -168,6 +168,10 @@ Partial Public Class Form2
         Dim kol As Integer
 
         If result = Windows.Forms.DialogResult.OK Then
+            If DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
             ' Searches the column the grid is sorted by, as the other registers do.
             str_char = DataGridView1.Columns(DataGridView1.SortedColumn.Index).DataPropertyName

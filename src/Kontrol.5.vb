@@ -161,10 +161,14 @@ Partial Public Class Kontrol
             Exit Sub
         End If
         If result <> DialogResult.Cancel Then
+            If DataGridView3.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             If result = DialogResult.OK Then
 
-                ' The search runs on whichever column the grid is sorted by. Any error, whether no
-                ' sorted column or a value that does not fit the column type, jumps to label 10.
+                ' The search runs on whichever column the grid is sorted by. A value that does not
+                ' fit the column type jumps to label 10.
                 On Error GoTo 10
                 index = DataGridView3.SortedColumn.Index
                 Colomn_str = DataGridView3.Columns(index).DataPropertyName

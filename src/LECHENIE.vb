@@ -375,10 +375,13 @@ Public Class LECHENIE
         ofn = New Find
         result = ofn.ShowDialog()
         If result = System.Windows.Forms.DialogResult.OK Then
+            If Me.DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
-            ' On Error covers every failure from here on. That includes having no sorted column
-            ' (SortedColumn is Nothing) and a search value that cannot be converted to the
-            ' column's type. All of these go to label 10.
+            ' On Error covers every failure from here on, such as a search value that cannot be
+            ' converted to the column's type. All of these go to label 10.
             indexColumn = Me.DataGridView1.SortedColumn.Index ' Возвращает индекс отсортированного столбца
             Col_Namez = Me.DataGridView1.Columns(indexColumn).DataPropertyName
             findIndex = Me.BindingSource1.Find(Col_Namez, Find.str_find)

@@ -445,11 +445,14 @@ Public Class PERSONA_MZSR
         If result = Windows.Forms.DialogResult.Cancel Then
 
         ElseIf result = Windows.Forms.DialogResult.OK Then
+            If DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
 
-            ' Search runs on the column the grid is sorted by. With no sorted column, or with a
-            ' search value that BindingSource.Find cannot convert to that column's type, the error
-            ' jumps to 10.
+            ' Search runs on the column the grid is sorted by. With a search value that
+            ' BindingSource.Find cannot convert to that column's type, the error jumps to 10.
             r_PO_INDEX = DataGridView1.SortedColumn.Index
             str_char = DataGridView1.Columns(r_PO_INDEX).DataPropertyName
             kol = BindingSource1.Find(str_char, Find.str_find)

@@ -642,12 +642,14 @@ Partial Public Class ReestrRP_podrobno
         Dim curCol As Integer
 
         If ddr = Windows.Forms.DialogResult.OK Then
+            If DataGridView3.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             ' Any runtime error from here on jumps to label 10 and is reported as a wrong data
-            ' type. That includes having no sorted column.
+            ' type.
             On Error GoTo 10
 
-            ' SortedColumn is Nothing until the user sorts a column, and reading Index then raises
-            ' the error that jumps to label 10.
             curCol = DataGridView3.SortedColumn.Index
             namex = DataGridView3.Columns(curCol).DataPropertyName
             ' Find searches the filtered list by the bound property and returns -1 when nothing
@@ -664,8 +666,7 @@ Partial Public Class ReestrRP_podrobno
         End If
 
 10:     Select Case namex
-            ' namex is empty when the error came from SortedColumn, and FIND_TYPE is then blank in
-            ' the message. Only these three columns get a readable name.
+            ' Only these three columns get a readable name.
             Case "DATE_OTP"
                 FIND_TYPE = "Дата отпуска"
             Case "KO_ALL"

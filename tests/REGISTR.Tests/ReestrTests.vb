@@ -165,8 +165,8 @@ Public Class ReestrTests
     Public Sub PoiskFindsInTheSortedColumn()
         Dim list = OpenList()
         Dim fm = OpenResults(list, 0)
-        ' No sorted column yet: the search cannot tell the column.
-        Assert.Contains("Не верный тип данных для поиска по колонке", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Сидоров")))
+        ' No sorted column yet: the search asks for one.
+        Assert.Contains("Отсортируйте таблицу по колонке", Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Сидоров")))
 
         fm.DataGridView3.Sort(fm.FAMDataGridViewTextBoxColumn1, System.ComponentModel.ListSortDirection.Ascending)
         Dialogs.Answer(Sub() fm.ПоискToolStripMenuItem.PerformClick(), Iskat("Сидоров"))
