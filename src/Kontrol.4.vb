@@ -270,9 +270,9 @@ Partial Public Class Kontrol
                         Kontrol.MKB_kodmkb.Clear()
                         Kontrol.MKB_kodmkb.Merge(Kontrol.WebServiceMKB.MKB_VIAKODMRD(DS1))
                         ' A diagnosis code is valid when the lookup's first row has kod_nozolog
-                        ' set. At least one row must come back. If ERR_TYPE is still empty the
-                        ' code goes there, otherwise into ERR1_TYPE.
-                        If IsDBNull(Kontrol.MKB_kodmkb.Tables(0).Rows(0).Item("kod_nozolog")) = True Then
+                        ' set; a code the lookup does not find is not. If ERR_TYPE is still empty
+                        ' the code goes there, otherwise into ERR1_TYPE.
+                        If Kontrol.MKB_kodmkb.Tables(0).Rows.Count = 0 OrElse IsDBNull(Kontrol.MKB_kodmkb.Tables(0).Rows(0).Item("kod_nozolog")) = True Then
                             If IsDBNull(newRow_APT_RP_L("ERR_TYPE")) = True Then
                                 newRow_APT_RP_L("ERR_TYPE") = ERROR_RP.Tables(0).Rows(10).Item("ERROR")
                             Else

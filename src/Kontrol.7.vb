@@ -130,7 +130,7 @@ Partial Public Class Kontrol
         Recept_blank.TextBox9.Text = line.Cells(5).Value.ToString
         MKB_kodmkb.Clear()
         MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(line.Cells(5).Value.ToString)))
-        Recept_blank.TextBox24.Text = MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString
+        Recept_blank.TextBox24.Text = If(MKB_kodmkb.Tables(0).Rows.Count > 0, MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString, "")
         Recept_blank.TextBox16.Text = line.Cells(14).Value.ToString
         Recept_blank.TextBox17.Text = line.Cells(18).Value.ToString
         Recept_blank.TextBox12.Text = line.Cells(2).Value.ToString

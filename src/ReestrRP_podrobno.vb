@@ -116,8 +116,8 @@ Partial Public Class ReestrRP_podrobno
                 ' Otherwise a previous diagnosis would stay in Tables(0).
                 MKB_kodmkb.Clear()
                 MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(DataGridView3.Rows(pos2).Cells(5).Value.ToString)))
-                ' The service must return at least one row for the code, or Rows(0) throws.
-                Recept_blank.TextBox24.Text = MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString
+                ' A code the service does not find leaves the diagnosis name empty.
+                Recept_blank.TextBox24.Text = If(MKB_kodmkb.Tables(0).Rows.Count > 0, MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString, "")
 
 
                 Recept_blank.TextBox16.Text = DataGridView3.Rows(pos2).Cells(14).Value.ToString
