@@ -111,6 +111,9 @@ Partial Public Class Kontrol
         Dim MO_O_Q As String = Nothing
 
         Recept_blank.TextBox3.Text = line.Cells(19).Value.ToString
+        Recept_blank.TextBox2.Text = ""
+        Recept_blank.TextBox1.Text = ""
+        Recept_blank.TextBox26.Text = ""
         For Each lpu As DataRow In Dopusk.TLPU.TLPU.Rows
             If lpu("C_OGRN") = Trim(line.Cells(19).Value.ToString) Then
                 Recept_blank.TextBox2.Text = lpu("M_NAMES")

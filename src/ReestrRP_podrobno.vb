@@ -75,9 +75,12 @@ Partial Public Class ReestrRP_podrobno
 
                 TAPT_COUNT = APTEKA.TAPT.Rows.Count
 
+                Recept_blank.TextBox2.Text = ""
+                Recept_blank.TextBox1.Text = ""
+                Recept_blank.TextBox26.Text = ""
                 For k = 0 To TLPU_count - 1 Step 1
                     ' The loop has no Exit For, so the last matching TLPU row wins. If no row
-                    ' matches, TextBox2 keeps whatever text it already had.
+                    ' matches, TextBox2 stays empty.
                     If Dopusk.TLPU.TLPU.Rows(k).Item("C_OGRN") = Trim((DataGridView3.Rows(pos2).Cells(19).Value.ToString)) Then
                         Recept_blank.TextBox2.Text = Dopusk.TLPU.TLPU.Rows(k).Item("M_NAMES")
                         MO_O_Q = Dopusk.TLPU.TLPU.Rows(k).Item("MO")
@@ -447,11 +450,10 @@ Partial Public Class ReestrRP_podrobno
             LPU_S2 = Trim(DataGridView2.Rows(j).Cells(16).Value.ToString).Substring(0, 13)
 
             If LPU_S2 <> LPU_s Then
-
+                NAMEF_O_Q = ""
                 For k4 = 0 To TAPT_COUNT - 1 Step 1
                     If Trim(APTEKA.TAPT.Rows(k4).Item("FO_OGRN")) = Trim(LPU_S2) Then
-                        ' Like MMM above, NAMEF_O_Q keeps the previous pharmacy's name when
-                        ' FO_OGRN has no match.
+                        ' Like MMM above, NAMEF_O_Q stays empty when FO_OGRN has no match.
                         NAMEF_O_Q = APTEKA.TAPT.Rows(k4).Item("FO_NAMES")
 
                     End If
