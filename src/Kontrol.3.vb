@@ -17,6 +17,7 @@ Partial Public Class Kontrol
         DataSet11.Clear()
         DataSet21.Clear()
         DataSet3.Clear()
+        rezvhod = False
         Dim rMsg, rMsg1, rMsg2 As DialogResult
         Dim filepath_L, filepath_P As String
         Dim filenamesize As Integer
@@ -166,7 +167,8 @@ Partial Public Class Kontrol
                         DataGridView1.DataSource = BindingSource3
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical)
-
+                        rezvhod = False
+                        GoTo 10
                     End Try
 
                 End If
