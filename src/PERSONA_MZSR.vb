@@ -143,7 +143,7 @@ Public Class PERSONA_MZSR
 
                     Dim result As DialogResult = zagruzka.ShowDialog()
                     If result = Windows.Forms.DialogResult.Cancel Then
-                        BackgroundWorker1.CancelAsync()
+                        BackgroundWorker3.CancelAsync()
                         zagruzka.Close()
                     End If
 
@@ -944,7 +944,7 @@ Public Class PERSONA_MZSR
 
                     Dim result As DialogResult = zagruzka.ShowDialog()
                     If result = Windows.Forms.DialogResult.Cancel Then
-                        BackgroundWorker1.CancelAsync()
+                        BackgroundWorker3.CancelAsync()
                         zagruzka.Close()
                     End If
 
@@ -1002,8 +1002,7 @@ Public Class PERSONA_MZSR
     ''' returned.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL())
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL()
         If BackgroundWorker1.CancellationPending Then
             e.Cancel = True
             Exit Sub
@@ -1011,16 +1010,18 @@ Public Class PERSONA_MZSR
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' Closing zagruzka ends ShowDialog in Load or Button1_Click. This runs on success,
+        ' DOP_Persona is bound to the grid, so the loaded rows replace it here, on the form's
+        ' thread. Closing zagruzka ends ShowDialog in Load or Button1_Click. This runs on success,
         ' cancellation and error alike.
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         ' Worker 2 loads only the patients of the user's MO, plus that MO's name. An empty MO
         ' result throws at Item(0).
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL_MO(Dopusk.MO))
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL_MO(Dopusk.MO)
 
         MONAME.Clear()
         MONAME.Merge(Dopusk.WebServiceMO.MO_VIAKODMO(Dopusk.MO))
@@ -1034,13 +1035,14 @@ Public Class PERSONA_MZSR
 
     End Sub
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 
     Private Sub BackgroundWorker3_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker3.DoWork
         ' Worker 3 loads only the patients of the user's MCOD, plus the LPU and MO names.
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL_MCOD(Dopusk.MCOD))
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL_MCOD(Dopusk.MCOD)
 
         TVR_VIA_LPU.Clear()
         TVR_VIA_LPU.Merge(WebServiceTVR.CallTVR(Dopusk.MCOD))
@@ -1056,6 +1058,8 @@ Public Class PERSONA_MZSR
         End If
     End Sub
     Private Sub BackgroundWorker3_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker3.RunWorkerCompleted
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 
