@@ -168,6 +168,10 @@ Partial Public Class Form2
         Dim kol As Integer
 
         If result = Windows.Forms.DialogResult.OK Then
+            If DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
             ' Searches the column the grid is sorted by, as the other registers do.
             str_char = DataGridView1.Columns(DataGridView1.SortedColumn.Index).DataPropertyName
@@ -194,6 +198,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ПечатьToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПечатьToolStripMenuItem1.Click
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\reestr_persona.frx")
         ' The patients as the grid shows them (its sort), with the place and filter captions.

@@ -17,6 +17,7 @@ Partial Public Class Kontrol
         DataSet11.Clear()
         DataSet21.Clear()
         DataSet3.Clear()
+        rezvhod = False
         Dim rMsg, rMsg1, rMsg2 As DialogResult
         Dim filepath_L, filepath_P As String
         Dim filenamesize As Integer
@@ -97,15 +98,16 @@ Partial Public Class Kontrol
                     Next
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
-
+                    rezvhod = False
+                    GoTo 10
                 End Try
 
             End If
         End If
 
         ' The <L> step runs only if neither the <P> prompt nor its file dialog was cancelled. An
-        ' exception while filling <P> is only shown in the Catch above, and flow still reaches
-        ' this step.
+        ' exception while filling <P> is shown in the Catch above and also ends the load, so
+        ' flow does not reach this step.
         If rMsg <> DialogResult.Cancel AndAlso rMsg1 <> DialogResult.Cancel Then
             rMsg2 = MsgBox("Выберете файл реестра лекарственных средств ( L*.dbf)", MsgBoxStyle.OkCancel, "Контроль")
             If rMsg2 = 1 Then
@@ -165,7 +167,8 @@ Partial Public Class Kontrol
                         DataGridView1.DataSource = BindingSource3
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical)
-
+                        rezvhod = False
+                        GoTo 10
                     End Try
 
                 End If
@@ -197,6 +200,7 @@ Partial Public Class Kontrol
                         pos2 = Me.BindingSource4.Find("SS", snils)
                         If pos2 = -1 Then
                             MsgBox("В реестре пациентов (файл <P>) отсутсвует СНИЛС (" & snils & "), указанный в реестре отпущенных лекарственных средств (файл <L>)!", MsgBoxStyle.Critical, "Котроль")
+                            rezvhod = False
                             GoTo 10
                         End If
 
@@ -218,6 +222,7 @@ Partial Public Class Kontrol
                     End If
                     ' Cancel drops both loaded registries, so a report cannot be built from them.
                     If rMsg3 = DialogResult.Cancel Then
+                        rezvhod = False
                         DataSet11.Clear()
                         DataSet21.Clear()
                         MsgBox("Ввод информации об исходных реестрах отменен пользователем !", MsgBoxStyle.Information, "Контроль")
@@ -313,6 +318,7 @@ Partial Public Class Kontrol
         Dim FO_name As Object
         Dim Kontrolorg As Object = KONTROL_ORG.Tables(0).Rows(0).Item("KONTR_NAME")
         FO_name = KONTROL_ORG.Tables(0).Rows(0).Item("FO_NAME")
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report()
         Report1.Load(Application.StartupPath + "\aktpriem.frx")
         Report1.SetParameterValue("Kontrolorg", Kontrolorg)

@@ -222,11 +222,14 @@ Partial Public Class Kontrol
                 Case 0
 
                     ' Error settings are reloaded for every prescription. If the service fails,
-                    ' the whole check stops, and rows already added stay in APT_RP.
+                    ' the whole check stops, and the prescription rows built so far are cleared.
                     ERROR_RP.Clear()
                     Try
                         ERROR_RP.Merge(Kontrol.WebServiceKONTROL.ERROR_RP_GET())
                     Catch ex As Exception
+                        APT_RP.APT_RP_L.Clear()
+                        Me.DataSet3.Clear()
+                        Me.Cursor = Cursors.Default
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "Контроль")
                         Exit Sub
                     End Try
@@ -267,9 +270,9 @@ Partial Public Class Kontrol
                         Kontrol.MKB_kodmkb.Clear()
                         Kontrol.MKB_kodmkb.Merge(Kontrol.WebServiceMKB.MKB_VIAKODMRD(DS1))
                         ' A diagnosis code is valid when the lookup's first row has kod_nozolog
-                        ' set. At least one row must come back. If ERR_TYPE is still empty the
-                        ' code goes there, otherwise into ERR1_TYPE.
-                        If IsDBNull(Kontrol.MKB_kodmkb.Tables(0).Rows(0).Item("kod_nozolog")) = True Then
+                        ' set; a code the lookup does not find is not. If ERR_TYPE is still empty
+                        ' the code goes there, otherwise into ERR1_TYPE.
+                        If Kontrol.MKB_kodmkb.Tables(0).Rows.Count = 0 OrElse IsDBNull(Kontrol.MKB_kodmkb.Tables(0).Rows(0).Item("kod_nozolog")) = True Then
                             If IsDBNull(newRow_APT_RP_L("ERR_TYPE")) = True Then
                                 newRow_APT_RP_L("ERR_TYPE") = ERROR_RP.Tables(0).Rows(10).Item("ERROR")
                             Else

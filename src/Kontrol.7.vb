@@ -81,6 +81,7 @@ Partial Public Class Kontrol
             Next
         Next
         kody.Add("0")
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\kontrol_protokol.frx")
         Report1.RegisterData(New DataView(DataSet3.DataTable1, "STATUS<>1", "SN_LR", DataViewRowState.CurrentRows), "protokol")
@@ -110,6 +111,9 @@ Partial Public Class Kontrol
         Dim MO_O_Q As String = Nothing
 
         Recept_blank.TextBox3.Text = line.Cells(19).Value.ToString
+        Recept_blank.TextBox2.Text = ""
+        Recept_blank.TextBox1.Text = ""
+        Recept_blank.TextBox26.Text = ""
         For Each lpu As DataRow In Dopusk.TLPU.TLPU.Rows
             If lpu("C_OGRN") = Trim(line.Cells(19).Value.ToString) Then
                 Recept_blank.TextBox2.Text = lpu("M_NAMES")
@@ -129,7 +133,7 @@ Partial Public Class Kontrol
         Recept_blank.TextBox9.Text = line.Cells(5).Value.ToString
         MKB_kodmkb.Clear()
         MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(line.Cells(5).Value.ToString)))
-        Recept_blank.TextBox24.Text = MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString
+        Recept_blank.TextBox24.Text = If(MKB_kodmkb.Tables(0).Rows.Count > 0, MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString, "")
         Recept_blank.TextBox16.Text = line.Cells(14).Value.ToString
         Recept_blank.TextBox17.Text = line.Cells(18).Value.ToString
         Recept_blank.TextBox12.Text = line.Cells(2).Value.ToString

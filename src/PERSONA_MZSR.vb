@@ -143,7 +143,7 @@ Public Class PERSONA_MZSR
 
                     Dim result As DialogResult = zagruzka.ShowDialog()
                     If result = Windows.Forms.DialogResult.Cancel Then
-                        BackgroundWorker1.CancelAsync()
+                        BackgroundWorker3.CancelAsync()
                         zagruzka.Close()
                     End If
 
@@ -445,11 +445,14 @@ Public Class PERSONA_MZSR
         If result = Windows.Forms.DialogResult.Cancel Then
 
         ElseIf result = Windows.Forms.DialogResult.OK Then
+            If DataGridView1.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             On Error GoTo 10
 
-            ' Search runs on the column the grid is sorted by. With no sorted column, or with a
-            ' search value that BindingSource.Find cannot convert to that column's type, the error
-            ' jumps to 10.
+            ' Search runs on the column the grid is sorted by. With a search value that
+            ' BindingSource.Find cannot convert to that column's type, the error jumps to 10.
             r_PO_INDEX = DataGridView1.SortedColumn.Index
             str_char = DataGridView1.Columns(r_PO_INDEX).DataPropertyName
             kol = BindingSource1.Find(str_char, Find.str_find)
@@ -600,6 +603,7 @@ Public Class PERSONA_MZSR
 
         ' A new Report is created on each call, so data and parameters from an earlier report do
         ' not carry over.
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\kolvo_bolnyh.frx")
 
@@ -629,6 +633,7 @@ Public Class PERSONA_MZSR
 
         Else
 
+            If Report1 IsNot Nothing Then Report1.Dispose()
             Report1 = New FastReport.Report
             Report1.Load(Application.StartupPath + "\kart.frx")
 
@@ -939,7 +944,7 @@ Public Class PERSONA_MZSR
 
                     Dim result As DialogResult = zagruzka.ShowDialog()
                     If result = Windows.Forms.DialogResult.Cancel Then
-                        BackgroundWorker1.CancelAsync()
+                        BackgroundWorker3.CancelAsync()
                         zagruzka.Close()
                     End If
 
@@ -969,6 +974,7 @@ Public Class PERSONA_MZSR
     End Sub
 
     Private Sub РеестрПациентовToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles РеестрПациентовToolStripMenuItem.Click
+        If Report1 IsNot Nothing Then Report1.Dispose()
         Report1 = New FastReport.Report
         Report1.Load(Application.StartupPath + "\reestr_persona.frx")
 
@@ -996,8 +1002,7 @@ Public Class PERSONA_MZSR
     ''' returned.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL())
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL()
         If BackgroundWorker1.CancellationPending Then
             e.Cancel = True
             Exit Sub
@@ -1005,16 +1010,18 @@ Public Class PERSONA_MZSR
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' Closing zagruzka ends ShowDialog in Load or Button1_Click. This runs on success,
+        ' DOP_Persona is bound to the grid, so the loaded rows replace it here, on the form's
+        ' thread. Closing zagruzka ends ShowDialog in Load or Button1_Click. This runs on success,
         ' cancellation and error alike.
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         ' Worker 2 loads only the patients of the user's MO, plus that MO's name. An empty MO
         ' result throws at Item(0).
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL_MO(Dopusk.MO))
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL_MO(Dopusk.MO)
 
         MONAME.Clear()
         MONAME.Merge(Dopusk.WebServiceMO.MO_VIAKODMO(Dopusk.MO))
@@ -1028,13 +1035,14 @@ Public Class PERSONA_MZSR
 
     End Sub
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 
     Private Sub BackgroundWorker3_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker3.DoWork
         ' Worker 3 loads only the patients of the user's MCOD, plus the LPU and MO names.
-        DOP_Persona.Clear()
-        DOP_Persona.Merge(WebServiceDOPPERSONA.REG_PERSONA_VKL_MCOD(Dopusk.MCOD))
+        e.Result = WebServiceDOPPERSONA.REG_PERSONA_VKL_MCOD(Dopusk.MCOD)
 
         TVR_VIA_LPU.Clear()
         TVR_VIA_LPU.Merge(WebServiceTVR.CallTVR(Dopusk.MCOD))
@@ -1050,6 +1058,8 @@ Public Class PERSONA_MZSR
         End If
     End Sub
     Private Sub BackgroundWorker3_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker3.RunWorkerCompleted
+        DOP_Persona.Clear()
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then DOP_Persona.Merge(e.Result)
         zagruzka.Close()
     End Sub
 

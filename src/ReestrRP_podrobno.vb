@@ -75,9 +75,12 @@ Partial Public Class ReestrRP_podrobno
 
                 TAPT_COUNT = APTEKA.TAPT.Rows.Count
 
+                Recept_blank.TextBox2.Text = ""
+                Recept_blank.TextBox1.Text = ""
+                Recept_blank.TextBox26.Text = ""
                 For k = 0 To TLPU_count - 1 Step 1
                     ' The loop has no Exit For, so the last matching TLPU row wins. If no row
-                    ' matches, TextBox2 keeps whatever text it already had.
+                    ' matches, TextBox2 stays empty.
                     If Dopusk.TLPU.TLPU.Rows(k).Item("C_OGRN") = Trim((DataGridView3.Rows(pos2).Cells(19).Value.ToString)) Then
                         Recept_blank.TextBox2.Text = Dopusk.TLPU.TLPU.Rows(k).Item("M_NAMES")
                         MO_O_Q = Dopusk.TLPU.TLPU.Rows(k).Item("MO")
@@ -116,8 +119,8 @@ Partial Public Class ReestrRP_podrobno
                 ' Otherwise a previous diagnosis would stay in Tables(0).
                 MKB_kodmkb.Clear()
                 MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(DataGridView3.Rows(pos2).Cells(5).Value.ToString)))
-                ' The service must return at least one row for the code, or Rows(0) throws.
-                Recept_blank.TextBox24.Text = MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString
+                ' A code the service does not find leaves the diagnosis name empty.
+                Recept_blank.TextBox24.Text = If(MKB_kodmkb.Tables(0).Rows.Count > 0, MKB_kodmkb.Tables(0).Rows(0).Item("NAME").ToString, "")
 
 
                 Recept_blank.TextBox16.Text = DataGridView3.Rows(pos2).Cells(14).Value.ToString
@@ -404,10 +407,11 @@ Partial Public Class ReestrRP_podrobno
             LPU_S1 = Trim(DataGridView1.Rows(j).Cells(8).Value.ToString)
             
             If LPU_S1 <> LPU_s Then
+                MMM = ""
                 For k = 0 To Dopusk.TLPU.TLPU.Rows.Count - 1 Step 1
 
-                    ' If no TLPU row matches, MMM keeps the name found for the previous code, and
-                    ' that name is stored for this one.
+                    ' If no TLPU row matches, MMM stays empty, and an empty name is stored for
+                    ' this code.
                     If Trim(Dopusk.TLPU.TLPU.Rows(k).Item("C_OGRN")) = Trim(LPU_S1) Then
                         MMM = Dopusk.TLPU.TLPU.Rows(k).Item("M_NAMES")
                     End If
@@ -446,11 +450,10 @@ Partial Public Class ReestrRP_podrobno
             LPU_S2 = Trim(DataGridView2.Rows(j).Cells(16).Value.ToString).Substring(0, 13)
 
             If LPU_S2 <> LPU_s Then
-
+                NAMEF_O_Q = ""
                 For k4 = 0 To TAPT_COUNT - 1 Step 1
                     If Trim(APTEKA.TAPT.Rows(k4).Item("FO_OGRN")) = Trim(LPU_S2) Then
-                        ' Like MMM above, NAMEF_O_Q keeps the previous pharmacy's name when
-                        ' FO_OGRN has no match.
+                        ' Like MMM above, NAMEF_O_Q stays empty when FO_OGRN has no match.
                         NAMEF_O_Q = APTEKA.TAPT.Rows(k4).Item("FO_NAMES")
 
                     End If
@@ -641,12 +644,14 @@ Partial Public Class ReestrRP_podrobno
         Dim curCol As Integer
 
         If ddr = Windows.Forms.DialogResult.OK Then
+            If DataGridView3.SortedColumn Is Nothing Then
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
+                Exit Sub
+            End If
             ' Any runtime error from here on jumps to label 10 and is reported as a wrong data
-            ' type. That includes having no sorted column.
+            ' type.
             On Error GoTo 10
 
-            ' SortedColumn is Nothing until the user sorts a column, and reading Index then raises
-            ' the error that jumps to label 10.
             curCol = DataGridView3.SortedColumn.Index
             namex = DataGridView3.Columns(curCol).DataPropertyName
             ' Find searches the filtered list by the bound property and returns -1 when nothing
@@ -663,8 +668,7 @@ Partial Public Class ReestrRP_podrobno
         End If
 
 10:     Select Case namex
-            ' namex is empty when the error came from SortedColumn, and FIND_TYPE is then blank in
-            ' the message. Only these three columns get a readable name.
+            ' Only these three columns get a readable name.
             Case "DATE_OTP"
                 FIND_TYPE = "Дата отпуска"
             Case "KO_ALL"

@@ -130,6 +130,11 @@ Public Class KontrolTests
             Assert.Equal(0, k.DataSet21.Table.Count)
             Assert.Equal("", k.MaskedTextBox6.Text)
             Assert.False(k.rezvhod)
+
+            ' A later load cancelled at the register number leaves nothing loaded.
+            Schitat(k, num)
+            Dialogs.Answer(Sub() k.Button1.PerformClick(), DialogResult.OK, Faily("P1.dbf", "L1.dbf"), DialogResult.OK, DialogResult.OK, DialogResult.Cancel)
+            Assert.False(k.rezvhod)
         Finally
             k.Close()
         End Try
@@ -219,8 +224,10 @@ Public Class KontrolTests
             k.ПринятьToolStripMenuItem.PerformClick()
             Assert.Equal(0, Stroki(k, "2301 000002")(0)("STATUS"))
             Vydelit(k, "2301 000001")
-            Assert.Contains("Данная строка реестра уже принята !", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()))
+            ' Said once for the prescription's two lines, and the grid shows all lines again.
+            Assert.Equal("Данная строка реестра уже принята !", Dialogs.Answer(Sub() k.ПринятьToolStripMenuItem.PerformClick()).Trim())
             Assert.True(Stroki(k, "2301 000001").All(Function(r) r("STATUS") = 1))
+            Assert.Equal(4, k.BindingSource5.Count)
         Finally
             k.Close()
         End Try
@@ -277,6 +284,9 @@ Public Class KontrolTests
             Assert.Equal(2, k.BindingSource5.Count)
             Assert.Equal(2, k.view_DS3.Count)
             Assert.True(k.PictureBox1.Visible)
+            ' Cancel leaves the grid and the print as they were.
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), DialogResult.Cancel)
+            Assert.Equal(2, k.view_DS3.Count)
 
             Dim Pechat = Otchet(Sub() k.ПечатьРеестраToolStripMenuItem.PerformClick())
             Assert.Contains("Рецепты не прошедшие контроль", Pechat)
@@ -326,6 +336,19 @@ Public Class KontrolTests
             Assert.Equal(470.5D.ToString("C"), inform.TextBox5.Text)
             Assert.Equal(295.25D.ToString("C"), inform.TextBox7.Text)
             Assert.Equal((470.5D / 765.75D).ToString("P"), inform.TextBox14.Text)
+
+            ' With the grid filtered to a status no line has, there is no share to show.
+            Dialogs.Answer(Sub() k.ФильтрToolStripMenuItem1.PerformClick(), CType(Sub(f)
+                                                                                      Dim filtr = CType(f, REGISTR.FILTRKONTROL)
+                                                                                      filtr.CheckBox1.Checked = True
+                                                                                      filtr.RadioButton3.Checked = True
+                                                                                      filtr.Button1.PerformClick()
+                                                                                  End Sub, Action(Of Form)))
+            Dialogs.Answer(Sub() k.РезультатыКонтроляToolStripMenuItem.PerformClick(), CType(Sub(f)
+                                                                                                 inform = CType(f, REGISTR.InformRPkontrol)
+                                                                                                 f.DialogResult = DialogResult.OK
+                                                                                             End Sub, Action(Of Form)))
+            Assert.Equal("", inform.TextBox14.Text)
         Finally
             k.Close()
         End Try
@@ -345,6 +368,8 @@ Public Class KontrolTests
             k.FolderBrowserDialog1.SelectedPath = folder
             Dim said = Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Assert.Contains("успешно записаны", said)
+            ' A second export into the same folder stops at the existing files and adds nothing.
+            Dialogs.Answer(Sub() k.ToolStripButton7.PerformClick(), CType(Sub(f) Vse(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Action(Of Form)))
             Dim nl = Zapisi(IO.Path.Combine(folder, "NL_" & num & ".dbf"))
             Dim yl = Zapisi(IO.Path.Combine(folder, "YL_" & num & ".dbf"))
             IO.Directory.Delete(folder, True)
