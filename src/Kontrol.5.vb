@@ -281,9 +281,6 @@ Partial Public Class Kontrol
                 End Select
             Next
         End If
-        If result <> Windows.Forms.DialogResult.Cancel Then
-
-        End If
 
     End Sub
 

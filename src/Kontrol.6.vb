@@ -96,11 +96,9 @@ Partial Public Class Kontrol
                 FO_OGRN = APT_RP.APT_RP_L.Rows(n)("FO_OGRN").ToString()
                 P_KEK = APT_RP.APT_RP_L.Rows(n)("P_KEK")
                 D_TYPE = APT_RP.APT_RP_L.Rows(n)("D_TYPE")
-                N_schet = N_schet
                 ' D_schet is text, so this conversion needs a date readable in the current
                 ' culture.
                 D_schet_finl = D_schet
-                TYPE_SCHET = TYPE_SCHET
                 ERR_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR_TYPE").ToString()
                 ERR1_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR1_TYPE").ToString()
                 ERR2_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR2_TYPE").ToString()
@@ -175,9 +173,7 @@ Partial Public Class Kontrol
                 FO_OGRN = APT_RP.APT_RP_L.Rows(n)("FO_OGRN").ToString()
                 P_KEK = APT_RP.APT_RP_L.Rows(n)("P_KEK")
                 D_TYPE = APT_RP.APT_RP_L.Rows(n)("D_TYPE")
-                N_schet = N_schet
                 D_schet_finl = D_schet
-                TYPE_SCHET = TYPE_SCHET
                 ERR_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR_TYPE").ToString()
                 ERR1_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR1_TYPE").ToString()
                 ERR2_TYPE = APT_RP.APT_RP_L.Rows(n)("ERR2_TYPE").ToString()
