@@ -23,9 +23,9 @@ Partial Public Class Kontrol
         Dim filenamesize As Integer
 
         rMsg1 = MsgBox("Выберете файл реестра пациентов ( P*.dbf)", MsgBoxStyle.OkCancel, "Контроль")
-        If rMsg1 = 1 Then
+        If rMsg1 = DialogResult.OK Then
             rMsg = OpenFileDialog1.ShowDialog()
-            If rMsg = 1 Then
+            If rMsg = DialogResult.OK Then
                 filepath_P = Path.GetDirectoryName(OpenFileDialog1.FileName)
                 filename_P = Path.GetFileName(OpenFileDialog1.FileName)
                 ' The length excludes the four-character ".dbf" extension. "P1234567.dbf" gives 8
@@ -110,9 +110,9 @@ Partial Public Class Kontrol
         ' flow does not reach this step.
         If rMsg <> DialogResult.Cancel AndAlso rMsg1 <> DialogResult.Cancel Then
             rMsg2 = MsgBox("Выберете файл реестра лекарственных средств ( L*.dbf)", MsgBoxStyle.OkCancel, "Контроль")
-            If rMsg2 = 1 Then
+            If rMsg2 = DialogResult.OK Then
                 rMsg = OpenFileDialog1.ShowDialog()
-                If rMsg = 1 Then
+                If rMsg = DialogResult.OK Then
                     filepath_L = Path.GetDirectoryName(OpenFileDialog1.FileName)
                     filename_L = Path.GetFileName(OpenFileDialog1.FileName)
                     filenamesize = filename_L.Length() - 4

@@ -37,7 +37,7 @@ Public Class List_UTV
         Try
             LISTUTV.Merge(WebServiceUTV.LISTUTV_COMPLEX)
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Регистр")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Регистр")
         End Try
         If BackgroundWorker1.CancellationPending Then
             e.Cancel = True
@@ -65,7 +65,7 @@ Public Class List_UTV
             ' Searches in the column the grid is sorted by. Any error from here on, including a
             ' value that does not fit the column type, shows the message at 10.
             If Me.DataGridView1.SortedColumn Is Nothing Then
-                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", 48, "Поиск")
+                MsgBox("Отсортируйте таблицу по колонке, в которой нужно искать !", MsgBoxStyle.Exclamation, "Поиск")
                 Exit Sub
             End If
             On Error GoTo 10
@@ -91,10 +91,10 @@ Public Class List_UTV
                 Case Is = "N_NAPR"
                     Как_искать_колонка_русск = "N направления"
             End Select
-            MsgBox("Не верный тип данных для поиска по колонке - " & Как_искать_колонка_русск & " !", 16, "Поиск")
+            MsgBox("Не верный тип данных для поиска по колонке - " & Как_искать_колонка_русск & " !", MsgBoxStyle.Critical, "Поиск")
             Exit Sub
 11:
-            MsgBox("Заданный параметр не найден !", 48, "Поиск")
+            MsgBox("Заданный параметр не найден !", MsgBoxStyle.Exclamation, "Поиск")
             Exit Sub
         End If
     End Sub
