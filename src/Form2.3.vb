@@ -146,7 +146,7 @@ Partial Public Class Form2
             Dim kol_record_v_gs As Integer
             Dim PATH_export_xml As String
             Dim index_stroki, kod_lpu_People, kol_lpu_people, kol_lpu_persona, kol_record_spr_mcods As Integer
-            Dim SMO_ZAPROS, Kod_SMO_MOSK, Strocheck, strok As String
+            Dim MKB_ZAPROS, Kod_MKB_MOSK, Strocheck, strok As String
             rows_index = New ArrayList()
             rows_index.Clear()
             strkod = -1
@@ -186,12 +186,12 @@ Partial Public Class Form2
                             '---------------------------------------------------- код мкб
                             MKB_kodmkb.Clear()
                             MKB_kodmkb.Merge(WebServiceMKB.MKB_VIAKODMRD(Trim(kod_mkb_xml)))
-                            SMO_ZAPROS = MKB_kodmkb.SPR_MKB.Count
-                            If SMO_ZAPROS = 0 Then
+                            MKB_ZAPROS = MKB_kodmkb.SPR_MKB.Count
+                            If MKB_ZAPROS = 0 Then
                                 kod_mkb_xml = Nothing
                             Else
-                                Kod_SMO_MOSK = Trim(MKB_kodmkb.SPR_MKB.Rows(0)("kod_xml_moskva").ToString)
-                                If Kod_SMO_MOSK = Nothing Then
+                                Kod_MKB_MOSK = Trim(MKB_kodmkb.SPR_MKB.Rows(0)("kod_xml_moskva").ToString)
+                                If Kod_MKB_MOSK = Nothing Then
                                     kod_mkb_xml = Nothing
                                 End If
                             End If
