@@ -104,21 +104,14 @@ Public Class reg_otkrepl
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' Runs on the worker thread and fills local datasets. RunWorkerCompleted merges them into
-        ' the Shared datasets that the grid is bound to.
-        Dim p As New localhost17.REG_PERSONA_OTKREPL1
-        Dim l As New localhost3.TLPU1
-        Dim s As New localhost11.STATUS1
-        Dim v As New localhost12.TVR_VIAMCOD1
-        p.Merge(WebServiceDOPPERSONA.REG_PERSONA_OTKREPL_GET)
-        l.Merge(WebServiceTLPU.TLPU)
-        s.Merge(WebServiceSTATUS.CallSTATUS)
-        v.Merge(WebServiceTVR.CallTVR(Dopusk.MCOD))
+        ' Runs on the worker thread and only calls the services. RunWorkerCompleted merges their
+        ' answers into the Shared datasets that the grid is bound to.
+        Dim res() As System.Data.DataSet = {WebServiceDOPPERSONA.REG_PERSONA_OTKREPL_GET, WebServiceTLPU.TLPU, WebServiceSTATUS.CallSTATUS, WebServiceTVR.CallTVR(Dopusk.MCOD)}
         If BackgroundWorker1.CancellationPending Then
             e.Cancel = True
             Exit Sub
         End If
-        e.Result = New System.Data.DataSet() {p, l, s, v}
+        e.Result = res
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
@@ -126,7 +119,7 @@ Public Class reg_otkrepl
         If e.Error IsNot Nothing Then
             MsgBox("Ошибка загрузки данных: " + e.Error.Message, MsgBoxStyle.Critical, "Регистр")
         ElseIf Not e.Cancelled Then
-            Dim res() As System.Data.DataSet = CType(e.Result, System.Data.DataSet())
+            Dim res() As System.Data.DataSet = e.Result
             OTKREPLPERSONA.Merge(res(0))
             TLPU.Merge(res(1))
             STATUS.Merge(res(2))
