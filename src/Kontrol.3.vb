@@ -98,7 +98,6 @@ Partial Public Class Kontrol
                     Next
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
-                    rezvhod = False
                     GoTo 10
                 End Try
 
@@ -167,7 +166,6 @@ Partial Public Class Kontrol
                         DataGridView1.DataSource = BindingSource3
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical)
-                        rezvhod = False
                         GoTo 10
                     End Try
 
@@ -200,7 +198,6 @@ Partial Public Class Kontrol
                         pos2 = Me.BindingSource4.Find("SS", snils)
                         If pos2 = -1 Then
                             MsgBox("В реестре пациентов (файл <P>) отсутсвует СНИЛС (" & snils & "), указанный в реестре отпущенных лекарственных средств (файл <L>)!", MsgBoxStyle.Critical, "Котроль")
-                            rezvhod = False
                             GoTo 10
                         End If
 
@@ -222,7 +219,6 @@ Partial Public Class Kontrol
                     End If
                     ' Cancel drops both loaded registries, so a report cannot be built from them.
                     If rMsg3 = DialogResult.Cancel Then
-                        rezvhod = False
                         DataSet11.Clear()
                         DataSet21.Clear()
                         MsgBox("Ввод информации об исходных реестрах отменен пользователем !", MsgBoxStyle.Information, "Контроль")
