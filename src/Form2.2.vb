@@ -14,8 +14,9 @@ Partial Public Class Form2
         Dim Row1 As Integer = DataGridView1.Rows.Count - 1
         BindingSource2.Sort = "ID"
         ' This value is read before AddNew, so it comes from the last existing row after sorting
-        ' by ID. The text must convert to Integer, or the click fails here.
-        N_Napr_end = DataGridView1.Rows(Row1).Cells(2).Value.ToString
+        ' by ID, or is 0 when the grid has no rows. The text must convert to Integer, or the click
+        ' fails here.
+        N_Napr_end = If(Row1 < 0, "0", DataGridView1.Rows(Row1).Cells(2).Value.ToString)
         ' AddNew adds a row to the bound table. Only the OK or Cancel branch below commits or
         ' drops it.
         BindingSource2.AddNew()

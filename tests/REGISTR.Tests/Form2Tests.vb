@@ -192,12 +192,17 @@ Public Class Form2Tests
             Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), DialogResult.Cancel)
             Assert.Equal(before + 1, f.BindingSource2.Count)
             Assert.Equal(before + 1, f.DataGridView1.Rows.Count)
-            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), New Action(Of Form)(Sub(d)
-                                                                                            proposed = CType(d, REGISTR.Napr_vkl).MaskedTextBox1.Text
-                                                                                            d.DialogResult = DialogResult.Cancel
-                                                                                        End Sub))
+            Dim otmena = New Action(Of Form)(Sub(d)
+                                                 proposed = CType(d, REGISTR.Napr_vkl).MaskedTextBox1.Text
+                                                 d.DialogResult = DialogResult.Cancel
+                                             End Sub)
+            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), otmena)
             Assert.Equal(mine.N_NAPR + 1, CLng(proposed))
             Assert.Equal(before + 1, Server().REGPERSONA_MCOD("10001").REG_PERSONA.Count)
+
+            REGISTR.Form2.Persona.Clear()   ' a clinic with no patients yet: the first referral is number 1
+            Dialogs.Answer(Sub() f.ToolStripButton1.PerformClick(), otmena)
+            Assert.Equal(1, CLng(proposed))
         Finally
             Dim ds = Server().REGPERSONA_GET()
             For Each r In ds.REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow)().Where(Function(x) x.FAM = "Новикова").ToList()
