@@ -201,13 +201,13 @@ Partial Public Class Form2
                 If idmkb10 <> vbNullString Then GoTo Loop1
             End If
             ' Pink means the profile has no matching diagnosis code. The coral check below can
-            ' still override it.
-            DataGridView1.Rows(p).Cells(0).Style.BackColor = Color.LightPink  ' Необходим ввод диагноза, соответствующего профилю!
+            ' still override it. The grid is the form's, so its colours are set on the form's thread.
+            Invoke(Sub() DataGridView1.Rows(p).Cells(0).Style.BackColor = Color.LightPink)  ' Необходим ввод диагноза, соответствующего профилю!
 ' Coral wins over pink whenever any of the twelve required fields is empty.
 Loop1:      If Familia = vbNullString Or P1 = vbNullString Or P2 = vbNullString Or P3 = vbNullString Or _
                     NEWDSEX = vbNullString Or SURL = vbNullString Or SURB = vbNullString Or IDRAYON = vbNullString Or _
                     IDOT = vbNullString Or DTSROKDIAGNOS = vbNullString Or CODMKB = vbNullString Or UR_LIV = vbNullString Then
-                DataGridView1.Rows(p).Cells(0).Style.BackColor = Color.LightCoral  'Полное незаполнение обязательных полей
+                Invoke(Sub() DataGridView1.Rows(p).Cells(0).Style.BackColor = Color.LightCoral)  'Полное незаполнение обязательных полей
             End If
             ' Cancellation is checked only after a row is fully processed. At most one more row is
             ' handled after the request.
