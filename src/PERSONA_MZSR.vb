@@ -734,7 +734,7 @@ Public Class PERSONA_MZSR
 
             BackgroundWorker4.RunWorkerAsync() 'выполнение фоновой операции
             ' запускаем форму загрузки.
-            Pogodite.ShowDialog()
+            result1 = Pogodite.ShowDialog()
             If result1 = Windows.Forms.DialogResult.Cancel Then
                 BackgroundWorker4.CancelAsync()
                 Pogodite.Close()
