@@ -810,7 +810,8 @@ Public Class PERSONA_MZSR
             DATE_STATUS = DOP_Persona.REG_PERSONA.Rows(i).Item("DATE_status").ToString.Substring(0, 10)
 
             ' Status 40 puts the status date into DB_EDV and DATE_RSB, leaves DE_EDV and DATE_RSE
-            ' empty, and writes 1 to S_EDV and 0 to U_TYPE.
+            ' empty, and writes 1 to S_EDV and 0 to U_TYPE. Status 50 leaves all four dates empty and
+            ' writes 0 to S_EDV and U_TYPE.
             Select Case STATUS_PRIKAZ
                 Case 40
                     DATE_BEGIN1 = DATE_STATUS
@@ -820,6 +821,12 @@ Public Class PERSONA_MZSR
                     DATE_BEGIN5 = 0
                     I1 = 1
                 Case 50
+                    DATE_BEGIN1 = ""
+                    DATE_BEGIN2 = ""
+                    DATE_BEGIN3 = ""
+                    DATE_BEGIN4 = ""
+                    DATE_BEGIN5 = 0
+                    I1 = 0
             End Select
 
             Dim file As System.IO.FileInfo = New System.IO.FileInfo(FolderBrowserDialog1.SelectedPath + "\reg7.dbf")

@@ -147,9 +147,15 @@ Public Class PersonaMzsrTests
         Dim unrz = Form2Tests.Server().REGPERSONA_GET().REG_PERSONA.Cast(Of REGISTR.localhost7.REGPERSONA1.REG_PERSONARow)().Where(Function(p) p.STATUS = 40 AndAlso p.MO = "1").Select(Function(p) p.N_MZSR).OrderBy(Function(n) n).ToArray()
         f.FolderBrowserDialog1.SelectedPath = folder
         Dim vybor = New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.OK)
+        Dim last = REGISTR.PERSONA_MZSR.DOP_Persona.REG_PERSONA.Rows(REGISTR.PERSONA_MZSR.DOP_Persona.REG_PERSONA.Count - 1)
+        last("STATUS") = 50   ' an excluded patient after included ones
         Dim said = Dialogs.Answer(Sub() f.ВыводВФайлDbfToolStripMenuItem.PerformClick(), vybor, Ozhidat, DialogResult.OK)
         Assert.Contains("Файл успешно записан!", said)
         Dim rows = Prochitat(folder)
+        Dim excluded = rows.Single(Function(r) CStr(r("UNRZ")) = CStr(last("N_MZSR")))
+        Assert.Equal(0D, excluded("S_EDV"))
+        Assert.Equal(DBNull.Value, excluded("DB_EDV"))
+        Assert.Equal(DBNull.Value, excluded("DATE_RSB"))
         Assert.Equal(unrz, rows.Select(Function(r) CStr(r("UNRZ"))).OrderBy(Function(s) s).ToArray())
         Assert.Subset(New HashSet(Of String)(unrz), New HashSet(Of String)({"2300000000001", "2300000000002", "2300000000003"}))
         Dim r2 = rows.Single(Function(r) CStr(r("UNRZ")) = "2300000000002")
