@@ -519,12 +519,18 @@ Public Class PERSONA_MZSR
                 Label27.Text = MO_CHAR
                 a = TreeView1.SelectedNode.Level
 
-                ' Only the region node and MO names are matched here; LPU names are not looked up
-                ' in this method.
+                ' The region node clears the place part, an LPU node filters by its MCOD and an MO
+                ' node by its MO code.
                 If a = 0 And MO_CHAR = Dopusk.RF.RF.Item(0).NAIMRF Then
                     w_filtr_form2 = ""
                     BindingSource1.Filter = w_filtr_form2 + Filtr_MZSR.w_filtr
                     view_persona.RowFilter = w_filtr_form2 + Filtr_MZSR.w_filtr
+                ElseIf a = 1 Then
+                    For i = 0 To k - 1
+                        If MO_CHAR = Dopusk.TLPU.TLPU(i).M_NAMES Then
+                            w_filtr_form2 = "MCOD ='" + Dopusk.TLPU.TLPU(i).MCOD + "'"
+                        End If
+                    Next
                 Else
                     For i = 0 To j - 1
                         If MO_CHAR = Dopusk.MO_DS.MO(i).NAIM Then
@@ -571,6 +577,12 @@ Public Class PERSONA_MZSR
                 w_filtr_form2 = ""
                 BindingSource1.Filter = w_filtr_form2 + Filtr_MZSR.w_filtr
                 view_persona.RowFilter = w_filtr_form2 + Filtr_MZSR.w_filtr
+            ElseIf a = 1 Then
+                For i = 0 To k - 1
+                    If MO_CHAR = Dopusk.TLPU.TLPU(i).M_NAMES Then
+                        w_filtr_form2 = "MCOD ='" + Dopusk.TLPU.TLPU(i).MCOD + "'"
+                    End If
+                Next
             Else
                 For i = 0 To j - 1
                     If MO_CHAR = Dopusk.MO_DS.MO(i).NAIM Then

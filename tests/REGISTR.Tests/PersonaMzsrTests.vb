@@ -62,6 +62,13 @@ Public Class PersonaMzsrTests
         Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
         Assert.Equal(mo1, Ids(f.BindingSource1))
         Assert.Equal(mo1.Length, f.view_persona.Count)
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(1)
+        Dim klinika = LechenieTests.Vkluchennye(Function(p) p.MCOD = "10002")
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button1.PerformClick()))
+        Assert.Equal(klinika, Ids(f.BindingSource1))
+        Assert.Equal(klinika.Length, f.view_persona.Count)
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), New Action(Of Form)(Sub(d) CType(d, REGISTR.FiltrRegistra).Button2.PerformClick()))
+        Assert.Equal(klinika, Ids(f.BindingSource1))
     End Sub
 
     <Fact>
