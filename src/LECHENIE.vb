@@ -441,6 +441,12 @@ Public Class LECHENIE
                     If (klevel = 0 And nazvanie_tree = RF.RF(0).NAIMRF) Then
                         w_filtr_form2 = ""
                         Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_LECHENIE.w_filtr)
+                    ElseIf (klevel = 1) Then
+                        For index = 0 To y - 1
+                            If (nazvanie_tree = TLPU.TLPU(index).M_NAMES) Then
+                                w_filtr_form2 = "MCOD ='" & TLPU.TLPU(index).MCOD & "'"
+                            End If
+                        Next
                     Else
 
                         ' This loop does not stop at the first match, so with duplicate MO names
@@ -481,6 +487,13 @@ Public Class LECHENIE
             If (klevel = 0 And nazvanie_tree = RF.RF(0).NAIMRF) Then
                 w_filtr_form2 = ""
                 Me.BindingSource1.Filter = (w_filtr_form2 + Filtr_LECHENIE.w_filtr)
+            ElseIf (klevel = 1) Then
+                For index = 0 To y - 1
+                    If (nazvanie_tree = TLPU.TLPU(index).M_NAMES) Then
+                        w_filtr_form2 = "MCOD ='" & TLPU.TLPU(index).MCOD & "'"
+                    End If
+                Next
+                Me.BindingSource1.Filter = (w_filtr_form2)
             Else
 
                 For index = 0 To i - 1

@@ -66,6 +66,10 @@ Public Class LechenieTests
         Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MO = "1"), Ids(f.BindingSource1))
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(1).Nodes(0)
         Assert.Equal(Vkluchennye(Function(p) p.W = "Ж" AndAlso p.MCOD = "10001"), Ids(f.BindingSource1))
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 2))
+        Assert.Equal(Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f.BindingSource1))
+        Dialogs.Answer(Sub() f.ФильтрToolStripMenuItem.PerformClick(), Filtr("", "", 1))
+        Assert.Equal(Vkluchennye(Function(p) p.MCOD = "10001"), Ids(f.BindingSource1))
     End Sub
 
     <Fact>
